@@ -1,0 +1,51 @@
+Partial Class CCardUserControl
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents CreditCard As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents txtViariance As System.Windows.Forms.TextBox
+    Friend WithEvents btnPosted As System.Windows.Forms.Button
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txtDBB As System.Windows.Forms.TextBox
+    Friend WithEvents txtPurchaseCash As System.Windows.Forms.TextBox
+    Friend WithEvents TotalPuchaseCash As System.Windows.Forms.Label
+    Friend WithEvents txtCharges As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalCharges As System.Windows.Forms.Label
+    Friend WithEvents txtTotalBalanceFromBook As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents txtServiceCharge As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalPurchaseAndCash As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents txtTotalBalanceFromCreditCard As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents FeeNoneCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents FeeAllCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents btnLarge As System.Windows.Forms.Button
+    Friend WithEvents btnFeeDelete As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents txtFeeTotal As System.Windows.Forms.TextBox
+    Friend WithEvents FeeDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents btnEnter2 As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents txtFeeAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtFeedate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtFeeDescription As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents NoneCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AllCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents btnDLarge As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,53 @@
+Partial Class FreeCheckingUserControl
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents DataEntryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataEntryBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents DataEntryBindingSource2 As System.Windows.Forms.BindingSource
+    Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintPreviewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FreeCheckingTab As System.Windows.Forms.TabPage
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents txtTotalWithdrawUntilNow As System.Windows.Forms.TextBox
+    Friend WithEvents txttotalDepositUntilNow As System.Windows.Forms.TextBox
+    Friend WithEvents txtBB As System.Windows.Forms.TextBox
+    Friend WithEvents txtBookBankStatement As System.Windows.Forms.TextBox
+    Friend WithEvents btnPosted As System.Windows.Forms.Button
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents BeginDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnWLarge As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxWithdrawNone As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxWithdrawAll As System.Windows.Forms.CheckBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents WithdrawDataGrid As System.Windows.Forms.DataGridView
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents txtTotalWithdraw As System.Windows.Forms.TextBox
+    Friend WithEvents btnWDelete As System.Windows.Forms.Button
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents RWithdraw As System.Windows.Forms.RadioButton
+    Friend WithEvents RDeposit As System.Windows.Forms.RadioButton
+    Friend WithEvents btnEnter As System.Windows.Forms.Button
+    Friend WithEvents txtAmount As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txtCheckN As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents CbDescription As System.Windows.Forms.ComboBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtBankEndingBalance As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtBookBalance As System.Windows.Forms.TextBox
+    Friend WithEvents txtTotalExpense As System.Windows.Forms.TextBox
+End Class

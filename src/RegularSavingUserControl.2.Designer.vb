@@ -1,0 +1,55 @@
+Partial Class RegularSavingUserControl
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents InterestEarnedDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents btnDelete2 As System.Windows.Forms.Button
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtTotalDeposit As System.Windows.Forms.TextBox
+    Friend WithEvents DepositDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Bdate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtBeginningBalance As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents RWithdraw As System.Windows.Forms.RadioButton
+    Friend WithEvents RDeposit As System.Windows.Forms.RadioButton
+    Friend WithEvents RInterest As System.Windows.Forms.RadioButton
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents btnEnter As System.Windows.Forms.Button
+    Friend WithEvents txtAmount As System.Windows.Forms.TextBox
+    Friend WithEvents txtCheckNo As System.Windows.Forms.TextBox
+    Friend WithEvents CbbDescription As System.Windows.Forms.ComboBox
+    Friend WithEvents DataEntryDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents History As System.Windows.Forms.TabPage
+    Friend WithEvents HistDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataEntryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataEntryBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents DataEntryBindingSource2 As System.Windows.Forms.BindingSource
+    Friend WithEvents PostedHistoryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents DeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents DeleteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SavingChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents cbCategory As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents HistoryChart1 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GoalBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CatagoriesTab As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents GetGoalAmountDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GetCategoryDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+End Class
