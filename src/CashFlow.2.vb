@@ -2,9 +2,9 @@ Partial Public Class CashFlow
     Inherits System.Windows.Forms.Form
 
     Dim MonthlyCategory As New List(Of Goal)
-    Dim CheckinguserControl As New List(Of FreeCheckingUserControl)
-    Dim SavingUserControl As New List(Of RegularSavingUserControl)
-    Dim CreditCardUserControl As New List(Of CCardUserControl)
+    Public CheckinguserControl As New List(Of FreeCheckingUserControl)
+    Public SavingUserControl As New List(Of RegularSavingUserControl)
+    Public CreditCardUserControl As New List(Of CCardUserControl)
 
     Public Sub New()
         InitializeComponent()
@@ -356,11 +356,11 @@ Partial Public Class CashFlow
     Dim FrmTrue As Boolean = False
 
     Dim temptotalCategory As Decimal = 0
-    Dim Tax As Decimal = 0
+    Public Tax As Decimal = 0
     Dim TotalWithdrawBN As Decimal = 0
     Dim TotalDepositBN As Decimal = 0
     Dim TotalTaxBN As Decimal = 0
-    Dim CTotalWithdrawBN As Decimal = 0
-    Dim CTotalDepositBN As Decimal = 0
+    Public CTotalWithdrawBN As Decimal = 0
+    Public CTotalDepositBN As Decimal = 0
 
 End Class

@@ -1,0 +1,2 @@
+Public Class AccountsBook
+End Class

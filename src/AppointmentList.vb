@@ -1,0 +1,2 @@
+Public Class AppointmentList
+End Class

@@ -1,0 +1,2 @@
+Public Class DataEntry
+End Class

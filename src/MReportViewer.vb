@@ -1,0 +1,3 @@
+Public Class MReportViewer
+    Inherits System.Windows.Forms.Form
+End Class

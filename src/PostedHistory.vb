@@ -1,0 +1,2 @@
+Public Class PostedHistory
+End Class

@@ -1,0 +1,2 @@
+Public Class Validator
+End Class

@@ -1,0 +1,4 @@
+Namespace Microsoft.Reporting.WinForms
+    Public Class SubreportProcessingEventArgs
+    End Class
+End Namespace
