@@ -428,6 +428,10 @@ Partial Public Class CCardUserControl
     Private Sub DeleteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem1.Click
         btnFeeDelete_Click(sender, e)
     End Sub
+
+    Private Sub DeleteToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem2.Click
+        deleteHistoryData(True)
+    End Sub
     Private Sub btnEnter_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnter.MouseEnter
         btnEnter.BackColor = Drawing.Color.FromKnownColor(Drawing.KnownColor.ActiveBorder)
     End Sub

@@ -1,6 +1,11 @@
 Public Class Description
     Public DecriptionList As New List(Of Goal)
     Private Des As New Goal
+    Protected Overridable ReadOnly Property Collection() As System.Collections.Specialized.StringCollection
+        Get
+            Return My.Settings.DDescriptionCollection
+        End Get
+    End Property
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Nothing is written to settings here, so unsaved edits are dropped.
@@ -14,18 +19,18 @@ Public Class Description
     Public Sub AddListToCollection()
         ' Cleared first so saving replaces the stored list instead of appending; an empty list
         ' saves an empty collection.
-        My.Settings.DDescriptionCollection.Clear()
+        Collection.Clear()
         If DecriptionList.Count > 0 Then
             For Each item As Goal In DecriptionList
-                My.Settings.DDescriptionCollection.Add(item.Get_Category)
+                Collection.Add(item.Get_Category)
             Next
         End If
         My.Settings.Save()
     End Sub
     Public Sub AddDCollectionToList()
-        If My.Settings.DDescriptionCollection.Count > 0 Then
-            For i As Integer = 0 To My.Settings.DDescriptionCollection.Count - 1
-                Des = New Goal(My.Settings.DDescriptionCollection.Item(i))
+        If Collection.Count > 0 Then
+            For i As Integer = 0 To Collection.Count - 1
+                Des = New Goal(Collection.Item(i))
                 DecriptionList.Add(Des)
             Next
             ' Clearing the source first forces a rebind; List(Of Goal) raises no change events, so

@@ -153,7 +153,7 @@ Public Class History
 
         Viewreport.ReportViewer1.LocalReport.DataSources.Clear()
         Viewreport.ReportViewer1.LocalReport.DataSources.Add(rds)
-        Viewreport.ReportViewer1.LocalReport.ReportEmbeddedResource = "WindowsApplication1.CheckingHistoryReport.rdlc"
+        Viewreport.ReportViewer1.LocalReport.ReportEmbeddedResource = "BookAccounts.CheckingHistoryReport.rdlc"
 
         ' One slot is reused for every parameter, and each SetParameters call sets a single value.
         ' Each name must be a parameter defined in the report.

@@ -50,6 +50,65 @@ Partial Public Class RegularSavingUserControl
     Public WithdrawAmounttillNow As Decimal
     Public lastyearWithdrawTilNow As Decimal
 
+    ' Read and restored by GAccountMain (file and year-end tax), CashFlow and RegularSaving.
+    Public HistoryCategory As List(Of Goal)
+    Public HistoryList As List(Of PostedHistory)
+    Public AcceptB As String
+    Public DepositAmountTillNow As Decimal
+    Public lastyearDepositTillNow As Decimal
+    Public WithdrawTax As Decimal
+    Public LastYearTax As Decimal
+    Public YeartoDateDeposit, YeartoDateInterest, YeartoDateWithdraw As Decimal
+
+    Private RegularSavingData As List(Of DataEntry)
+    Private DataEntry As DataEntry
+    Private PostedHist As PostedHistory
+    Private Amount, BeginningBalance As Decimal
+    Private TotalDeposit, TotalInterest, TotalWithdraw, TotalSaving As Decimal
+    Private EndingBalancefromBank, EndingBalancefromBook As Decimal
+    Private DataGridDepositCheckItems, DataGridInterestCheckItems, DataGridWithdrawCheckItems As Decimal
+    Private DataDepositInterestCheckItems As Decimal
+    Private SearchDone As Boolean
+    Private IncreamentDate, OriginalDate As Date
+    Private AmountEdit, TaxEdit As Decimal
+    Private previewTabIndex As Integer
+    Private LocationX, LWidth, LHeight As Decimal
+
+    Public Sub New()
+        FreeCheckinguserControl = New List(Of FreeCheckingUserControl)
+        CreditUserControl = New List(Of CCardUserControl)
+        HistoryCategory = New List(Of Goal)
+        MonthlyCategory = New List(Of Goal)
+        HistoryQueue = New List(Of Queue)
+        InterestEarnedList = New List(Of DataEntry)
+        DepositList = New List(Of DataEntry)
+        WithdrawList = New List(Of DataEntry)
+        HistoryList = New List(Of PostedHistory)
+        RegularSavingData = New List(Of DataEntry)
+        Title = "Saving"
+        datachange = False
+        TempTotalCategory = 0
+        DeleteRow = False
+        DepositAmountTillNow = 0
+        WithdrawAmounttillNow = 0
+        lastyearWithdrawTilNow = 0
+        lastyearDepositTillNow = 0
+        WithdrawTax = 0
+        LastYearTax = 0
+        tempColumnIndex = -1
+        temprowindex = -1
+        TaxEdit = 0
+        AmountEdit = 0
+        InitializeComponent()
+        ' DrawItem is raised only in an owner-draw mode.
+        TabControl2.DrawMode = TabDrawMode.OwnerDrawFixed
+        AddHandler TabControl2.DrawItem, AddressOf tabControl1_DrawItem
+    End Sub
+
+    Private Sub tabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs)
+        AllFunction.tabControl1_DrawItem(sender, e, TabControl2, LocationX, LWidth, LHeight)
+    End Sub
+
     ''' <summary>
     ''' AddCategoryToMOnthlyCategory runs first, so the chart and the grid both read MonthlyCategory
     ''' and TempTotalCategory after it. Clearing DataSource before reassigning the same list forces

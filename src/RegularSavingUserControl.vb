@@ -265,6 +265,77 @@ Partial Public Class RegularSavingUserControl
         TotalSaving = BeginningBalance + TotalDeposit + TotalInterest - TotalWithdraw
         txttotalsaving.Text = FormatCurrency(TotalSaving)
     End Sub
+    Private Sub RegularSavingUserControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        DeleteRow = False
+        btnPosted.Enabled = False
+
+        AddWDescriptionCollectionToComboBox(CbbDescription)
+
+        SetupDataGridView(DepositDataGridView)
+        SetupDataGridView(InterestEarnedDataGridView)
+        SetupDataGridView(WithdrawDataGridView)
+        SetupDataGridView(HistDataGridView)
+
+        ' These also fill the year-to-date boxes and the total saving.
+        txtTotalDeposit.Text = FormatCurrency(0)
+        txtTotalWithdraw.Text = FormatCurrency(0)
+
+        DataEntryBindingSource.DataSource = Nothing
+        DataEntryBindingSource.DataSource = InterestEarnedList
+        DataEntryBindingSource1.DataSource = Nothing
+        DataEntryBindingSource1.DataSource = DepositList
+        DataEntryBindingSource2.DataSource = Nothing
+        DataEntryBindingSource2.DataSource = WithdrawList
+
+        SetSavingChart()
+        SetHistoryChart(HistoryQueue, HistoryChart1)
+
+        AddCategoryCollectionToComboBox(cbCategory)
+
+        cbCategoriesview.Text = cbCategoriesview.Items(0).ToString
+        cbCategory.Text = "Uncategorized"
+
+        ShowNHideRightPanel(True, RightPanel, LeftPanel, btnShowNHide)
+        ChangeCurrency()
+    End Sub
+
+    Private Sub txtAmount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAmount.Click
+        txtAmount.SelectAll()
+        txtAmount.Focus()
+        AcceptB = "EnterKey"
+    End Sub
+    Private Sub txtAmount_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAmount.KeyPress
+        Validator.textBoxKeyPress(txtAmount, e)
+    End Sub
+    Private Sub txtAmount_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAmount.Leave
+        Validator.txtLeave(txtAmount, Amount)
+        If My.Settings.Currency = False Then
+            txtAmount.Text = CStr(Amount)
+        End If
+    End Sub
+    Private Sub txtAmount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAmount.TextChanged
+        Validator.TxtChanged(txtAmount, Amount)
+    End Sub
+
+    Private Sub txtBeginningBalance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBeginningBalance.Click
+        txtBeginningBalance.SelectAll()
+        txtBeginningBalance.Focus()
+    End Sub
+    Private Sub txtBeginningBalance_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtBeginningBalance.KeyPress
+        Validator.textBoxKeyPress(txtBeginningBalance, e)
+    End Sub
+    Private Sub txtBeginningBalance_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBeginningBalance.Leave
+        Validator.txtLeave(txtBeginningBalance, BeginningBalance)
+        If My.Settings.Currency = False Then
+            txtBeginningBalance.Text = BeginningBalance
+        End If
+    End Sub
+    Private Sub txtBeginningBalance_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBeginningBalance.TextChanged
+        ' BeginningBalance is refreshed before the totals are recomputed.
+        Validator.TxtChanged(txtBeginningBalance, BeginningBalance)
+        CalculateYourTotalSaving()
+        txtBeginningBalanceFromBook.Text = FormatCurrency(BeginningBalance)
+    End Sub
     Private Sub txtTotalDeposit_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTotalDeposit.TextChanged
         Try
             CalculateYourTotalSaving()

@@ -47,6 +47,13 @@ Public Class MyCashFlowClass
    
     End Sub
     ''' <summary>
+    ''' For rows that name only some columns: Name2 as Object keeps two Nothings on the
+    ''' (String, Decimal) form and two strings off it.
+    ''' </summary>
+    Public Sub New(ByVal Name1 As String, Optional ByVal Name2 As Object = Nothing, Optional ByVal BBalance As Decimal = 0, Optional ByVal Amount1 As Decimal = 0, Optional ByVal Withdraw As Decimal = 0, Optional ByVal Total As Decimal = 0)
+        Me.New(Name1, CStr(Name2), BBalance, Amount1, Withdraw, Total)
+    End Sub
+    ''' <summary>
     ''' Only name and total are set; the other amounts stay 0 and both bank name fields except Name
     ''' stay Nothing.
     ''' </summary>

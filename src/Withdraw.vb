@@ -1,0 +1,3 @@
+Public Class Withdraw
+    Inherits ViewLarge
+End Class

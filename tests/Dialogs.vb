@@ -1,0 +1,55 @@
+Imports Xunit
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Answers the modal dialogs (message boxes and ShowDialog forms) that open while a test runs,
+''' and keeps "caption: text" of each. By default a dialog gets OK, No or Cancel; a test's own
+''' answer returns True when it has dealt with the dialog.
+''' </summary>
+Public Class Dialogs
+    Implements IDisposable
+
+    Public ReadOnly Seen As New List(Of String)
+    Private ReadOnly answer As Func(Of Form, Boolean)
+    Private ReadOnly answered As New HashSet(Of Form)
+    Private WithEvents Timer1 As New Timer With {.Interval = 50}
+
+    Public Sub New(Optional ByVal answer As Func(Of Form, Boolean) = Nothing)
+        Me.answer = answer
+        Timer1.Start()
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            If f.Modal AndAlso f.Visible AndAlso answered.Add(f) Then
+                Seen.Add(f.Text & ": " & MessageText(f))
+                If answer Is Nothing OrElse Not answer(f) Then
+                    If Not (Press(f, "OK") OrElse Press(f, "No") OrElse Press(f, "Cancel")) Then f.Close()
+                End If
+            End If
+        Next
+    End Sub
+
+    ''' <summary>The text of a message box (Mono keeps it in msgbox_text), or the form's own text.</summary>
+    Public Shared Function MessageText(ByVal f As Form) As String
+        Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(field Is Nothing, f.Text, CStr(field.GetValue(f)))
+    End Function
+
+    ''' <summary>Clicks the button of the dialog whose text (without the access key) is caption.</summary>
+    Public Shared Function Press(ByVal parent As Control, ByVal caption As String) As Boolean
+        For Each c As Control In parent.Controls
+            If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = caption Then
+                CType(c, Button).PerformClick()
+                Return True
+            End If
+            If Press(c, caption) Then Return True
+        Next
+        Return False
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Timer1.Dispose()
+    End Sub
+End Class
