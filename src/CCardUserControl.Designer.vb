@@ -431,6 +431,7 @@ Partial Class CCardUserControl
         Me.DataEntryDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataEntryDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CheckDataGridViewCheckBoxColumn1, Me.Column2, Me.CategoryDataGridViewTextBoxColumn, Me.DescriptionDataGridViewTextBoxColumn2, Me.TaxDataGridViewTextBoxColumn, Me.AmountDataGridViewTextBoxColumn})
         Me.DataEntryDataGridView.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.DataEntryDataGridView.AllowUserToAddRows = False
         Me.DataEntryDataGridView.DataSource = Me.DataEntryBindingSource
         Me.DataEntryDataGridView.Location = New System.Drawing.Point(13, 66)
         Me.DataEntryDataGridView.Name = "DataEntryDataGridView"
@@ -762,6 +763,7 @@ Partial Class CCardUserControl
         Me.FeeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.FeeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CheckDataGridViewCheckBoxColumn2, Me.DatesDataGridViewTextBoxColumn3, Me.CategoryDataGridViewTextBoxColumn1, Me.DescriptionDataGridViewTextBoxColumn3, Me.TaxDataGridViewTextBoxColumn1, Me.AmountDataGridViewTextBoxColumn1})
         Me.FeeDataGridView.ContextMenuStrip = Me.ContextMenuStrip2
+        Me.FeeDataGridView.AllowUserToAddRows = False
         Me.FeeDataGridView.DataSource = Me.DataEntryBindingSource1
         Me.FeeDataGridView.Location = New System.Drawing.Point(13, 58)
         Me.FeeDataGridView.Name = "FeeDataGridView"

@@ -541,6 +541,7 @@ Partial Class FreeCheckingUserControl
         Me.DepositDataGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DepositDataGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CheckDataGridViewCheckBoxColumn3, Me.DatesDataGridViewTextBoxColumn4, Me.CategoryDataGridViewTextBoxColumn1, Me.DescriptionDataGridViewTextBoxColumn4, Me.CheckNoDataGridViewTextBoxColumn4, Me.TaxDataGridViewTextBoxColumn1, Me.AmountDataGridViewTextBoxColumn})
         Me.DepositDataGrid.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.DepositDataGrid.AllowUserToAddRows = False
         Me.DepositDataGrid.DataSource = Me.DataEntryBindingSource
         Me.DepositDataGrid.Location = New System.Drawing.Point(6, 19)
         Me.DepositDataGrid.Name = "DepositDataGrid"
@@ -748,6 +749,7 @@ Partial Class FreeCheckingUserControl
         Me.WithdrawDataGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.WithdrawDataGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CheckDataGridViewCheckBoxColumn1, Me.DatesDataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn1, Me.DescriptionDataGridViewTextBoxColumn1, Me.CheckNoDataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn5, Me.AmountDataGridViewTextBoxColumn1})
         Me.WithdrawDataGrid.ContextMenuStrip = Me.ContextMenuStrip2
+        Me.WithdrawDataGrid.AllowUserToAddRows = False
         Me.WithdrawDataGrid.DataSource = Me.DataEntryBindingSource1
         Me.WithdrawDataGrid.GridColor = System.Drawing.SystemColors.ActiveBorder
         Me.WithdrawDataGrid.Location = New System.Drawing.Point(8, 17)

@@ -32,7 +32,7 @@ Public Class GAccountMain
     Dim Password As String = ""
     Dim question As String = ""
     Dim answer As String = ""
-    Dim MatchPassword As Boolean = False
+    Dim MatchPassword As Boolean = True
     
     Dim CreateUserAccount As Boolean = True
     Dim LastYearDate As DateTime
@@ -834,11 +834,11 @@ Public Class GAccountMain
             Exit Sub
         End If
 
+        ActBook = New AccountsBook
         If System.IO.File.Exists(SFilePath) = False Then
             Exit Sub
         End If
 
-        ActBook = New AccountsBook
         ActBook = Projectserializer.Deserialize(Me.SFilePath)
         FileLocation = SFilePath
         CreatActBook = True

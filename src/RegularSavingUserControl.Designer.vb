@@ -638,6 +638,7 @@ Partial Class RegularSavingUserControl
         Me.WithdrawDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.WithdrawDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CheckDataGridViewCheckBoxColumn1, Me.DatesDataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn2, Me.DescriptionDataGridViewTextBoxColumn2, Me.CheckNoDataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn7, Me.AmountDataGridViewTextBoxColumn2})
         Me.WithdrawDataGridView.ContextMenuStrip = Me.ContextMenuStrip2
+        Me.WithdrawDataGridView.AllowUserToAddRows = False
         Me.WithdrawDataGridView.DataSource = Me.DataEntryBindingSource2
         Me.WithdrawDataGridView.Location = New System.Drawing.Point(12, 18)
         Me.WithdrawDataGridView.Name = "WithdrawDataGridView"
@@ -864,6 +865,7 @@ Partial Class RegularSavingUserControl
         Me.InterestEarnedDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.InterestEarnedDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Check, Me.DatesDataGridViewTextBoxColumn, Me.DataGridViewTextBoxColumn1, Me.DescriptionDataGridViewTextBoxColumn, Me.AmountDataGridViewTextBoxColumn})
         Me.InterestEarnedDataGridView.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.InterestEarnedDataGridView.AllowUserToAddRows = False
         Me.InterestEarnedDataGridView.DataSource = Me.DataEntryBindingSource
         Me.InterestEarnedDataGridView.Location = New System.Drawing.Point(13, 152)
         Me.InterestEarnedDataGridView.Name = "InterestEarnedDataGridView"
@@ -974,6 +976,7 @@ Partial Class RegularSavingUserControl
         Me.DepositDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DepositDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CheckDataGridViewCheckBoxColumn2, Me.DatesDataGridViewTextBoxColumn3, Me.CategoryDataGridViewTextBoxColumn, Me.DescriptionDataGridViewTextBoxColumn3, Me.CheckNoDataGridViewTextBoxColumn2, Me.TaxDataGridViewTextBoxColumn, Me.AmountDataGridViewTextBoxColumn1})
         Me.DepositDataGridView.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.DepositDataGridView.AllowUserToAddRows = False
         Me.DepositDataGridView.DataSource = Me.DataEntryBindingSource1
         Me.DepositDataGridView.Location = New System.Drawing.Point(13, 19)
         Me.DepositDataGridView.Name = "DepositDataGridView"
