@@ -134,6 +134,17 @@ Public Class AllFunction
 
     End Sub
     ''' <summary>
+    ''' Mono's Rows.Remove takes a row off a bound grid but leaves its item in the list; removing it
+    ''' through the BindingSource, as .NET's Rows.Remove does, takes it off both.
+    ''' </summary>
+    Public Shared Sub RemoveRow(ByVal Datagrid As DataGridView, ByVal row As DataGridViewRow)
+        If TypeOf Datagrid.DataSource Is BindingSource Then
+            CType(Datagrid.DataSource, BindingSource).RemoveAt(row.Index)
+        Else
+            Datagrid.Rows.Remove(row)
+        End If
+    End Sub
+    ''' <summary>
     ''' Asks once, then removes every selected row. With IsTracking, each of the two reminders about
     ''' Credit Card Payment and Transfer rows appears at most once per call, however many such rows
     ''' are selected. Column 2 holds the category.
@@ -174,7 +185,7 @@ Public Class AllFunction
                         End If
                         ' A row that fails to be removed is passed over by the empty Catch and the
                         ' loop goes on; the method still returns True.
-                        Datagrid.Rows.Remove(row)
+                        RemoveRow(Datagrid, row)
                     Catch
 
                     End Try
@@ -683,9 +694,9 @@ Public Class AllFunction
 
             Next
 
-            ' Stops at Rows.Count - 2 to skip the new-row line at the bottom. Row i is taken to
+            ' The entry grids show no new-row line, so every row is filled. Row i is taken to
             ' match DataEnties(i).
-            For i As Integer = 0 To DataView.Rows.Count - 2
+            For i As Integer = 0 To DataView.Rows.Count - 1
                 If Not CCategory.Items.Contains(DataEnties(i).Category) Then
                     CCategory.Items.Add(DataEnties(i).Category)
                 End If
@@ -713,7 +724,7 @@ Public Class AllFunction
 
             Next
 
-            For i As Integer = 0 To DataView.Rows.Count - 2
+            For i As Integer = 0 To DataView.Rows.Count - 1
 
                 DataEnties(i).Category = DataView(2, i).Value
 

@@ -349,7 +349,7 @@ Public Class AppointmentFrm
                 tempTimeSpan = i.StartDate.Subtract(i.TodayDate)
                 ' Layout is Days.Hours:Minutes:Seconds with no padding. For example, 2 days 3 h 4
                 ' min 5 s ahead gives "2.3:4:5", and 1 h 10 min past gives "0.-1:-10:0".
-                ' CellFormatting, RemMovePastApp, CheckAppointment and ChangeRemainingTimeToWords
+                ' CellFormatting, RemMovePastApp and ChangeRemainingTimeToWords
                 ' all split this text, so its layout must not change.
                 i.RemaindDate = String.Format("{0}.{1}:{2}:{3}", tempTimeSpan.Days, tempTimeSpan.Hours, tempTimeSpan.Minutes, tempTimeSpan.Seconds)
 
@@ -451,9 +451,8 @@ Public Class AppointmentFrm
             ' raises an alert. Whatever label the alert dialog hands back decides whether the next
             ' tick alerts again.
             If i.Reminder <> tempReminder Then
-                ' Both sides are compared as text, so every entry in the table above must use the
-                ' same layout that CalculateDueAppointment writes.
-                If i.RemaindDate <= tempReminder Then
+                ' Compared as time spans: as text, "0.0:2:59" came after "0.0:15:00".
+                If i.StartDate.Subtract(i.TodayDate) <= TimeSpan.Parse(tempReminder) Then
                     Dim NewAlert As New Appointment_Alert
                     NewAlert.NameApp = i.Subject
                     NewAlert.LocationApp = i.Location

@@ -267,10 +267,10 @@ Public Class BillScheduelUserControl
         If My.Settings.Currency = True Then
             ' Index 7 is the Amount column only while the designer's column order stays unchanged.
             Me.DataGridView1.Columns(7).DefaultCellStyle.Format = "C2"
-            Me.txtTotal.Text = FormatCurrency(Me.txtTotal.Text, 2)
+            If Me.txtTotal.Text <> "" Then Me.txtTotal.Text = FormatCurrency(Me.txtTotal.Text, 2)
         Else
             Me.DataGridView1.Columns(7).DefaultCellStyle.Format = "N2"
-            Me.txtTotal.Text = FormatNumber(Me.txtTotal.Text, 2)
+            If Me.txtTotal.Text <> "" Then Me.txtTotal.Text = FormatNumber(Me.txtTotal.Text, 2)
         End If
 
     End Sub

@@ -170,8 +170,10 @@ Partial Public Class CCardUserControl
     End Sub
 
     Private Sub DataEntryDataGridView_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataEntryDataGridView.CellLeave
-        ' When a cell is left, the captured values are refreshed unless a delete is in progress.
-        If DeleteRow = False Then
+        ' When a cell is left, the captured values are refreshed unless a delete is in progress
+        ' or the row is already gone from the list (Mono raises CellLeave while a rebind clears
+        ' the rows).
+        If DeleteRow = False And e.RowIndex < DataEnties.Count Then
             DataEntryDataGridView_CellClick(sender, e)
         End If
     End Sub
@@ -232,7 +234,7 @@ Partial Public Class CCardUserControl
     End Sub
 
     Private Sub FeeDataGridView_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles FeeDataGridView.CellLeave
-        If DeleteRow = False Then
+        If DeleteRow = False And e.RowIndex < FeeEntries.Count Then
             FeeDataGridView_CellClick(sender, e)
         End If
     End Sub

@@ -344,8 +344,9 @@ Partial Public Class CCardUserControl
         For Each row In Me.HistoryDataGridView.SelectedRows()
             Try
                 ' An empty cell, such as the blank separator row, makes Value.ToString throw. The
-                ' Catch below still removes the row when RowsDelete is True.
-                GoCategory = Me.HistoryDataGridView.Item(1, row.Index).Value.ToString
+                ' Catch below still removes the row when RowsDelete is True. Column 2 holds the
+                ' description and column 4 the transaction amount.
+                GoCategory = Me.HistoryDataGridView.Item(2, row.Index).Value.ToString
 
                 ' The balance rows never adjust the running totals.
                 If GoCategory <> "New Balance" AndAlso GoCategory <> "Previous Balance" Then
@@ -353,12 +354,12 @@ Partial Public Class CCardUserControl
                     '----Subtract Cash -----
                     If GoCategory = "Service Charge" Then
 
-                        DeleteItem = CDbl(Me.HistoryDataGridView.Item(2, row.Index).Value)
+                        DeleteItem = CDbl(Me.HistoryDataGridView.Item(4, row.Index).Value)
                         txtServiceCharge.Text = CStr(FormatCurrency(CDbl(txtServiceCharge.Text) - DeleteItem))
 
 
                     Else
-                        DeleteItem = CDbl(Me.HistoryDataGridView.Item(2, row.Index).Value)
+                        DeleteItem = CDbl(Me.HistoryDataGridView.Item(4, row.Index).Value)
                         txtTotalPurchaseAndCash.Text = CStr(FormatCurrency(CDbl(txtTotalPurchaseAndCash.Text) - DeleteItem))
 
                     End If
@@ -367,11 +368,11 @@ Partial Public Class CCardUserControl
                 ' With RowsDelete False, only the totals are reduced and the rows stay in the
                 ' grid.
                 If RowsDelete = True Then
-                    HistoryDataGridView.Rows.Remove(row)
+                    RemoveRow(HistoryDataGridView, row)
                 End If
             Catch
                 If RowsDelete = True Then
-                    HistoryDataGridView.Rows.Remove(row)
+                    RemoveRow(HistoryDataGridView, row)
                 End If
             End Try
         Next row

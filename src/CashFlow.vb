@@ -58,19 +58,18 @@ Partial Public Class CashFlow
     ''' </summary>
     Public TaxList As List(Of DataEntry)
     ''' <summary>
-    ''' Each cash-flow list is Nothing until assigned. Checking and saving have both income and
-    ''' expense lists, while credit card only has an expense list.
+    ''' Checking and saving have both income and expense lists, while credit card only has an
+    ''' expense list.
     ''' </summary>
-    Dim IncomeCheckingCashFlow As List(Of MyCashFlowClass)
-    Dim ExpenseCheckingCashFlow As List(Of MyCashFlowClass)
-    Dim IncomeSavingCashFlow As List(Of MyCashFlowClass)
-    Dim ExpenseSavingCashFlow As List(Of MyCashFlowClass)
-    Dim ExpenseCreditCardCashFlow As List(Of MyCashFlowClass)
+    Dim IncomeCheckingCashFlow As New List(Of MyCashFlowClass)
+    Dim ExpenseCheckingCashFlow As New List(Of MyCashFlowClass)
+    Dim IncomeSavingCashFlow As New List(Of MyCashFlowClass)
+    Dim ExpenseSavingCashFlow As New List(Of MyCashFlowClass)
+    Dim ExpenseCreditCardCashFlow As New List(Of MyCashFlowClass)
     ''' <summary>
-    ''' One As clause applies to every name in the declaration, so all four are List(Of
-    ''' MyCashFlowClass) and all start as Nothing.
+    ''' One As New clause gives each of the four names its own new list.
     ''' </summary>
-    Private PrintMyCashflow, PrintDesposit, PrintMyBalance, TotalBalanceFromBank As List(Of MyCashFlowClass)
+    Private PrintMyCashflow, PrintDesposit, PrintMyBalance, TotalBalanceFromBank As New List(Of MyCashFlowClass)
     Dim CashFlow1 As MyCashFlowClass
     ''' <summary>
     ''' Decimal stores base-10 values exactly, so money totals do not pick up binary rounding. For

@@ -23,8 +23,9 @@ Partial Public Class FreeCheckingUserControl
 
     Private Sub DepositDataGrid_CellLeave(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DepositDataGrid.CellLeave
         ' Leaving a cell replays the click handling so the stored indexes follow the cell, except
-        ' during a delete.
-        If DeleteRow = False Then
+        ' during a delete or for a row already gone from the list (Mono raises CellLeave while a
+        ' rebind clears the rows).
+        If DeleteRow = False And e.RowIndex < DepositDataEnties.Count Then
 
             DepositDataGrid_CellClick(sender, e)
 
@@ -34,7 +35,7 @@ Partial Public Class FreeCheckingUserControl
 
     Private Sub WithdrawDataGrid_CellLeave(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles WithdrawDataGrid.CellLeave
 
-        If DeleteRow = False Then
+        If DeleteRow = False And e.RowIndex < WithdrawDataeEnties.Count Then
             WithdrawDataGrid_CellClick(sender, e)
 
         End If

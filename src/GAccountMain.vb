@@ -501,15 +501,18 @@ Public Class GAccountMain
             OtherCountriesNoCurrencyToolStripMenuItem.Checked = True
         End If
 
-        For Each arg As String In My.Application.CommandLineArgs
-            Try
-                If arg <> "" Then
-                    FileLocation = arg
-                End If
-            Catch
+        ' A window File Open starts has its file already; the command line is for the first one.
+        If FileLocation = "" Then
+            For Each arg As String In My.Application.CommandLineArgs
+                Try
+                    If arg <> "" Then
+                        FileLocation = arg
+                    End If
+                Catch
 
-            End Try
-        Next
+                End Try
+            Next
+        End If
 
         Dim temList As New List(Of String)
         AddCategoryToList(temList)
@@ -1419,7 +1422,7 @@ Public Class GAccountMain
         Password = CreatLogin.Password
         question = CreatLogin.question
         answer = CreatLogin.answer
-        DataChange = CreatLogin.dataChange
+        If CreatLogin.dataChange Then DataChange = True
 
     End Sub
 

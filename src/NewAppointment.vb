@@ -122,10 +122,10 @@ Public Class NewAppointment
         ' Item 20 is "3 Days". Reordering the designer's reminder list changes this default, and
         ' the one set on load.
         cbReminder.Text = cbReminder.Items(20).ToString
-        StartDate.Text = Now
-        EndDate.Text = Now
-        StartTime.Text = Now
-        EndTime.Text = Now
+        StartDate.Value = Now
+        EndDate.Value = Now
+        StartTime.Value = Now
+        EndTime.Value = Now
     End Sub
 
     Private Sub NewAppointment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -182,9 +182,9 @@ Public Class NewAppointment
         txtsubject.Text = AppointmentL(DisplayIndex).Subject
         txtLocation.Text = AppointmentL(DisplayIndex).Location
         txtDetails.Text = AppointmentL(DisplayIndex).Details
-        StartDate.Text = AppointmentL(DisplayIndex).StartDate
+        StartDate.Value = AppointmentL(DisplayIndex).StartDate
         StartTime.Text = AppointmentL(DisplayIndex).StartTime
-        EndDate.Text = AppointmentL(DisplayIndex).EndDate
+        EndDate.Value = AppointmentL(DisplayIndex).EndDate
         EndTime.Text = AppointmentL(DisplayIndex).EndTime
         cbReminder.Text = AppointmentL(DisplayIndex).Reminder
     End Sub

@@ -254,16 +254,17 @@ Partial Public Class RegularSavingUserControl
 
     ''' <summary>
     ''' Leaving a cell reuses the click handler to refresh. This is skipped while DeleteRow is True,
-    ''' so a row being deleted is not processed.
+    ''' so a row being deleted is not processed, and for a row already gone from the list (Mono
+    ''' raises CellLeave while a rebind clears the rows).
     ''' </summary>
     Private Sub DepositDataGridView_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DepositDataGridView.CellLeave
-        If DeleteRow <> True Then
+        If DeleteRow <> True And e.RowIndex < DepositList.Count Then
             Call DepositDataGridView_CellClick(sender, e)
         End If
     End Sub
 
     Private Sub WithdrawDataGridView_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles WithdrawDataGridView.CellLeave
-        If DeleteRow <> True Then
+        If DeleteRow <> True And e.RowIndex < WithdrawList.Count Then
             Call WithdrawDataGridView_CellClick(sender, e)
         End If
     End Sub

@@ -58,14 +58,14 @@ Partial Public Class RegularSavingUserControl
                                 mycreditcardPayment = False
                             End If
                         End If
-                        DepositDataGridView.Rows.Remove(row3)
+                        AllFunction.RemoveRow(DepositDataGridView, row3)
                     Catch ex As Exception
 
                     End Try
                 Next
                 For Each row4 As DataGridViewRow In InterestEarnedDataGridView.SelectedRows
                     Try
-                        InterestEarnedDataGridView.Rows.Remove(row4)
+                        AllFunction.RemoveRow(InterestEarnedDataGridView, row4)
                     Catch ex As Exception
 
                     End Try

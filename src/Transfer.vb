@@ -89,16 +89,15 @@ Public Class Transfer
                 Dim answer As DialogResult
                 index = cbSaving.SelectedIndex
 
-                ' A name with a space loses its last 3 characters, e.g. a 10-character title keeps
-                ' 7. The field itself is overwritten, so the trimmed value stays for any later
-                ' click.
+                ' A name loses the spaces that pad its tab text. The field itself is overwritten, so
+                ' the trimmed value stays for any later click.
                 If TempAccountFrom.Contains(" ") Then
-                    TempAccountFrom = TempAccountFrom.Substring(0, TempAccountFrom.Length - 3)
+                    TempAccountFrom = TempAccountFrom.TrimEnd()
                 End If
 
                 TempAccountTo = cbSaving.Text
                 If TempAccountTo.Contains(" ") Then
-                    TempAccountTo = TempAccountTo.Substring(0, TempAccountTo.Length - 3)
+                    TempAccountTo = TempAccountTo.TrimEnd()
 
                 End If
 
@@ -110,7 +109,7 @@ Public Class Transfer
 
                         TempAccountFrom2 = cbFrom.Text
                         If TempAccountFrom2.Contains(" ") Then
-                            TempAccountFrom2 = TempAccountFrom2.Substring(0, TempAccountFrom2.Length - 3)
+                            TempAccountFrom2 = TempAccountFrom2.TrimEnd()
                         End If
                         ' From here index points into the checking or saving list, whichever radio
                         ' button filled cbFrom, not into cbSaving.

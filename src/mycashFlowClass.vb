@@ -47,11 +47,26 @@ Public Class MyCashFlowClass
    
     End Sub
     ''' <summary>
-    ''' For rows that name only some columns: Name2 as Object keeps two Nothings on the
-    ''' (String, Decimal) form and two strings off it.
+    ''' For the calls no other form takes. A text second argument is the withdrawal bank name, as
+    ''' in the six-argument overload. Otherwise the row is a balance row: the arguments after the
+    ''' name are the beginning balance, amount, withdrawal, total and ending balance. Name2 as
+    ''' Object keeps two Nothings on the (String, Decimal) form and two strings off it.
     ''' </summary>
     Public Sub New(ByVal Name1 As String, Optional ByVal Name2 As Object = Nothing, Optional ByVal BBalance As Decimal = 0, Optional ByVal Amount1 As Decimal = 0, Optional ByVal Withdraw As Decimal = 0, Optional ByVal Total As Decimal = 0)
-        Me.New(Name1, CStr(Name2), BBalance, Amount1, Withdraw, Total)
+        Name = Name1
+        If TypeOf Name2 Is String Then
+            WithdrawBankName = Name2
+            BeginingBalance = BBalance
+            Amount = Amount1
+            WithDrawAmount = Withdraw
+            TotalBalance = Total
+        Else
+            BeginingBalance = CDec(Name2)
+            Amount = BBalance
+            WithDrawAmount = Amount1
+            TotalBalance = Withdraw
+            TotalEndingBalance = Total
+        End If
     End Sub
     ''' <summary>
     ''' Only name and total are set; the other amounts stay 0 and both bank name fields except Name

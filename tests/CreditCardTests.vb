@@ -1,0 +1,101 @@
+Imports Xunit
+
+Public Class CreditCardTests
+    Private Shared Function OpenCard(ByVal main As GAccountMain) As CCardUserControl
+        main.Show()
+        Application.DoEvents()
+        main.ToolStripCreditCard.PerformClick()
+        Application.DoEvents()
+        Dim form = CType(main.MdiChildren.First(Function(f) f.Name = "CCard"), CCard)
+        Return form.userControl(form.TabControl1.SelectedIndex - 1)
+    End Function
+
+    ''' <summary>Types text into a box and moves the focus on, as Tab does.</summary>
+    Private Shared Sub Type(ByVal box As TextBox, ByVal text As String, ByVal nextBox As Control)
+        box.Focus()
+        box.Text = text
+        nextBox.Focus()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub Purchase(ByVal u As CCardUserControl, ByVal description As String, ByVal amount As String)
+        u.txtDataEntryDescription.Text = description
+        u.txtDataEntryAmount.Text = amount
+        u.btnEnter.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub PurchasesAndAPaymentAddUpPostGoesToHistoryAndDeleteTakesItOff()
+        Dim main As GAccountMain = Nothing
+        Using d As New Dialogs(Function(f) f.Text = "Confirm Post" AndAlso Dialogs.Press(f, "Yes"))
+            main = New GAccountMain()
+            Try
+                Dim u = OpenCard(main)
+                Type(u.txtTotalCreditLine, "5000", u.txtCashAccessLine)
+                Type(u.txtCashAccessLine, "1000", u.txtBeginingDebt)
+                Type(u.txtBeginingDebt, "300", u.txtDataEntryAmount)
+                Purchase(u, "Groceries", "120")
+                Purchase(u, "Books", "80.50")
+                u.txtFeeDescription.Text = "Payment"
+                u.txtFeeAmount.Text = "200"
+                u.btnEnter2.PerformClick()
+                Application.DoEvents()
+
+                Assert.Equal(FormatCurrency(200.5), u.txtDataEntryTotal.Text)
+                Assert.Equal(FormatCurrency(-200), u.txtFeeTotal.Text)
+                Assert.Equal(FormatCurrency(300.5), u.txtTotalDebt.Text)
+                Assert.Equal(FormatCurrency(4699.5), u.txtAvailableCredit.Text)
+                Assert.Equal(FormatCurrency(1000), u.txtAvailableCash.Text)
+
+                u.AllCheckBox.Checked = True
+                u.FeeAllCheckBox.Checked = True
+                Assert.Equal(FormatCurrency(300.5), u.txtTotalBalanceFromBook.Text)
+                u.txtTotalBalanceFromCreditCard.Text = "300.50"
+                Assert.True(u.btnPosted.Enabled)
+                u.btnPosted.PerformClick()
+                Application.DoEvents()
+
+                Assert.Empty(u.DataEnties)
+                Assert.Empty(u.FeeEntries)
+                Assert.Equal(FormatCurrency(300.5), u.txtBeginingDebt.Text)
+                Assert.Equal(FormatCurrency(200.5), u.txtTotalPurchaseAndCash.Text)
+                u.TabControl2.SelectedIndex = 2
+                Application.DoEvents()
+                ' blank row, Previous Balance, 2 purchases, the payment, New Balance
+                Dim g = u.HistoryDataGridView
+                Assert.Equal(6, g.Rows.Count)
+                Assert.Equal(1, u.HistoryChart1.Series(0).Points.Count)
+
+                Dim books = g.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(2).Value) = "Books")
+                g.ClearSelection()
+                books.Selected = True
+                u.DeleteToolStripMenuItem2.PerformClick()
+                Application.DoEvents()
+                Assert.Equal(FormatCurrency(120), u.txtTotalPurchaseAndCash.Text)
+                Assert.Equal(5, u.HistoryList.Count)
+                Assert.Equal(5, g.Rows.Count)
+            Finally
+                main.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub APurchaseWithNoAmountIsRefused()
+        Dim main As GAccountMain = Nothing
+        Using d As New Dialogs()
+            main = New GAccountMain()
+            Try
+                Dim u = OpenCard(main)
+                Type(u.txtTotalCreditLine, "5000", u.txtCashAccessLine)
+                Type(u.txtCashAccessLine, "1000", u.txtDataEntryAmount)
+                Purchase(u, "Groceries", "")
+                Assert.Empty(u.DataEnties)
+                Assert.Contains("Entry Error: Amount is a required field.", d.Seen)
+            Finally
+                main.Close()
+            End Try
+        End Using
+    End Sub
+End Class

@@ -1,0 +1,162 @@
+Imports System.Collections.Specialized
+Imports Xunit
+
+Public Class OptionsTests
+    Private Shared Function Checking(ByVal main As GAccountMain) As FreeCheckingUserControl
+        Dim form As checking = main.MdiChildren.OfType(Of checking).First()
+        Return form.userControl(form.TabControl1.SelectedIndex - 1)
+    End Function
+
+    ''' <summary>Starts the program as `mono BookAccounts.exe` does: the test runner's own arguments would be read as a file to open.</summary>
+    Private Shared Function Start() As GAccountMain
+        Dim app = Global.BookAccounts.My.MyProject.Application
+        app.GetType().GetProperty("InternalCommandLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(app, New ObjectModel.ReadOnlyCollection(Of String)({}))
+        Using New Dialogs()
+            Dim main As New GAccountMain()
+            main.Show()
+            Application.DoEvents()
+            Return main
+        End Using
+    End Function
+
+    Private Shared Sub Close(ByVal main As GAccountMain)
+        If main Is Nothing Then Return
+        Using New Dialogs()
+            main.Close()
+        End Using
+    End Sub
+
+    Private Shared Function Copy(ByVal list As StringCollection) As String()
+        Return list.Cast(Of String).ToArray()
+    End Function
+
+    Private Shared Sub Restore(ByVal list As StringCollection, ByVal items As String())
+        list.Clear()
+        list.AddRange(items)
+    End Sub
+
+    ''' <summary>Opens Options and clicks one of its buttons; fill answers the dialog that opens.</summary>
+    Private Shared Function UseOptions(ByVal main As GAccountMain, ByVal pick As Func(Of GOptionForm, Button), ByVal fill As Func(Of Form, Boolean)) As List(Of String)
+        main.btnOption.PerformClick()
+        Application.DoEvents()
+        Dim options As GOptionForm = main.MdiChildren.OfType(Of GOptionForm).First()
+        Using d As New Dialogs(fill)
+            pick(options).PerformClick()
+            Application.DoEvents()
+            options.btnClose.PerformClick()
+            Return d.Seen
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub WithdrawalDescriptionsAndCategoriesAddedInOptionsAreOffered()
+        Dim settings = Global.BookAccounts.My.Settings
+        Dim categories = Copy(settings.CategoryCollection), withdrawals = Copy(settings.WDescriptionCollection)
+        Dim main As GAccountMain = Nothing
+        Try
+            main = Start()
+            UseOptions(main, Function(o) o.btnWithdraw,
+                Function(f)
+                    Dim w = TryCast(f, WDescription)
+                    If w Is Nothing Then Return False
+                    For Each item In {"Parking", "Rent"}
+                        w.txtCategory.Text = item
+                        w.txtAdd.PerformClick()
+                    Next
+                    w.btnSave.PerformClick()
+                    Return True
+                End Function)
+            Dim account = Checking(main)
+            account.RWithdraw.PerformClick()
+            Assert.Equal({"Parking", "Rent", "Edit Descriptions"}, account.CbDescription.Items.Cast(Of String).ToArray())
+
+            UseOptions(main, Function(o) o.btnAddCat,
+                Function(f)
+                    Dim a = TryCast(f, AddCategory)
+                    If a Is Nothing Then Return False
+                    a.txtCategory.Text = "Boat"
+                    a.txtAdd.PerformClick()
+                    a.btnSave.PerformClick()
+                    Return True
+                End Function)
+            Using New Dialogs()
+                main.ToolStripSaving.PerformClick()
+                Application.DoEvents()
+            End Using
+            Dim saving As RegularSaving = main.MdiChildren.OfType(Of RegularSaving).First()
+            Assert.Contains("Boat", saving.UserControl(0).cbCategory.Items.Cast(Of String))
+        Finally
+            Close(main)
+            Restore(settings.CategoryCollection, categories)
+            Restore(settings.WDescriptionCollection, withdrawals)
+            settings.Save()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ADuplicateCategoryIsRefusedAndARequiredOneIsNotDeleted()
+        Dim settings = Global.BookAccounts.My.Settings
+        Dim categories = Copy(settings.CategoryCollection)
+        Dim main As GAccountMain = Nothing
+        Try
+            main = Start()
+            ' The dialog's own message boxes open from inside it, so it is driven after the answer returns.
+            Dim seen = UseOptions(main, Function(o) o.btnAddCat,
+                Function(f)
+                    If f.Text = "Confirm Delete" Then Return Dialogs.Press(f, "Yes")
+                    Dim a = TryCast(f, AddCategory)
+                    If a Is Nothing Then Return False
+                    a.BeginInvoke(Sub()
+                                      a.txtCategory.Text = "transfer"
+                                      a.txtAdd.PerformClick()
+                                      Dim row = a.CatDataGridView.Rows(a.CategoryList.FindIndex(Function(c) c.Get_Category = "Transfer"))
+                                      a.CatDataGridView.CurrentCell = row.Cells(0)
+                                      row.Selected = True
+                                      a.btnDelete.PerformClick()
+                                      a.btnSave.PerformClick()
+                                  End Sub)
+                    Return True
+                End Function)
+            Assert.Contains("Add Category: transfer already exist.", seen)
+            Assert.Contains("Category: You can not delete Transfer. It is a required category.", seen)
+            Assert.Equal(1, settings.CategoryCollection.Cast(Of String).Count(Function(c) c.ToUpper = "TRANSFER"))
+        Finally
+            Close(main)
+            Restore(settings.CategoryCollection, categories)
+            settings.Save()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CurrencyMenuShowsAmountsAsCurrencyOrPlainNumbers()
+        Dim settings = Global.BookAccounts.My.Settings
+        Dim currency = settings.Currency
+        Dim main As GAccountMain = Nothing
+        Try
+            main = Start()
+            Using New Dialogs()
+                Dim account = Checking(main)
+                account.RWithdraw.PerformClick()
+                account.txtAmount.Text = "1234.5"
+                account.btnEnter.PerformClick()
+                Application.DoEvents()
+
+                main.OtherCountriesNoCurrencyToolStripMenuItem.PerformClick()
+                Application.DoEvents()
+                Assert.False(settings.Currency)
+                Assert.Equal(FormatNumber(1234.5, 2), account.txtTotalWithdraw.Text)
+                Assert.Equal(FormatNumber(1234.5, 2), account.WithdrawDataGrid.Rows(0).Cells(6).FormattedValue)
+
+                main.USToolStripMenuItem.PerformClick()
+                Application.DoEvents()
+                Assert.True(settings.Currency)
+                Assert.Equal(FormatCurrency(1234.5, 2), account.txtTotalWithdraw.Text)
+                Assert.Equal(FormatCurrency(1234.5, 2), account.WithdrawDataGrid.Rows(0).Cells(6).FormattedValue)
+            End Using
+        Finally
+            Close(main)
+            settings.Currency = currency
+            settings.Save()
+        End Try
+    End Sub
+End Class
