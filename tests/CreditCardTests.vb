@@ -25,9 +25,21 @@ Public Class CreditCardTests
         Application.DoEvents()
     End Sub
 
+    ' Enter saves the descriptions in the settings; the returned action puts them back.
+    Private Shared Function KeepDescriptions() As Action
+        Dim s = Global.BookAccounts.My.Settings
+        Dim d = s.DDescriptionCollection.Cast(Of String).ToArray(), w = s.WDescriptionCollection.Cast(Of String).ToArray()
+        Return Sub()
+                   s.DDescriptionCollection.Clear() : s.DDescriptionCollection.AddRange(d)
+                   s.WDescriptionCollection.Clear() : s.WDescriptionCollection.AddRange(w)
+                   s.Save()
+               End Sub
+    End Function
+
     <Fact>
     Public Sub PurchasesAndAPaymentAddUpPostGoesToHistoryAndDeleteTakesItOff()
         Dim main As GAccountMain = Nothing
+        Dim restore = KeepDescriptions()
         Using d As New Dialogs(Function(f) f.Text = "Confirm Post" AndAlso Dialogs.Press(f, "Yes"))
             main = New GAccountMain()
             Try
@@ -77,6 +89,7 @@ Public Class CreditCardTests
                 Assert.Equal(5, g.Rows.Count)
             Finally
                 main.Close()
+                restore()
             End Try
         End Using
     End Sub
@@ -84,6 +97,7 @@ Public Class CreditCardTests
     <Fact>
     Public Sub APurchaseWithNoAmountIsRefused()
         Dim main As GAccountMain = Nothing
+        Dim restore = KeepDescriptions()
         Using d As New Dialogs()
             main = New GAccountMain()
             Try
@@ -95,6 +109,7 @@ Public Class CreditCardTests
                 Assert.Contains("Entry Error: Amount is a required field.", d.Seen)
             Finally
                 main.Close()
+                restore()
             End Try
         End Using
     End Sub

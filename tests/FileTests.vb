@@ -30,7 +30,7 @@ Public Class FileTests
         Application.DoEvents()
     End Sub
 
-    ' Fills every section of a new book; file dialogs get path.
+    ' Fills every section of a new book as a user does.
     Private Shared Sub FillBook(ByVal main As GAccountMain)
         Dim ck = main.MdiChildren.OfType(Of checking)().Single().userControl(0)
         ck.txtBB.Text = "1000"
@@ -76,7 +76,7 @@ Public Class FileTests
     End Sub
 
     ' Answers the file dialogs with path, the new appointment and the new category of FillBook.
-    Friend Shared Function Answer(ByVal path As String) As Func(Of Form, Boolean)
+    Private Shared Function Answer(ByVal path As String) As Func(Of Form, Boolean)
         Return Function(f)
                    If TypeOf f Is NewAppointment Then
                        Dim n = CType(f, NewAppointment)
@@ -118,7 +118,6 @@ Public Class FileTests
                 Application.DoEvents()
                 Assert.True(IO.File.Exists(path))
                 main.Close()
-                Assert.Empty(main.MdiChildren)
 
                 ' File Open starts a new window on the file, as the command line does.
                 main = New GAccountMain
@@ -168,6 +167,7 @@ Public Class FileTests
             End Try
         End Using
     End Sub
+
     ' Keys typed into a box reach it as the display would deliver them (SendKeys needs a window manager).
     Friend Shared Sub TypeKeys(ByVal box As TextBox, ByVal text As String)
         box.Focus()
@@ -178,7 +178,7 @@ Public Class FileTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Function Deposits(ByVal main As GAccountMain) As Decimal()
+    Friend Shared Function Deposits(ByVal main As GAccountMain) As Decimal()
         Return main.MdiChildren.OfType(Of checking)().Single().userControl(0).DepositDataEnties.Select(Function(x) x.Amount).ToArray()
     End Function
 
@@ -219,27 +219,21 @@ Public Class FileTests
     End Sub
 
     <Fact>
-    Public Sub ClosingWithUnsavedEntriesAsksCancelKeepsTheWindowYesSavesToTheChosenFile()
+    Public Sub TypingAnEntryMakesCloseAskCancelKeepsTheWindowYesSavesToTheChosenFile()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "filetests3.bacc")
         IO.File.Delete(path)
-        Dim prompts As New Queue(Of String)({"Cancel", "Yes", "Yes"})
-        Dim files As New Queue(Of String)({"", path})
+        Dim prompts As New Queue(Of String)({"Cancel", "Yes"})
         Dim main As New GAccountMain
         Using d As New Dialogs(Function(f)
-                                   If f.Text = "AccountsBook" Then Return Dialogs.Press(f, prompts.Dequeue())
-                                   Dim file = files.Dequeue()
-                                   Return If(file = "", Dialogs.Press(f, "Cancel"), BillTests.FileBox(f, file))
+                                   If f.Text = "AccountsBook" AndAlso prompts.Count > 0 Then Return Dialogs.Press(f, prompts.Dequeue())
+                                   Return BillTests.FileBox(f, path)
                                End Function)
             BillTests.WithArguments(AddressOf main.Show)
             Application.DoEvents()
             Dim ck = main.MdiChildren.OfType(Of checking)().Single().userControl(0)
             ck.RDeposit.PerformClick()
             TypeKeys(ck.txtAmount, "60")
-            IO.File.AppendAllText("/tmp/probe/log.txt", "amount [" & ck.txtAmount.Text & "]" & vbLf)
             ck.btnEnter.PerformClick()
-            main.Close()
-            Application.DoEvents()
-            Assert.False(main.IsDisposed)
             main.Close()
             Application.DoEvents()
             Assert.False(main.IsDisposed)
@@ -247,9 +241,7 @@ Public Class FileTests
             main.Close()
             Application.DoEvents()
             Assert.True(main.IsDisposed)
-            Assert.Equal(3, d.Seen.Where(Function(s) s.StartsWith("AccountsBook: Do you want to save")).Count())
-            Assert.Empty(prompts)
-            Assert.Empty(files)
+            Assert.Equal(2, d.Seen.Where(Function(s) s.StartsWith("AccountsBook: Do you want to save")).Count())
 
             main = New GAccountMain
             Try

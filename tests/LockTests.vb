@@ -11,6 +11,11 @@ Public Class LockTests
         If TypeOf f Is CreateLogin Then
             Dim c = CType(f, CreateLogin)
             c.BeginInvoke(Sub()
+                              ' A lock already set is only looked at.
+                              If c.txtUserName.Text <> "" Then
+                                  c.btnCancel.PerformClick()
+                                  Return
+                              End If
                               c.txtUserName.Text = "Ann"
                               c.txtPassword.Text = "s3cret"
                               c.txtConfirm.Text = "s3cret!"
@@ -29,6 +34,7 @@ Public Class LockTests
                                       l.Cancel.PerformClick()
                                   ElseIf s.StartsWith("?") Then
                                       RecoveryAnswer = s.Substring(1)
+                                      ' The forgot link is a label: its click.
                                       GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l.LbForgot, {EventArgs.Empty})
                                   Else
                                       l.UsernameTextBox.Text = "ann"
@@ -71,10 +77,6 @@ Public Class LockTests
         main.Close()
     End Sub
 
-    Private Shared Function Deposits(ByVal main As GAccountMain) As Decimal()
-        Return main.MdiChildren.OfType(Of checking)().Single().userControl(0).DepositDataEnties.Select(Function(x) x.Amount).ToArray()
-    End Function
-
     <Fact>
     Public Sub ALockedFileRefusesAWrongPasswordTellsItForTheAnswerAndOpensWithTheRightOne()
         Using d As New Dialogs(AddressOf Answer)
@@ -88,7 +90,7 @@ Public Class LockTests
                 Application.DoEvents()
                 Assert.Contains("Password: Your user name and password does not match, please re-entry.", d.Seen)
                 Assert.Equal({"First pet?", "Your answer is not correct.", "User name: Ann" & vbCrLf & "Password: s3cret"}, Recovered)
-                Assert.Equal({250D}, Deposits(main))
+                Assert.Equal({250D}, FileTests.Deposits(main))
                 Assert.Contains("locktests.bacc", main.Text)
             Finally
                 main.Close()
@@ -111,11 +113,27 @@ Public Class LockTests
                 Logins.Enqueue("s3cret")
                 main.btnOpen.PerformClick()
                 Application.DoEvents()
-                Assert.Equal({250D}, Deposits(main))
+                Assert.Equal({250D}, FileTests.Deposits(main))
                 Assert.Contains("locktests.bacc", main.Text)
             Finally
                 main.Close()
             End Try
+        End Using
+    End Sub
+    <Fact>
+    Public Sub ALockLookedAtAndCancelledIsStillAskedToBeSavedOnClose()
+        Using d As New Dialogs(AddressOf Answer)
+            Dim main As New GAccountMain
+            BillTests.WithArguments(AddressOf main.Show)
+            Application.DoEvents()
+            main.ToolStripUser.PerformClick()
+            Application.DoEvents()
+            Logins.Enqueue("s3cret")
+            main.ToolStripUser.PerformClick()
+            Application.DoEvents()
+            Assert.Empty(Logins)
+            main.Close()
+            Assert.Contains(d.Seen, Function(s) s.StartsWith("AccountsBook: Do you want to save"))
         End Using
     End Sub
 End Class

@@ -28,17 +28,20 @@ Public Class OverviewTests
 
                 Dim sv = FileTests.Section(Of RegularSaving)(main, main.ToolStripSaving).UserControl(0)
                 sv.txtBeginningBalance.Text = "500"
-                For Each e In {New With {.Kind = sv.RDeposit, .Amount = "100"}, New With {.Kind = sv.RWithdraw, .Amount = "30"}}
-                    e.Kind.Checked = True
-                    sv.txtAmount.Text = e.Amount
-                    sv.btnEnter.PerformClick()
-                Next
+                sv.RDeposit.Checked = True
+                sv.txtAmount.Text = "100"
+                sv.btnEnter.PerformClick()
+                sv.RWithdraw.Checked = True
+                sv.txtAmount.Text = "30"
+                sv.btnEnter.PerformClick()
 
                 Dim cc = FileTests.Section(Of CCard)(main, main.ToolStripCreditCard).userControl(0)
-                For Each box In {New With {.Box = cc.txtTotalCreditLine, .Text = "5000"}, New With {.Box = cc.txtCashAccessLine, .Text = "1000"}, New With {.Box = cc.txtBeginingDebt, .Text = "300"}}
-                    box.Box.Focus()
-                    box.Box.Text = box.Text
-                Next
+                cc.txtTotalCreditLine.Focus()
+                cc.txtTotalCreditLine.Text = "5000"
+                cc.txtCashAccessLine.Focus()
+                cc.txtCashAccessLine.Text = "1000"
+                cc.txtBeginingDebt.Focus()
+                cc.txtBeginingDebt.Text = "300"
                 cc.txtDataEntryAmount.Focus()
                 cc.txtDataEntryDescription.Text = "Books"
                 cc.txtDataEntryAmount.Text = "80"
@@ -77,6 +80,7 @@ Public Class OverviewTests
             End Try
         End Using
     End Sub
+
     Private Shared Function Overview(ByVal path As String) As GAccountMain
         Dim main As New GAccountMain
         BillTests.WithArguments(AddressOf main.Show, path)
@@ -121,6 +125,7 @@ Public Class OverviewTests
             Finally
                 main.Close()
                 settings.Fullversion = False
+                settings.Save()
             End Try
         End Using
     End Sub
