@@ -2,41 +2,18 @@ Imports Xunit
 
 Public Class BillTests
 
-    ' Types a path into Mono's file dialog and presses Save or Open.
-    Friend Shared Function FileBox(ByVal f As Form, ByVal path As String) As Boolean
-        For Each c As Control In f.Controls
-            If c.GetType() Is GetType(ComboBox) AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then
-                c.Text = path
-                Return Dialogs.Press(f, "Save") OrElse Dialogs.Press(f, "Open")
-            End If
-        Next
-        Return False
-    End Function
-
-    ' The test host's own arguments would reach GAccountMain_Load as a file to open; f runs with the given ones.
-    Friend Shared Sub WithArguments(ByVal f As Action, ByVal ParamArray arguments As String())
-        Dim p = GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Dim args = Global.BookAccounts.My.Application.CommandLineArgs
-        p.SetValue(Global.BookAccounts.My.Application, New ObjectModel.ReadOnlyCollection(Of String)(arguments))
-        Try
-            f()
-        Finally
-            p.SetValue(Global.BookAccounts.My.Application, args)
-        End Try
-    End Sub
-
     ' File dialogs get the path; each bill alert's message is kept in alerts and the alert is answered with button.
     Private Shared Function Answer(ByVal path As String, ByVal alerts As List(Of String), ByVal button As String) As Func(Of Form, Boolean)
         Return Function(f)
                    If f.Text = "Confirm Delete" Then Return Dialogs.Press(f, "Yes")
-                   If Not TypeOf f Is BillAlert Then Return FileBox(f, path)
+                   If Not TypeOf f Is BillAlert Then Return Dialogs.FileBox(f, path)
                    alerts.Add(CType(f, BillAlert).lbD.Text)
                    Return Dialogs.Press(f, button)
                End Function
     End Function
 
     Private Shared Function OpenBills(ByVal main As GAccountMain) As BillScheduelUserControl
-        WithArguments(AddressOf main.Show)
+        Dialogs.WithArguments(AddressOf main.Show)
         Application.DoEvents()
         main.ToolStripBill.PerformClick()
         Application.DoEvents()
@@ -58,7 +35,7 @@ Public Class BillTests
         Application.DoEvents()
         main.Close()
         Dim main2 As New GAccountMain
-        WithArguments(AddressOf main2.Show)
+        Dialogs.WithArguments(AddressOf main2.Show)
         Application.DoEvents()
         For Each f In main2.MdiChildren
             f.Close()

@@ -22,7 +22,7 @@ Public Class BudgetTests
 
     ' Starts the program with withdrawals entered in its checking account and opens Budgets.
     Private Shared Function OpenBudgets(ByVal main As GAccountMain, ByVal ParamArray withdrawals As String()) As GoalSetup
-        BillTests.WithArguments(AddressOf main.Show)
+        Dialogs.WithArguments(AddressOf main.Show)
         Application.DoEvents()
         Dim uc = main.MdiChildren.OfType(Of checking)().Single().userControl(0)
         For i = 0 To withdrawals.Length - 1 Step 2
@@ -93,7 +93,7 @@ Public Class BudgetTests
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "budgettests.bacc")
         IO.File.Delete(path)
         Dim main As New GAccountMain
-        Using d As New Dialogs(Function(f) BillTests.FileBox(f, path))
+        Using d As New Dialogs(Function(f) Dialogs.FileBox(f, path))
             Try
                 Dim g = OpenBudgets(main, "Groceries", "150")
                 AddGoal(g, "Groceries", "160")
@@ -105,7 +105,7 @@ Public Class BudgetTests
                 ' The full edition opens the budgets with the file and alerts.
                 s.Fullversion = True
                 main = New GAccountMain
-                BillTests.WithArguments(AddressOf main.Show, path)
+                Dialogs.WithArguments(AddressOf main.Show, path)
                 Application.DoEvents()
                 Assert.Contains("Goal Remaining Alert: There is only " & FormatCurrency(10, -1) & " left before you reach your goal.", d.Seen.Skip(seen))
             Finally

@@ -39,7 +39,7 @@ Public Class CalendarTests
     End Function
 
     Private Shared Function OpenCalendar(ByVal main As GAccountMain) As AppointmentFrm
-        BillTests.WithArguments(AddressOf main.Show)
+        Dialogs.WithArguments(AddressOf main.Show)
         Application.DoEvents()
         main.ToolStripCalendar.PerformClick()
         Application.DoEvents()

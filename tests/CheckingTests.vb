@@ -9,10 +9,7 @@ Public Class CheckingTests
 
     ' Starts the program, clicks the toolbar's Checking button and returns the first account's control.
     Private Shared Function OpenChecking(ByVal main As GAccountMain) As FreeCheckingUserControl
-        ' The test host's own arguments would be taken for a file to open.
-        Dim app = Global.BookAccounts.My.MyProject.Application
-        app.GetType().GetProperty("InternalCommandLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(app, New ObjectModel.ReadOnlyCollection(Of String)({}))
-        main.Show()
+        Dialogs.WithArguments(AddressOf main.Show)
         Application.DoEvents()
         main.ToolStripChecking.PerformClick()
         Application.DoEvents()

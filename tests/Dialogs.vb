@@ -4,8 +4,8 @@ Imports Xunit
 
 ''' <summary>
 ''' Answers the modal dialogs (message boxes and ShowDialog forms) that open while a test runs,
-''' and keeps "caption: text" of each. By default a dialog gets OK, No or Cancel; a test's own
-''' answer returns True when it has dealt with the dialog.
+''' each time one is shown, and keeps "caption: text" of each. By default a dialog gets OK, No
+''' or Cancel; a test's own answer returns True when it has dealt with the dialog.
 ''' </summary>
 Public Class Dialogs
     Implements IDisposable
@@ -21,6 +21,7 @@ Public Class Dialogs
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
+        answered.RemoveWhere(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             If f.Modal AndAlso f.Visible AndAlso answered.Add(f) Then
                 Seen.Add(f.Text & ": " & MessageText(f))
@@ -48,6 +49,29 @@ Public Class Dialogs
         Next
         Return False
     End Function
+
+    ' Types a path into Mono's file dialog and presses Save or Open.
+    Friend Shared Function FileBox(ByVal f As Form, ByVal path As String) As Boolean
+        For Each c As Control In f.Controls
+            If c.GetType() Is GetType(ComboBox) AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then
+                c.Text = path
+                Return Press(f, "Save") OrElse Press(f, "Open")
+            End If
+        Next
+        Return False
+    End Function
+
+    ' The test host's own arguments would reach GAccountMain_Load as a file to open; f runs with the given ones.
+    Friend Shared Sub WithArguments(ByVal f As Action, ByVal ParamArray arguments As String())
+        Dim p = GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim args = Global.BookAccounts.My.Application.CommandLineArgs
+        p.SetValue(Global.BookAccounts.My.Application, New ObjectModel.ReadOnlyCollection(Of String)(arguments))
+        Try
+            f()
+        Finally
+            p.SetValue(Global.BookAccounts.My.Application, args)
+        End Try
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Timer1.Dispose()

@@ -98,7 +98,7 @@ Public Class FileTests
                                      End Sub)
                        Return True
                    End If
-                   Return BillTests.FileBox(f, path)
+                   Return Dialogs.FileBox(f, path)
                End Function
     End Function
 
@@ -111,7 +111,7 @@ Public Class FileTests
         Dim main As New GAccountMain
         Using d As New Dialogs(Answer(path))
             Try
-                BillTests.WithArguments(AddressOf main.Show)
+                Dialogs.WithArguments(AddressOf main.Show)
                 Application.DoEvents()
                 FillBook(main)
                 main.SaveAsToolStripMenuItem.PerformClick()
@@ -121,7 +121,7 @@ Public Class FileTests
 
                 ' File Open starts a new window on the file, as the command line does.
                 main = New GAccountMain
-                BillTests.WithArguments(AddressOf main.Show, path)
+                Dialogs.WithArguments(AddressOf main.Show, path)
                 Application.DoEvents()
                 Assert.Contains("filetests1.bacc", main.Text)
 
@@ -189,7 +189,7 @@ Public Class FileTests
         Using d As New Dialogs()
             Dim main As New GAccountMain
             Try
-                BillTests.WithArguments(AddressOf main.Show, path)
+                Dialogs.WithArguments(AddressOf main.Show, path)
                 Application.DoEvents()
                 Assert.Contains("filetests2.bacc", main.Text)
                 Assert.Empty(Deposits(main))
@@ -208,7 +208,7 @@ Public Class FileTests
             main = New GAccountMain
             Try
                 GetType(GAccountMain).GetField("FileLocation", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(main, path)
-                BillTests.WithArguments(AddressOf main.Show, path & ".other")
+                Dialogs.WithArguments(AddressOf main.Show, path & ".other")
                 Application.DoEvents()
                 Assert.Contains("filetests2.bacc", main.Text)
                 Assert.Equal({75D}, Deposits(main))
@@ -226,9 +226,9 @@ Public Class FileTests
         Dim main As New GAccountMain
         Using d As New Dialogs(Function(f)
                                    If f.Text = "AccountsBook" AndAlso prompts.Count > 0 Then Return Dialogs.Press(f, prompts.Dequeue())
-                                   Return BillTests.FileBox(f, path)
+                                   Return Dialogs.FileBox(f, path)
                                End Function)
-            BillTests.WithArguments(AddressOf main.Show)
+            Dialogs.WithArguments(AddressOf main.Show)
             Application.DoEvents()
             Dim ck = main.MdiChildren.OfType(Of checking)().Single().userControl(0)
             ck.RDeposit.PerformClick()
@@ -245,7 +245,7 @@ Public Class FileTests
 
             main = New GAccountMain
             Try
-                BillTests.WithArguments(AddressOf main.Show, path)
+                Dialogs.WithArguments(AddressOf main.Show, path)
                 Application.DoEvents()
                 Assert.Equal({60D}, Deposits(main))
             Finally

@@ -55,7 +55,7 @@ Public Class LockTests
                               r.btnClose.PerformClick()
                           End Sub)
         Else
-            Return BillTests.FileBox(f, Path)
+            Return Dialogs.FileBox(f, Path)
         End If
         Return True
     End Function
@@ -65,7 +65,7 @@ Public Class LockTests
         Path = IO.Path.Combine(IO.Path.GetTempPath(), "locktests.bacc")
         IO.File.Delete(Path)
         Dim main As New GAccountMain
-        BillTests.WithArguments(AddressOf main.Show)
+        Dialogs.WithArguments(AddressOf main.Show)
         Application.DoEvents()
         main.ToolStripUser.PerformClick()
         Application.DoEvents()
@@ -86,7 +86,7 @@ Public Class LockTests
             Logins.Enqueue("s3cret")
             Dim main As New GAccountMain
             Try
-                BillTests.WithArguments(AddressOf main.Show, Path)
+                Dialogs.WithArguments(AddressOf main.Show, Path)
                 Application.DoEvents()
                 Assert.Contains("Password: Your user name and password does not match, please re-entry.", d.Seen)
                 Assert.Equal({"First pet?", "Your answer is not correct.", "User name: Ann" & vbCrLf & "Password: s3cret"}, Recovered)
@@ -105,7 +105,7 @@ Public Class LockTests
             Logins.Enqueue("")
             Dim main As New GAccountMain
             Try
-                BillTests.WithArguments(AddressOf main.Show, Path)
+                Dialogs.WithArguments(AddressOf main.Show, Path)
                 Application.DoEvents()
                 Assert.Empty(main.MdiChildren)
                 Assert.DoesNotContain("locktests.bacc", main.Text)
@@ -124,7 +124,7 @@ Public Class LockTests
     Public Sub ALockLookedAtAndCancelledIsStillAskedToBeSavedOnClose()
         Using d As New Dialogs(AddressOf Answer)
             Dim main As New GAccountMain
-            BillTests.WithArguments(AddressOf main.Show)
+            Dialogs.WithArguments(AddressOf main.Show)
             Application.DoEvents()
             main.ToolStripUser.PerformClick()
             Application.DoEvents()

@@ -7,13 +7,10 @@ Public Class OptionsTests
         Return form.userControl(form.TabControl1.SelectedIndex - 1)
     End Function
 
-    ''' <summary>Starts the program as `mono BookAccounts.exe` does: the test runner's own arguments would be read as a file to open.</summary>
     Private Shared Function Start() As GAccountMain
-        Dim app = Global.BookAccounts.My.MyProject.Application
-        app.GetType().GetProperty("InternalCommandLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(app, New ObjectModel.ReadOnlyCollection(Of String)({}))
         Using New Dialogs()
             Dim main As New GAccountMain()
-            main.Show()
+            Dialogs.WithArguments(AddressOf main.Show)
             Application.DoEvents()
             Return main
         End Using

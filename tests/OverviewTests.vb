@@ -19,7 +19,7 @@ Public Class OverviewTests
         Dim main As New GAccountMain
         Using d As New Dialogs()
             Try
-                BillTests.WithArguments(AddressOf main.Show)
+                Dialogs.WithArguments(AddressOf main.Show)
                 Application.DoEvents()
                 Dim ck = main.MdiChildren.OfType(Of checking)().Single().userControl(0)
                 ck.txtBB.Text = "1000"
@@ -83,7 +83,7 @@ Public Class OverviewTests
 
     Private Shared Function Overview(ByVal path As String) As GAccountMain
         Dim main As New GAccountMain
-        BillTests.WithArguments(AddressOf main.Show, path)
+        Dialogs.WithArguments(AddressOf main.Show, path)
         Application.DoEvents()
         Return main
     End Function
@@ -94,9 +94,9 @@ Public Class OverviewTests
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "overviewtests.bacc")
         IO.File.Delete(path)
         Dim main As New GAccountMain
-        Using d As New Dialogs(Function(f) BillTests.FileBox(f, path))
+        Using d As New Dialogs(Function(f) Dialogs.FileBox(f, path))
             Try
-                BillTests.WithArguments(AddressOf main.Show)
+                Dialogs.WithArguments(AddressOf main.Show)
                 Application.DoEvents()
                 Dim ck = main.MdiChildren.OfType(Of checking)().Single().userControl(0)
                 FileTests.Entry(ck, ck.RDeposit, "", "Income", "250")

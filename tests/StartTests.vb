@@ -6,7 +6,7 @@ Public Class StartTests
         Dim main As GAccountMain
         Using d As New Dialogs()
             main = New GAccountMain()
-            main.Show()
+            Dialogs.WithArguments(AddressOf main.Show)
             Application.DoEvents()
         End Using
         Try
