@@ -2,17 +2,6 @@ Imports Xunit
 
 Public Class BudgetTests
 
-    ' Types one withdrawal into the checking account as a user does, then Enter.
-    Private Shared Sub Withdraw(ByVal uc As FreeCheckingUserControl, ByVal category As String, ByVal amount As String)
-        uc.RWithdraw.PerformClick()
-        uc.txtDate.Value = Today
-        uc.CbDescription.Text = category
-        uc.cbCategory.SelectedItem = category
-        uc.txtAmount.Text = amount
-        uc.btnEnter.PerformClick()
-        Application.DoEvents()
-    End Sub
-
     Private Shared Sub AddGoal(ByVal g As GoalSetup, ByVal category As String, ByVal amount As String)
         g.CBCategory.Text = category
         g.txtAmount.Text = amount
@@ -26,7 +15,7 @@ Public Class BudgetTests
         Application.DoEvents()
         Dim uc = main.MdiChildren.OfType(Of checking)().Single().userControl(0)
         For i = 0 To withdrawals.Length - 1 Step 2
-            Withdraw(uc, withdrawals(i), withdrawals(i + 1))
+            FileTests.Entry(uc, uc.RWithdraw, withdrawals(i), withdrawals(i), withdrawals(i + 1))
         Next
         main.ToolStripGoal.PerformClick()
         Application.DoEvents()

@@ -1,4 +1,3 @@
-Imports System.Collections.Specialized
 Imports Xunit
 
 Public Class OptionsTests
@@ -23,15 +22,6 @@ Public Class OptionsTests
         End Using
     End Sub
 
-    Private Shared Function Copy(ByVal list As StringCollection) As String()
-        Return list.Cast(Of String).ToArray()
-    End Function
-
-    Private Shared Sub Restore(ByVal list As StringCollection, ByVal items As String())
-        list.Clear()
-        list.AddRange(items)
-    End Sub
-
     ''' <summary>Opens Options and clicks one of its buttons; fill answers the dialog that opens.</summary>
     Private Shared Function UseOptions(ByVal main As GAccountMain, ByVal pick As Func(Of GOptionForm, Button), ByVal fill As Func(Of Form, Boolean)) As List(Of String)
         main.btnOption.PerformClick()
@@ -48,7 +38,7 @@ Public Class OptionsTests
     <Fact>
     Public Sub WithdrawalDescriptionsAndCategoriesAddedInOptionsAreOffered()
         Dim settings = Global.BookAccounts.My.Settings
-        Dim categories = Copy(settings.CategoryCollection), withdrawals = Copy(settings.WDescriptionCollection)
+        Dim categories = FileTests.Copy(settings.CategoryCollection), withdrawals = FileTests.Copy(settings.WDescriptionCollection)
         Dim main As GAccountMain = Nothing
         Try
             main = Start()
@@ -84,8 +74,8 @@ Public Class OptionsTests
             Assert.Contains("Boat", saving.UserControl(0).cbCategory.Items.Cast(Of String))
         Finally
             Close(main)
-            Restore(settings.CategoryCollection, categories)
-            Restore(settings.WDescriptionCollection, withdrawals)
+            FileTests.Restore(settings.CategoryCollection, categories)
+            FileTests.Restore(settings.WDescriptionCollection, withdrawals)
             settings.Save()
         End Try
     End Sub
@@ -93,7 +83,7 @@ Public Class OptionsTests
     <Fact>
     Public Sub ADuplicateCategoryIsRefusedAndARequiredOneIsNotDeleted()
         Dim settings = Global.BookAccounts.My.Settings
-        Dim categories = Copy(settings.CategoryCollection)
+        Dim categories = FileTests.Copy(settings.CategoryCollection)
         Dim main As GAccountMain = Nothing
         Try
             main = Start()
@@ -119,7 +109,7 @@ Public Class OptionsTests
             Assert.Equal(1, settings.CategoryCollection.Cast(Of String).Count(Function(c) c.ToUpper = "TRANSFER"))
         Finally
             Close(main)
-            Restore(settings.CategoryCollection, categories)
+            FileTests.Restore(settings.CategoryCollection, categories)
             settings.Save()
         End Try
     End Sub
