@@ -2,30 +2,31 @@ Imports Xunit
 
 Public Class AboutTests
     <Fact>
-    Public Sub AboutShowsTheProgramsNameAndVersion()
+    Public Sub AboutShowsTheProgramsNameVersionAndDescription()
         Dim shown As String = Nothing
         Using New Dialogs(Function(f)
                               Dim box = TryCast(f, AboutBox)
                               If box Is Nothing Then Return False
-                              shown = box.Text & "|" & box.LabelProductName.Text & "|" & box.LabelVersion.Text
+                              shown = box.Text & "|" & box.LabelProductName.Text & "|" & box.LabelVersion.Text & "|" & box.TextBoxDescription.Text
                               box.OKButton.PerformClick()
                               Return True
                           End Function)
             Dim main As New GAccountMain()
-            main.Show()
+            Dialogs.WithArguments(AddressOf main.Show)
             Application.DoEvents()
             main.btnAbout.PerformClick()
             main.Close()
         End Using
         Dim info = Global.BookAccounts.My.MyProject.Application.Info
-        Assert.Equal("About BookAccounts|BookAccounts|Version " & info.Version.ToString(), shown)
+        Assert.Equal("About BookAccounts|BookAccounts|Version " & info.Version.ToString() & "|" & info.Description, shown)
+        Assert.NotEqual("", info.Description)
     End Sub
 
     <Fact>
     Public Sub OfflineUpdateEndsInItsOwnMessageAndHelpDoesNotFail()
         Using d As New Dialogs()
             Dim main As New GAccountMain()
-            main.Show()
+            Dialogs.WithArguments(AddressOf main.Show)
             Application.DoEvents()
             Assert.False(main.lbAlert.Visible)
             main.btnUpdate.PerformClick()

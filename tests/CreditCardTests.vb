@@ -2,7 +2,7 @@ Imports Xunit
 
 Public Class CreditCardTests
     Private Shared Function OpenCard(ByVal main As GAccountMain) As CCardUserControl
-        main.Show()
+        Dialogs.WithArguments(AddressOf main.Show)
         Application.DoEvents()
         main.ToolStripCreditCard.PerformClick()
         Application.DoEvents()

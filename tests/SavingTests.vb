@@ -2,7 +2,7 @@ Imports Xunit
 
 Public Class SavingTests
     Private Shared Function OpenSaving(ByVal main As GAccountMain) As RegularSavingUserControl
-        main.Show()
+        Dialogs.WithArguments(AddressOf main.Show)
         Application.DoEvents()
         main.ToolStripSaving.PerformClick()
         Application.DoEvents()
