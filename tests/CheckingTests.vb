@@ -189,4 +189,32 @@ Public Class CheckingTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ViewLargeShowsAndEditsTheWithdrawalsInPlace()
+        Dim restore = KeepSettings()
+        Dim main As New GAccountMain
+        Dim shown As String = Nothing
+        Using New Dialogs(Function(f)
+                              Dim w = TryCast(f, Withdraw)
+                              If w Is Nothing Then Return False
+                              shown = w.lbTotal.Text & "|" & w.TaxColumn.Visible & "|" & w.txtTotal.Text
+                              w.DataGridView1(w.AmountColumn.Index, 0).Value = 70D
+                              w.btnClose.PerformClick()
+                              Return True
+                          End Function)
+            Try
+                Dim uc = OpenChecking(main)
+                Enter(uc, False, "Shop", "Groceries", "50", "2")
+                Enter(uc, False, "Fuel", "Gas & Fuel", "30")
+                uc.btnWLarge.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("Total Withdrawal and Other Deduction|True|" & FormatCurrency(80), shown)
+                Assert.Equal(70D, uc.WithdrawDataeEnties(0).Amount)
+            Finally
+                main.Close()
+                restore()
+            End Try
+        End Using
+    End Sub
+
 End Class
