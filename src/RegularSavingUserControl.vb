@@ -280,12 +280,7 @@ Partial Public Class RegularSavingUserControl
         txtTotalDeposit.Text = FormatCurrency(0)
         txtTotalWithdraw.Text = FormatCurrency(0)
 
-        DataEntryBindingSource.DataSource = Nothing
-        DataEntryBindingSource.DataSource = InterestEarnedList
-        DataEntryBindingSource1.DataSource = Nothing
-        DataEntryBindingSource1.DataSource = DepositList
-        DataEntryBindingSource2.DataSource = Nothing
-        DataEntryBindingSource2.DataSource = WithdrawList
+        ConnectDataGrid()
 
         SetSavingChart()
         SetHistoryChart(HistoryQueue, HistoryChart1)
