@@ -15,6 +15,11 @@ Public Class Dialogs
     Private ReadOnly answered As New HashSet(Of Form)
     Private WithEvents Timer1 As New Timer With {.Interval = 50}
 
+    ' The test runner's first start would show the first-run upgrade prompt; the tests start as a returning user.
+    Shared Sub New()
+        Global.BookAccounts.My.Settings.OpenWebpage = False
+    End Sub
+
     Public Sub New(Optional ByVal answer As Func(Of Form, Boolean) = Nothing)
         Me.answer = answer
         Timer1.Start()
