@@ -1761,7 +1761,7 @@ Partial Class CCardUserControl
         'CCardUserControl
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.Controls.Add(Me.TabControl2)
         Me.Name = "CCardUserControl"
         Me.Size = New System.Drawing.Size(1000, 699)

@@ -1873,7 +1873,7 @@ Partial Class RegularSavingUserControl
         'RegularSavingUserControl
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.Controls.Add(Me.TabControl2)
         Me.Name = "RegularSavingUserControl"
         Me.Size = New System.Drawing.Size(1000, 699)
