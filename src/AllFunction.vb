@@ -57,8 +57,11 @@ Public Class AllFunction
         If dr = Windows.Forms.DialogResult.Yes Then
             MouseOnTab = False
             RemoveIndex = TabControl1.SelectedIndex - 1
+            ' Mono: focus left in the removed page reselects it, and "New Tab" stays drawn over the account its Enter adds.
+            TabControl1.Focus()
             TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
             TabControl1.SelectedIndex = TabControl1.TabCount - 1
+            For Each page As Control In TabControl1.TabPages : page.Visible = page Is TabControl1.SelectedTab : Next
             Return True
         Else
             MouseOnTab = True

@@ -217,4 +217,29 @@ Public Class CheckingTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DeletingTheOnlyAccountTabLeavesAFreshVisibleAccount()
+        Dim restore = KeepSettings()
+        Dim main As New GAccountMain
+        Using New Dialogs(YesTo("You will not be able to recover"))
+            Try
+                Dim uc = OpenChecking(main)
+                Enter(uc, False, "Shop", "Groceries", "50")
+                uc.txtAmount.Focus()
+                Dim form = main.MdiChildren.OfType(Of checking)().Single()
+                form.DeleteToolStripMenuItem.PerformClick()
+                Application.DoEvents()
+                Dim page = form.TabControl1.SelectedTab
+                Assert.Equal("Checking1 ", page.Text)
+                Assert.True(page.Visible)
+                Assert.False(form.TabControl1.TabPages(0).Visible)
+                Assert.Same(page, form.userControl.Single().Parent)
+                Assert.Empty(form.userControl(0).WithdrawDataeEnties)
+            Finally
+                main.Close()
+                restore()
+            End Try
+        End Using
+    End Sub
+
 End Class
