@@ -775,7 +775,7 @@ Public Class AllFunction
         ' example, with an item "Groceries", text "Gr" and key "o", the search is "Gro" and the
         ' box shows "Groceries" with "ceries" selected.
         If iSelectIndex <> -1 Then
-            cb.SelectedText = ""
+            cb.Text = cb.GetItemText(cb.Items(iSelectIndex))
             cb.SelectedIndex = iSelectIndex
             cb.SelectionStart = strFind.Length
             cb.SelectionLength = cb.Text.Length

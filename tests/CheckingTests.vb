@@ -242,4 +242,23 @@ Public Class CheckingTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TypingInTheCategoryBoxCompletesTheItem()
+        Dim main As New GAccountMain
+        Using New Dialogs()
+            Try
+                Dim box = OpenChecking(main).cbCategory
+                Dim press = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                box.SelectAll()
+                For Each key In "Gro"
+                    press.Invoke(box, {New KeyPressEventArgs(key)})
+                Next
+                Assert.Equal("Groceries", box.Text)
+                Assert.Equal("ceries", box.SelectedText)
+            Finally
+                main.Close()
+            End Try
+        End Using
+    End Sub
+
 End Class
