@@ -217,4 +217,48 @@ Public Class CheckingTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DeletingTheOnlyAccountTabLeavesAFreshVisibleAccount()
+        Dim restore = KeepSettings()
+        Dim main As New GAccountMain
+        Using New Dialogs(YesTo("You will not be able to recover"))
+            Try
+                Dim uc = OpenChecking(main)
+                Enter(uc, False, "Shop", "Groceries", "50")
+                uc.txtAmount.Focus()
+                Dim form = main.MdiChildren.OfType(Of checking)().Single()
+                form.DeleteToolStripMenuItem.PerformClick()
+                Application.DoEvents()
+                Dim page = form.TabControl1.SelectedTab
+                Assert.Equal("Checking1 ", page.Text)
+                Assert.True(page.Visible)
+                Assert.False(form.TabControl1.TabPages(0).Visible)
+                Assert.Same(page, form.userControl.Single().Parent)
+                Assert.Empty(form.userControl(0).WithdrawDataeEnties)
+            Finally
+                main.Close()
+                restore()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TypingInTheCategoryBoxCompletesTheItem()
+        Dim main As New GAccountMain
+        Using New Dialogs()
+            Try
+                Dim box = OpenChecking(main).cbCategory
+                Dim press = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                box.SelectAll()
+                For Each key In "Gro"
+                    press.Invoke(box, {New KeyPressEventArgs(key)})
+                Next
+                Assert.Equal("Groceries", box.Text)
+                Assert.Equal("ceries", box.SelectedText)
+            Finally
+                main.Close()
+            End Try
+        End Using
+    End Sub
+
 End Class
