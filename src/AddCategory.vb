@@ -142,9 +142,9 @@ Public Class AddCategory
                             Exit Sub
                         End If
 
-                        ' Removing a row from the bound grid also removes the entry from
-                        ' CategoryList through the binding source.
-                        CatDataGridView.Rows.Remove(Row)
+                        ' Removing the row through the binding source also removes the entry from
+                        ' CategoryList.
+                        AllFunction.RemoveRow(CatDataGridView, Row)
                     Catch                            'Error Message when the remove fails.
                         MsgBox("Error")
                     End Try
@@ -189,7 +189,7 @@ Public Class AddCategory
                         Exit Sub
                     End If
 
-                    CatDataGridView.Rows.Remove(Row)
+                    AllFunction.RemoveRow(CatDataGridView, Row)
 
                 Catch
                     MsgBox("Error")

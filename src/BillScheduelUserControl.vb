@@ -78,7 +78,7 @@ Public Class BillScheduelUserControl
         If AllFunction.DeleteKeyDown(e, DataGridView1) Then
             For Each row As DataGridViewRow In Me.DataGridView1.SelectedRows
                 Try
-                    Me.DataGridView1.Rows.Remove(row)
+                    AllFunction.RemoveRow(Me.DataGridView1, row)
                 Catch
                 End Try
             Next

@@ -81,7 +81,7 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
-    Public Sub ADuplicateCategoryIsRefusedAndARequiredOneIsNotDeleted()
+    Public Sub ADuplicateCategoryIsRefusedAndOnlyAnOptionalOneIsDeleted()
         Dim settings = Global.BookAccounts.My.Settings
         Dim categories = FileTests.Copy(settings.CategoryCollection)
         Dim main As GAccountMain = Nothing
@@ -96,10 +96,12 @@ Public Class OptionsTests
                     a.BeginInvoke(Sub()
                                       a.txtCategory.Text = "transfer"
                                       a.txtAdd.PerformClick()
-                                      Dim row = a.CatDataGridView.Rows(a.CategoryList.FindIndex(Function(c) c.Get_Category = "Transfer"))
-                                      a.CatDataGridView.CurrentCell = row.Cells(0)
-                                      row.Selected = True
-                                      a.btnDelete.PerformClick()
+                                      For Each name In {"Transfer", "Clothing"}
+                                          Dim row = a.CatDataGridView.Rows(a.CategoryList.FindIndex(Function(c) c.Get_Category = name))
+                                          a.CatDataGridView.CurrentCell = row.Cells(0)
+                                          row.Selected = True
+                                          a.btnDelete.PerformClick()
+                                      Next
                                       a.btnSave.PerformClick()
                                   End Sub)
                     Return True
@@ -107,6 +109,7 @@ Public Class OptionsTests
             Assert.Contains("Add Category: transfer already exist.", seen)
             Assert.Contains("Category: You can not delete Transfer. It is a required category.", seen)
             Assert.Equal(1, settings.CategoryCollection.Cast(Of String).Count(Function(c) c.ToUpper = "TRANSFER"))
+            Assert.DoesNotContain("Clothing", settings.CategoryCollection.Cast(Of String))
         Finally
             Close(main)
             FileTests.Restore(settings.CategoryCollection, categories)
