@@ -34,11 +34,11 @@ Public Class BillScheduelUserControl
 
     ''' <summary>
     ''' Dates are recalculated before renumbering, so the rebinding in CalNum shows the rolled
-    ''' dates.
+    ''' dates. CalNum runs once the grid has finished the edit: rebinding inside it breaks the grid.
     ''' </summary>
     Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
         calculateDate()
-        CalNum()
+        BeginInvoke(New MethodInvoker(AddressOf CalNum))
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         If AllFunction.deleteDatagrid(Me.DataGridView1, False) = True Then

@@ -106,10 +106,17 @@ Public Class BillTests
             Dim uc = OpenBills(main)
             AddBill(uc, "Rent", Today.AddDays(2), "500")
             AddBill(uc, "Water", Today.AddDays(5), "30")
-            uc.DataGridView1.Rows(0).Cells("Column1").Value = True
+            ' Paid is ticked in the grid as a click does, and the cell is left.
+            Dim grid = uc.DataGridView1
+            grid.CurrentCell = grid.Rows(0).Cells("Column1")
+            grid.BeginEdit(False)
+            CType(grid.CurrentCell, DataGridViewCheckBoxCell).EditingCellFormattedValue = True
+            grid.NotifyCurrentCellDirty(True)
+            grid.CurrentCell = grid.Rows(1).Cells("Column1")
             Application.DoEvents()
             Assert.Equal(Today.AddDays(2).AddMonths(1), uc.Bill(0).DueDate)
             Assert.False(uc.Bill(0).Paid)
+            Assert.Equal(Today.AddDays(2).AddMonths(1), grid.Rows(0).Cells("DueDateDataGridViewTextBoxColumn").Value)
             SaveAndOpen(main, path).Close()
         End Using
         Assert.Equal(1, alerts.Count)
