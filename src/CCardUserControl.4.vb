@@ -344,23 +344,25 @@ Partial Public Class CCardUserControl
         For Each row In Me.HistoryDataGridView.SelectedRows()
             Try
                 ' An empty cell, such as the blank separator row, makes Value.ToString throw. The
-                ' Catch below still removes the row when RowsDelete is True. Column 2 holds the
-                ' description and column 4 the transaction amount.
+                ' Catch below still removes the row when RowsDelete is True. Column 1 holds the
+                ' category, column 2 the description and column 4 the transaction amount.
                 GoCategory = Me.HistoryDataGridView.Item(2, row.Index).Value.ToString
 
                 ' The balance rows never adjust the running totals.
                 If GoCategory <> "New Balance" AndAlso GoCategory <> "Previous Balance" Then
 
                     '----Subtract Cash -----
-                    If GoCategory = "Service Charge" Then
+                    If Me.HistoryDataGridView.Item(1, row.Index).Value = "Fees & Service Charges" Then
 
                         DeleteItem = CDbl(Me.HistoryDataGridView.Item(4, row.Index).Value)
                         txtServiceCharge.Text = CStr(FormatCurrency(CDbl(txtServiceCharge.Text) - DeleteItem))
+                        YearTotalCharges -= DeleteItem
 
 
                     Else
                         DeleteItem = CDbl(Me.HistoryDataGridView.Item(4, row.Index).Value)
                         txtTotalPurchaseAndCash.Text = CStr(FormatCurrency(CDbl(txtTotalPurchaseAndCash.Text) - DeleteItem))
+                        YearTotalPurchaseCash -= DeleteItem
 
                     End If
 

@@ -37,7 +37,7 @@ Public Class CreditCardTests
     End Function
 
     <Fact>
-    Public Sub PurchasesAndAPaymentAddUpPostGoesToHistoryAndDeleteTakesItOff()
+    Public Sub PurchasesAFeeAndAPaymentAddUpPostGoesToHistoryAndDeleteTakesThemOff()
         Dim main As GAccountMain = Nothing
         Dim restore = KeepDescriptions()
         Using d As New Dialogs(Function(f) f.Text = "Confirm Post" AndAlso Dialogs.Press(f, "Yes"))
@@ -59,34 +59,45 @@ Public Class CreditCardTests
                 Assert.Equal(FormatCurrency(300.5), u.txtTotalDebt.Text)
                 Assert.Equal(FormatCurrency(4699.5), u.txtAvailableCredit.Text)
                 Assert.Equal(FormatCurrency(1000), u.txtAvailableCash.Text)
+                u.cbCategory.Text = "Fees & Service Charges"
+                Purchase(u, "Late fee", "35")
+                u.cbCategory.Text = "Uncategorized"
 
                 u.AllCheckBox.Checked = True
                 u.FeeAllCheckBox.Checked = True
-                Assert.Equal(FormatCurrency(300.5), u.txtTotalBalanceFromBook.Text)
-                u.txtTotalBalanceFromCreditCard.Text = "300.50"
+                Assert.Equal(FormatCurrency(335.5), u.txtTotalBalanceFromBook.Text)
+                u.txtTotalBalanceFromCreditCard.Text = "335.50"
                 Assert.True(u.btnPosted.Enabled)
                 u.btnPosted.PerformClick()
                 Application.DoEvents()
 
                 Assert.Empty(u.DataEnties)
                 Assert.Empty(u.FeeEntries)
-                Assert.Equal(FormatCurrency(300.5), u.txtBeginingDebt.Text)
+                Assert.Equal(FormatCurrency(335.5), u.txtBeginingDebt.Text)
                 Assert.Equal(FormatCurrency(200.5), u.txtTotalPurchaseAndCash.Text)
+                Assert.Equal(FormatCurrency(35), u.txtServiceCharge.Text)
                 u.TabControl2.SelectedIndex = 2
                 Application.DoEvents()
-                ' blank row, Previous Balance, 2 purchases, the payment, New Balance
+                ' blank row, Previous Balance, 2 purchases, the fee, the payment, New Balance
                 Dim g = u.HistoryDataGridView
-                Assert.Equal(6, g.Rows.Count)
+                Assert.Equal(7, g.Rows.Count)
                 Assert.Equal(1, u.HistoryChart1.Series(0).Points.Count)
 
-                Dim books = g.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(2).Value) = "Books")
-                g.ClearSelection()
-                books.Selected = True
-                u.DeleteToolStripMenuItem2.PerformClick()
-                Application.DoEvents()
+                For Each name In {"Books", "Late fee"}
+                    g.ClearSelection()
+                    g.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(2).Value) = name).Selected = True
+                    u.DeleteToolStripMenuItem2.PerformClick()
+                    Application.DoEvents()
+                Next
                 Assert.Equal(FormatCurrency(120), u.txtTotalPurchaseAndCash.Text)
+                Assert.Equal(FormatCurrency(0), u.txtServiceCharge.Text)
                 Assert.Equal(5, u.HistoryList.Count)
                 Assert.Equal(5, g.Rows.Count)
+                ' The deleted rows stay out of the totals that the next entry rebuilds.
+                u.TabControl2.SelectedIndex = 0
+                Purchase(u, "Gas", "10")
+                Assert.Equal(FormatCurrency(130), u.txtTotalPurchaseAndCash.Text)
+                Assert.Equal(FormatCurrency(0), u.txtServiceCharge.Text)
             Finally
                 main.Close()
                 restore()
