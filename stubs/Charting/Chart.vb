@@ -72,13 +72,13 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                     For i = 0 To s.Points.Count - 1
                         Dim p = s.Points(i)
                         Dim a = CSng((0 - bottom) / (top - bottom) * span), b = CSng((p.YValues(0) - bottom) / (top - bottom) * span)
-                        Dim along = slot * i + slot * 0.1F + j * thick
+                        Dim along = slot * If(horizontal, m - 1 - i, i) + slot * 0.1F + j * thick
                         Dim r = If(horizontal, New RectangleF(plot.X + Math.Min(a, b), plot.Y + along, Math.Abs(b - a), thick), New RectangleF(plot.X + along, plot.Bottom - Math.Max(a, b), thick, Math.Abs(b - a)))
                         Using br As New SolidBrush(ColorOf(s, p, j))
                             g.FillRectangle(br, r)
                         End Using
                         g.DrawString(p.LabelText(), Font, Brushes.Black, If(horizontal, r.Right + 2, r.X), If(horizontal, r.Y, r.Y - 14))
-                        If p.AxisLabel <> "" Then g.DrawString(p.AxisLabel, Font, Brushes.Black, If(horizontal, area.X, plot.X + slot * i), If(horizontal, plot.Y + slot * i, plot.Bottom + 2))
+                        If p.AxisLabel <> "" Then g.DrawString(p.AxisLabel, Font, Brushes.Black, If(horizontal, area.X, plot.X + slot * i), If(horizontal, plot.Y + slot * (m - 1 - i), plot.Bottom + 2))
                     Next
                 Next
                 area.X = plot.Right + 10
