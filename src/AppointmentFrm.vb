@@ -494,7 +494,7 @@ Public Class AppointmentFrm
                     ' RemoveAt changes the list inside For Each, so the scan stops here and the
                     ' recursive call starts a new one. Each level moves one appointment, so the
                     ' recursion depth equals the number moved.
-                    AppointmentL.RemoveAt(value)
+                    AppointmentListBindingSource.RemoveAt(value)
                     Call RemMovePastApp()
                     Exit For
                 End If

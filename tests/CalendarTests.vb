@@ -134,6 +134,8 @@ Public Class CalendarTests
                 Dim cal = OpenCalendar(main)
                 AddNew(cal, "Old visit", Now.AddDays(-4), "Nope")
                 AddNew(cal, "Yesterday", Now.AddDays(-1), "Nope")
+                ' The last row is selected, as after editing it, when the row above it moves to History.
+                cal.AppDataGridView1.CurrentCell = cal.AppDataGridView1.Rows(1).Cells(0)
                 Recheck(cal)
                 Assert.Equal({"Yesterday"}, cal.AppointmentL.Select(Function(a) a.Subject))
                 cal.TabControl1.SelectedIndex = 2
