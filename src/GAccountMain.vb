@@ -229,7 +229,7 @@ Public Class GAccountMain
                     End If
                 End If
             End If
-            OpenAppointmentFrm()
+            If formIsOpen("AppointmentFrm") = False Then OpenAppointmentFrm()
             OpenSpendingGoalFrom()
             OpenCashFlowForm()
         End If

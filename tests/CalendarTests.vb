@@ -149,6 +149,20 @@ Public Class CalendarTests
         End Using
     End Sub
     <Fact>
+    Public Sub OverviewKeepsTheOpenCalendarWithItsAppointments()
+        Dim main As New GAccountMain
+        Using d As New Dialogs(AddressOf Answer)
+            Try
+                AddNew(OpenCalendar(main), "Dentist", Now.AddDays(2), "Nope")
+                main.ToolStripCashflow.PerformClick()
+                Application.DoEvents()
+                Assert.Equal({"Dentist"}, main.MdiChildren.OfType(Of AppointmentFrm)().Single().AppointmentL.Select(Function(a) a.Subject))
+            Finally
+                main.Close()
+            End Try
+        End Using
+    End Sub
+    <Fact>
     Public Sub AnAppointmentWithoutSubjectOrEndingBeforeItStartsIsRefused()
         Dim main As New GAccountMain
         Using d As New Dialogs(AddressOf Answer)
