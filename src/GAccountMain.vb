@@ -541,6 +541,7 @@ Public Class GAccountMain
         If AlreadySetDate Then
             Dim tempDate As Date = Now
             If tempDate.Year > LastYearDate.Year Then
+                If My.Settings.Fullversion = False Then OpenFreeChecking() : OpenRegularSaving() : OpenCreditCard()
                 ShowTaxandBiginningToNow(True)
                 AlreadySetDate = False
                 LastYearDate = Now
@@ -1108,6 +1109,7 @@ Public Class GAccountMain
 
                         Dim tempDate As Date = Now
                         If tempDate.Year > LastYearDate.Year Then
+                            If My.Settings.Fullversion = False Then OpenFreeChecking() : OpenRegularSaving() : OpenCreditCard()
                             ShowTaxandBiginningToNow(True)
                             AlreadySetDate = False
                             LastYearDate = Now

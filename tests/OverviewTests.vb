@@ -88,8 +88,8 @@ Public Class OverviewTests
         Return main
     End Function
 
-    <Fact>
-    Public Sub AFileSavedLastYearMovesItsTaxAndTotalsToTheTaxListOnce()
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub AFileSavedLastYearMovesItsTaxAndTotalsToTheTaxListOnce(ByVal full As Boolean)
         Dim settings = Global.BookAccounts.My.Settings
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "overviewtests.bacc")
         IO.File.Delete(path)
@@ -109,10 +109,10 @@ Public Class OverviewTests
                 book.LastYearDate = book.LastYearDate.AddYears(-1)
                 Projectserializer.Serialize(path, book)
 
-                ' The full edition opens the sections and the overview with the file.
-                settings.Fullversion = True
+                ' The full edition opens the sections and the overview with the file; the lite edition rolls over the same figures.
+                settings.Fullversion = full
                 main = Overview(path)
-                Dim o = main.MdiChildren.OfType(Of CashFlow)().Single()
+                Dim o = FileTests.Section(Of CashFlow)(main, main.ToolStripCashflow)
                 Dim lastYear = (Now.Year - 1) & "|250|40|5"
                 Assert.Equal({lastYear}, Rows(o.TaxDataGridView))
                 Assert.Equal(0D, CDec(o.txttaxAmount.Text))
@@ -121,7 +121,7 @@ Public Class OverviewTests
                 main.Close()
 
                 main = Overview(path)
-                Assert.Equal({lastYear}, Rows(main.MdiChildren.OfType(Of CashFlow)().Single().TaxDataGridView))
+                Assert.Equal({lastYear}, Rows(FileTests.Section(Of CashFlow)(main, main.ToolStripCashflow).TaxDataGridView))
             Finally
                 main.Close()
                 settings.Fullversion = False
