@@ -549,7 +549,6 @@ Public Class GAccountMain
         End If
         If My.Settings.Fullversion Then ToolStripButton3_Click(sender, e)
         CheckDueDate()
-        GoalS.AlertMe()
         Calendar.CheckAppointment()
         If My.Settings.Fullversion = False Then
             ToolStripChecking_Click(sender, e)
@@ -1118,7 +1117,6 @@ Public Class GAccountMain
 
                     If My.Settings.Fullversion Then ToolStripButton3_Click(sender, e)
                     CheckDueDate()
-                    GoalS.AlertMe()
                     Calendar.CheckAppointment()
                     OpenOkay = False
                 End If

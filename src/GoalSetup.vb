@@ -36,8 +36,9 @@ Public Class GoalSetup
         GoalBindingSource.DataSource = Nothing
         GoalBindingSource.DataSource = GoalSetupList
         AllFunction.AutoNumberRowsForGridView(GoalDataGridView)
-        ' Must run after GetDataFromCheckingSavingCreditCard, which sets TotalRemain through
-        ' DisplayTotal; before that it would still be zero.
+        ' AlertMe must run after GetDataFromCheckingSavingCreditCard, which sets TotalRemain through
+        ' DisplayTotal (before that it would still be zero), and after Showall fills the alert amount.
+        Showall()
         AlertMe()
         ChangeCurrency()
     End Sub

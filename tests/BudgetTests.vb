@@ -75,8 +75,8 @@ Public Class BudgetTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub WithLittleLeftTheGoalAlertShowsWhenTheFullEditionOpensTheFile()
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub WithLittleLeftTheGoalAlertShowsOnceWhenTheFileIsOpenedAndBudgetsClicked(ByVal full As Boolean)
         Dim s = Global.BookAccounts.My.Settings
         Dim w = s.WDescriptionCollection.Cast(Of String).ToArray(), alert = s.Alert
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "budgettests.bacc")
@@ -91,12 +91,14 @@ Public Class BudgetTests
                 main.SaveAsToolStripMenuItem.PerformClick()
                 main.Close()
                 Dim seen = d.Seen.Count
-                ' The full edition opens the budgets with the file and alerts.
-                s.Fullversion = True
+                ' The full edition opens the budgets with the file and alerts; the lite edition when Budgets opens.
+                s.Fullversion = full
                 main = New GAccountMain
                 Dialogs.WithArguments(AddressOf main.Show, path)
                 Application.DoEvents()
-                Assert.Contains("Goal Remaining Alert: There is only " & FormatCurrency(10, -1) & " left before you reach your goal.", d.Seen.Skip(seen))
+                main.ToolStripGoal.PerformClick()
+                Application.DoEvents()
+                Assert.Equal({"Goal Remaining Alert: There is only " & FormatCurrency(10, -1) & " left before you reach your goal."}, d.Seen.Skip(seen))
             Finally
                 s.Fullversion = False
                 s.Alert = alert
