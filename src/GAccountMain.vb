@@ -229,7 +229,7 @@ Public Class GAccountMain
                     End If
                 End If
             End If
-            OpenAppointmentFrm()
+            If formIsOpen("AppointmentFrm") = False Then OpenAppointmentFrm()
             OpenSpendingGoalFrom()
             OpenCashFlowForm()
         End If
@@ -541,6 +541,7 @@ Public Class GAccountMain
         If AlreadySetDate Then
             Dim tempDate As Date = Now
             If tempDate.Year > LastYearDate.Year Then
+                If My.Settings.Fullversion = False Then OpenFreeChecking() : OpenRegularSaving() : OpenCreditCard()
                 ShowTaxandBiginningToNow(True)
                 AlreadySetDate = False
                 LastYearDate = Now
@@ -548,7 +549,6 @@ Public Class GAccountMain
         End If
         If My.Settings.Fullversion Then ToolStripButton3_Click(sender, e)
         CheckDueDate()
-        GoalS.AlertMe()
         Calendar.CheckAppointment()
         If My.Settings.Fullversion = False Then
             ToolStripChecking_Click(sender, e)
@@ -1108,6 +1108,7 @@ Public Class GAccountMain
 
                         Dim tempDate As Date = Now
                         If tempDate.Year > LastYearDate.Year Then
+                            If My.Settings.Fullversion = False Then OpenFreeChecking() : OpenRegularSaving() : OpenCreditCard()
                             ShowTaxandBiginningToNow(True)
                             AlreadySetDate = False
                             LastYearDate = Now
@@ -1116,7 +1117,6 @@ Public Class GAccountMain
 
                     If My.Settings.Fullversion Then ToolStripButton3_Click(sender, e)
                     CheckDueDate()
-                    GoalS.AlertMe()
                     Calendar.CheckAppointment()
                     OpenOkay = False
                 End If

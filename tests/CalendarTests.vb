@@ -134,6 +134,8 @@ Public Class CalendarTests
                 Dim cal = OpenCalendar(main)
                 AddNew(cal, "Old visit", Now.AddDays(-4), "Nope")
                 AddNew(cal, "Yesterday", Now.AddDays(-1), "Nope")
+                ' The last row is selected, as after editing it, when the row above it moves to History.
+                cal.AppDataGridView1.CurrentCell = cal.AppDataGridView1.Rows(1).Cells(0)
                 Recheck(cal)
                 Assert.Equal({"Yesterday"}, cal.AppointmentL.Select(Function(a) a.Subject))
                 cal.TabControl1.SelectedIndex = 2
@@ -141,6 +143,20 @@ Public Class CalendarTests
                 Assert.Equal(1, cal.DataGridView1.RowCount)
                 Assert.Equal("Old visit", cal.HistoryApp(0).Subject)
                 Assert.Equal("Old visit", cal.txtHSubject.Text)
+            Finally
+                main.Close()
+            End Try
+        End Using
+    End Sub
+    <Fact>
+    Public Sub OverviewKeepsTheOpenCalendarWithItsAppointments()
+        Dim main As New GAccountMain
+        Using d As New Dialogs(AddressOf Answer)
+            Try
+                AddNew(OpenCalendar(main), "Dentist", Now.AddDays(2), "Nope")
+                main.ToolStripCashflow.PerformClick()
+                Application.DoEvents()
+                Assert.Equal({"Dentist"}, main.MdiChildren.OfType(Of AppointmentFrm)().Single().AppointmentL.Select(Function(a) a.Subject))
             Finally
                 main.Close()
             End Try
