@@ -61,7 +61,7 @@ Public Class AllFunction
             TabControl1.Focus()
             TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
             TabControl1.SelectedIndex = TabControl1.TabCount - 1
-            For Each page As Control In TabControl1.TabPages : page.Visible = page Is TabControl1.SelectedTab : Next
+            ShowSelectedPage(TabControl1)
             Return True
         Else
             MouseOnTab = True
@@ -69,6 +69,13 @@ Public Class AllFunction
         End If
 
     End Function
+    ''' <summary>
+    ''' Mono raises a page's Enter partway through selecting it, and a page selected from there is
+    ''' left under the entered one; this shows only the selected page.
+    ''' </summary>
+    Public Shared Sub ShowSelectedPage(ByVal TabControl1 As TabControl)
+        For Each page As Control In TabControl1.TabPages : page.Visible = page Is TabControl1.SelectedTab : Next
+    End Sub
     Public Shared Sub TabRight_Click(ByRef ContextMenuStrip1 As ContextMenuStrip, ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         If e.Button = Windows.Forms.MouseButtons.Right Then
             ' sender must be a TabControl, or DirectCast throws. The menu is placed at the cursor,

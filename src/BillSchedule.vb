@@ -30,6 +30,7 @@ Public Class BillSchedule
                 ' selected while the upgrade prompt shows.
                 TabControl1.SelectedIndex = 1
                 UpgradeFullVersion()
+                BeginInvoke(New MethodInvoker(Sub() ShowSelectedPage(TabControl1)))
             End If
         End If
 

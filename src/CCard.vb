@@ -91,6 +91,7 @@ Partial Public Class CCard
                 ' prompt, which takes focus off NewTab.
                 TabControl1.SelectedIndex = 1
                 AllFunction.UpgradeFullVersion()
+                BeginInvoke(New MethodInvoker(Sub() ShowSelectedPage(TabControl1)))
             End If
         End If
 

@@ -96,6 +96,7 @@ Public Class RegularSaving
                 ' Moves the selection off "New Tab" so it does not stay selected.
                 TabControl1.SelectedIndex = 1
                 Call AllFunction.UpgradeFullVersion()
+                BeginInvoke(New MethodInvoker(Sub() ShowSelectedPage(TabControl1)))
             End If
         End If
     End Sub

@@ -42,6 +42,7 @@ Public Class checking
             Else
                 TabControl1.SelectedIndex = 1
                 Call UpgradeFullVersion()
+                BeginInvoke(New MethodInvoker(Sub() ShowSelectedPage(TabControl1)))
             End If
         End If
     End Sub

@@ -243,6 +243,25 @@ Public Class CheckingTests
     End Sub
 
     <Fact>
+    Public Sub NewTabInTheLiteEditionGoesBackToTheAccountAndShowsIt()
+        Dim main As New GAccountMain
+        Using d As New Dialogs()
+            Try
+                OpenChecking(main)
+                Dim form = main.MdiChildren.OfType(Of checking)().Single()
+                form.TabControl1.SelectedIndex = 0
+                Application.DoEvents()
+                Assert.Contains(d.Seen, Function(m) m.StartsWith("Upgrade Now"))
+                Assert.Equal(1, form.TabControl1.SelectedIndex)
+                Assert.True(form.TabControl1.SelectedTab.Visible)
+                Assert.False(form.TabControl1.TabPages(0).Visible)
+            Finally
+                main.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TypingInTheCategoryBoxCompletesTheItem()
         Dim main As New GAccountMain
         Using New Dialogs()
