@@ -335,6 +335,8 @@ Public Class AllFunction
     End Sub
     Public Shared Sub AddDDescriptionCollectionToComboBox(ByRef CBDescription As ComboBox)
         CBDescription.Items.Clear()
+        ' Mono selects the item matching the text when the list drops down, which would reopen the dialog.
+        If CBDescription.Text = "Edit Descriptions" Then CBDescription.Text = ""
         If My.Settings.DDescriptionCollection.Count > 0 Then
 
 
@@ -357,6 +359,8 @@ Public Class AllFunction
     End Sub
     Public Shared Sub AddWDescriptionCollectionToComboBox(ByRef CBDescription As ComboBox)
         CBDescription.Items.Clear()
+        ' Mono selects the item matching the text when the list drops down, which would reopen the dialog.
+        If CBDescription.Text = "Edit Descriptions" Then CBDescription.Text = ""
         If My.Settings.WDescriptionCollection.Count > 0 Then
 
 

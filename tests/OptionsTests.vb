@@ -81,6 +81,39 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Public Sub AfterEditDescriptionsTheListDropsDownWithoutReopeningTheDialog()
+        Dim settings = Global.BookAccounts.My.Settings
+        Dim deposits = FileTests.Copy(settings.DDescriptionCollection)
+        Dim main As GAccountMain = Nothing
+        Try
+            main = Start()
+            Dim account = Checking(main)
+            account.RDeposit.PerformClick()
+            Using d As New Dialogs(Function(f)
+                                       Dim w = TryCast(f, Description)
+                                       If w Is Nothing Then Return False
+                                       w.txtCategory.Text = "Salary"
+                                       w.txtAdd.PerformClick()
+                                       w.btnSave.PerformClick()
+                                       Return True
+                                   End Function)
+                account.CbDescription.SelectedIndex = account.CbDescription.Items.Count - 1
+                Application.DoEvents()
+                account.CbDescription.DroppedDown = True
+                Application.DoEvents()
+                account.CbDescription.DroppedDown = False
+                Application.DoEvents()
+                Assert.Equal(1, d.Seen.Count)
+                Assert.Equal("Salary", account.CbDescription.Text)
+            End Using
+        Finally
+            Close(main)
+            FileTests.Restore(settings.DDescriptionCollection, deposits)
+            settings.Save()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ADuplicateCategoryIsRefusedAndOnlyAnOptionalOneIsDeleted()
         Dim settings = Global.BookAccounts.My.Settings
         Dim categories = FileTests.Copy(settings.CategoryCollection)
