@@ -173,8 +173,7 @@ Public Class BillScheduelUserControl
             If FormatDateTime(BillItem.DueDate, DateFormat.ShortDate) = FormatDateTime(BillItem.CurrentDate, DateFormat.ShortDate) Then
                 BillItem.DayRemain = difference
             Else
-                ' This tests the DayRemain stored by the previous run, not the new difference.
-                If BillItem.DayRemain >= 0 Then
+                If difference >= 0 Then
                     BillItem.DayRemain = difference + 1
                 Else
                     BillItem.DayRemain = difference

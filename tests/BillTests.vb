@@ -59,7 +59,8 @@ Public Class BillTests
             Assert.Equal(FormatCurrency(545.5), uc.txtTotal.Text)
             Assert.Equal(3, uc.Bill(0).DayRemain)
             Assert.Equal(20, uc.Bill(1).DayRemain)
-            AddBill(uc, "Gym", Today.AddDays(9), "30")
+            AddBill(uc, "Gym", Today.AddDays(-9), "30")
+            Assert.Equal(-9, uc.Bill(2).DayRemain)
             Assert.Equal(FormatCurrency(575.5), uc.txtTotal.Text)
             uc.DataGridView1.ClearSelection()
             uc.DataGridView1.Rows(2).Selected = True
