@@ -1167,7 +1167,7 @@ Public Class GAccountMain
                         DayReamin = TS.Days
                         If FormatDateTime(Bill.DueDate, DateFormat.ShortDate) = FormatDateTime(Bill.CurrentDate, DateFormat.ShortDate) Then
                             Bill.DayRemain = DayReamin
-                        ElseIf Bill.DayRemain > 0 Then
+                        ElseIf DayReamin >= 0 Then
                             Bill.DayRemain = DayReamin + 1
                         Else
                             Bill.DayRemain = DayReamin

@@ -123,4 +123,30 @@ Public Class BillTests
         Assert.Equal(1, alerts.Count)
         Assert.StartsWith("Your Water payment", alerts(0))
     End Sub
+
+    <Fact>
+    Public Sub TheAlertCountsTheDaysLeftFromTheDueDateNotFromTheCountLastSaved()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "billtests3.bacc")
+        IO.File.Delete(path)
+        Dim days As New List(Of String)
+        Using d As New Dialogs(Function(f)
+                                   If Not TypeOf f Is BillAlert Then Return Dialogs.FileBox(f, path)
+                                   days.Add(CType(f, BillAlert).lbR.Text)
+                                   Return Dialogs.Press(f, "Next Payment")
+                               End Function)
+            Dim main As New GAccountMain
+            AddBill(OpenBills(main), "Rent", Today.AddDays(3), "500")
+            main.SaveAsToolStripMenuItem.PerformClick()
+            main.Close()
+            ' The file is opened once the bill is two days overdue.
+            Dim book = Projectserializer.Deserialize(path)
+            book.BillList(0).BillSchedule(0).DueDate = Today.AddDays(-2)
+            Projectserializer.Serialize(path, book)
+            main = New GAccountMain
+            Dialogs.WithArguments(AddressOf main.Show, path)
+            Application.DoEvents()
+            main.Close()
+        End Using
+        Assert.Equal({"You have -2 day left to pay your bill."}, days)
+    End Sub
 End Class
