@@ -16,8 +16,11 @@ Public Class Dialogs
     Private WithEvents Timer1 As New Timer With {.Interval = 50}
 
     ' The test runner's first start would show the first-run upgrade prompt; the tests start as a returning user.
+    ' The tests run in the runner's own AppDomain (xunit.runner.json: Mono hangs unloading a test domain), whose
+    ' entry assembly is the runner; My.Application.Info describes the program's exe, as when it runs.
     Shared Sub New()
         Global.BookAccounts.My.Settings.OpenWebpage = False
+        GetType(ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Global.BookAccounts.My.Application, New ApplicationServices.AssemblyInfo(GetType(GAccountMain).Assembly))
     End Sub
 
     Public Sub New(Optional ByVal answer As Func(Of Form, Boolean) = Nothing)
