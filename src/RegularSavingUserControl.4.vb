@@ -339,7 +339,7 @@ Partial Public Class RegularSavingUserControl
             If Me.txtTotalWithdrawFromBook.Text <> "" Then
                 Me.txtTotalWithdrawFromBook.Text = FormatCurrency(CType(Me.txtTotalWithdrawFromBook.Text, Decimal), 2)
             End If
-            If Me.txtEndingBalanceFromBank.Text <> "" Then
+            If Me.txtEndingBalanceFromBook.Text <> "" Then
                 Me.txtEndingBalanceFromBook.Text = FormatCurrency(CType(Me.txtEndingBalanceFromBook.Text, Decimal), 2)
             End If
             If Me.txtViariance.Text <> "" Then
@@ -398,7 +398,7 @@ Partial Public Class RegularSavingUserControl
             If Me.txtTotalWithdrawFromBook.Text <> "" Then
                 Me.txtTotalWithdrawFromBook.Text = FormatNumber(CType(Me.txtTotalWithdrawFromBook.Text, Decimal), 2)
             End If
-            If Me.txtEndingBalanceFromBank.Text <> "" Then
+            If Me.txtEndingBalanceFromBook.Text <> "" Then
                 Me.txtEndingBalanceFromBook.Text = FormatNumber(CType(Me.txtEndingBalanceFromBook.Text, Decimal), 2)
             End If
             If Me.txtViariance.Text <> "" Then

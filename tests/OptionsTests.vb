@@ -162,11 +162,18 @@ Public Class OptionsTests
                 account.RWithdraw.PerformClick()
                 account.txtAmount.Text = "1234.5"
                 account.btnEnter.PerformClick()
+                main.ToolStripSaving.PerformClick()
                 Application.DoEvents()
+                Dim saving = main.SavingUserControl(0)
+                saving.txtBeginningBalance.Text = "3000"
 
                 main.OtherCountriesNoCurrencyToolStripMenuItem.PerformClick()
                 Application.DoEvents()
                 Assert.False(settings.Currency)
+                ' The saving's reconcile "Total Balance" from your tracking, with no bank statement amount typed.
+                Assert.Equal(FormatNumber(3000, 2), saving.txtEndingBalanceFromBook.Text)
+                main.ToolStripChecking.PerformClick()
+                Application.DoEvents()
                 Assert.Equal(FormatNumber(1234.5, 2), account.txtTotalWithdraw.Text)
                 Assert.Equal(FormatNumber(1234.5, 2), account.WithdrawDataGrid.Rows(0).Cells(6).FormattedValue)
 
