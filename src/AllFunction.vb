@@ -786,8 +786,7 @@ Public Class AllFunction
         ' example, with an item "Groceries", text "Gr" and key "o", the search is "Gro" and the
         ' box shows "Groceries" with "ceries" selected.
         If iSelectIndex <> -1 Then
-            cb.Text = cb.GetItemText(cb.Items(iSelectIndex))
-            cb.SelectedIndex = iSelectIndex
+            If cb.SelectedIndex = iSelectIndex Then cb.Text = cb.GetItemText(cb.Items(iSelectIndex)) Else cb.SelectedIndex = iSelectIndex
             cb.SelectionStart = strFind.Length
             cb.SelectionLength = cb.Text.Length
             e.Handled = True

@@ -262,11 +262,19 @@ Public Class CheckingTests
     End Sub
 
     <Fact>
-    Public Sub TypingInTheCategoryBoxCompletesTheItem()
+    Public Sub TypingInTheCategoryBoxCompletesTheItemAndOpensTransferOnce()
         Dim main As New GAccountMain
-        Using New Dialogs()
+        Dim transfers = 0
+        Using New Dialogs(Function(f)
+                              If TypeOf f Is Transfer Then transfers += 1
+                              Return False
+                          End Function)
             Try
-                Dim box = OpenChecking(main).cbCategory
+                Dim uc = OpenChecking(main)
+                main.ToolStripSaving.PerformClick()
+                main.ToolStripChecking.PerformClick()
+                uc.RWithdraw.PerformClick()
+                Dim box = uc.cbCategory
                 Dim press = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 box.SelectAll()
                 For Each key In "Gro"
@@ -274,6 +282,13 @@ Public Class CheckingTests
                 Next
                 Assert.Equal("Groceries", box.Text)
                 Assert.Equal("ceries", box.SelectedText)
+
+                box.SelectAll()
+                For Each key In "Transfer"
+                    press.Invoke(box, {New KeyPressEventArgs(key)})
+                    Application.DoEvents()
+                Next
+                Assert.Equal(1, transfers)
             Finally
                 main.Close()
             End Try
