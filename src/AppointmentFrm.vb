@@ -500,6 +500,8 @@ Public Class AppointmentFrm
                 End If
 
             Next
+            ' As after Delete, selectNum stays within 0..Count-1 of the shortened list.
+            selectNum = Math.Max(0, Math.Min(selectNum, AppointmentL.Count - 1))
         End If
         AppointmentListBindingSource.ResetBindings(1)
 

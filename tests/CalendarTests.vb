@@ -138,6 +138,15 @@ Public Class CalendarTests
                 cal.AppDataGridView1.CurrentCell = cal.AppDataGridView1.Rows(1).Cells(0)
                 Recheck(cal)
                 Assert.Equal({"Yesterday"}, cal.AppointmentL.Select(Function(a) a.Subject))
+                Dim edited As String = Nothing
+                fill = Sub(n)
+                           edited = n.txtsubject.Text
+                           Dialogs.Press(n, "Cancel")
+                       End Sub
+                cal.btnEdit.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("Yesterday", edited)
+                Assert.Equal("Yesterday", cal.txtSubject.Text)
                 cal.TabControl1.SelectedIndex = 2
                 Application.DoEvents()
                 Assert.Equal(1, cal.DataGridView1.RowCount)
