@@ -88,6 +88,7 @@ Public Class GoalSetup
     End Sub
 
     Public Sub Showall()
+        AutoScroll = True
         AllFunction.AutoNumberRowsForGridView(GoalDataGridView)
         ' Written as currency first, then overwritten with a plain number when the Currency
         ' setting is off.
@@ -155,6 +156,13 @@ Public Class GoalSetup
     End Sub
 
 
+
+    ' Mono shrinks an inactive section to a strip (WindowState Normal), scrolls it there to its focused
+    ' control and kept that scroll when it was maximized again; so Budgets scroll only while maximized
+    ' (Showall turns it back on when they are activated).
+    Private Sub GoalSetup_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        If WindowState = FormWindowState.Normal Then AutoScroll = False
+    End Sub
 
     Private Sub CBCategory_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBCategory.Click
         AllFunction.AddCategoryCollectionToComboBox(CBCategory)

@@ -75,6 +75,26 @@ Public Class BudgetTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub BudgetsShowTheirGoalsAgainAfterAnotherSectionWasActive()
+        Dim main As New GAccountMain With {.Size = New Drawing.Size(1280, 900)}
+        Using New Dialogs()
+            Try
+                Dim g = OpenBudgets(main)
+                g.btnEnter.Focus() ' as a click on Enter leaves it
+                AddGoal(g, "Restaurants", "100")
+                main.ToolStripBill.PerformClick()
+                Application.DoEvents()
+                main.ToolStripGoal.PerformClick()
+                Application.DoEvents()
+                Dim grid = g.RectangleToClient(g.GoalDataGridView.RectangleToScreen(g.GoalDataGridView.ClientRectangle))
+                Assert.True(g.ClientRectangle.Contains(grid), grid.ToString())
+            Finally
+                main.Close()
+            End Try
+        End Using
+    End Sub
+
     <Theory, InlineData(True), InlineData(False)>
     Public Sub WithLittleLeftTheGoalAlertShowsOnceWhenTheFileIsOpenedAndBudgetsClicked(ByVal full As Boolean)
         Dim s = Global.BookAccounts.My.Settings
