@@ -389,6 +389,12 @@ Public Class GAccountMain
     End Sub
     Private Sub OpenSpendingGoalFrom()
         If formIsOpen("GoalSetup") = False Then
+            ' As in the full edition, Budgets count the saved sections, which the lite edition opens only on request.
+            If My.Settings.Fullversion = False AndAlso CreatActBook Then
+                If ISFormOPen("Checking") = False Then OpenFreeChecking()
+                If ISFormOPen("RegularSaving") = False Then OpenRegularSaving()
+                If ISFormOPen("CCard") = False Then OpenCreditCard()
+            End If
             GoalS = New GoalSetup
             GoalS.MdiParent = Me
             GoalS.FreeCheckinguserControl = FreeCheckinguserControl

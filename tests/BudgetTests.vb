@@ -96,7 +96,7 @@ Public Class BudgetTests
     End Sub
 
     <Theory, InlineData(True), InlineData(False)>
-    Public Sub WithLittleLeftTheGoalAlertShowsOnceWhenTheFileIsOpenedAndBudgetsClicked(ByVal full As Boolean)
+    Public Sub SavedCardPurchasesCountAndWithLittleLeftTheGoalAlertShowsOnceWhenTheFileIsOpenedAndBudgetsClicked(ByVal full As Boolean)
         Dim s = Global.BookAccounts.My.Settings
         Dim w = s.WDescriptionCollection.Cast(Of String).ToArray(), alert = s.Alert
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "budgettests.bacc")
@@ -105,7 +105,15 @@ Public Class BudgetTests
         Using d As New Dialogs(Function(f) Dialogs.FileBox(f, path))
             Try
                 Dim g = OpenBudgets(main, "Groceries", "150")
-                AddGoal(g, "Groceries", "160")
+                Dim card = FileTests.Section(Of CCard)(main, main.ToolStripCreditCard).userControl(0)
+                card.txtTotalCreditLine.Text = "5000"
+                card.txtCashAccessLine.Text = "1000"
+                card.cbCategory.Text = "Groceries"
+                card.txtDataEntryDescription.Text = "Market"
+                card.txtDataEntryAmount.Text = "30"
+                card.btnEnter.PerformClick()
+                main.ToolStripGoal.PerformClick()
+                AddGoal(g, "Groceries", "190")
                 g.RadAlert.Checked = True
                 g.txtAlertAmount.Text = "50"
                 main.SaveAsToolStripMenuItem.PerformClick()
@@ -118,6 +126,8 @@ Public Class BudgetTests
                 Application.DoEvents()
                 main.ToolStripGoal.PerformClick()
                 Application.DoEvents()
+                ' The saved card purchase counts, though the lite edition has not opened Credit Cards.
+                Assert.Equal(180D, main.MdiChildren.OfType(Of GoalSetup)().Single().GoalSetupList.Single().Get_GoalAmount)
                 Assert.Equal({"Goal Remaining Alert: There is only " & FormatCurrency(10, -1) & " left before you reach your goal."}, d.Seen.Skip(seen))
             Finally
                 s.Fullversion = False
