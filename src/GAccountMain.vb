@@ -1139,11 +1139,12 @@ Public Class GAccountMain
     Private Sub openfunction()
         OpenOpenDialog1()
         If OpenOkay = True Then
-            If Form.ActiveForm IsNot Nothing Then
+            ' Under Mono no window is active yet when the dialog has just closed (Form.ActiveForm is Nothing
+            ' until the window manager activates one), so this window, which the user opened from, is asked.
+            If Me.Visible Then
 
-                Dim T As New Threading.Thread(AddressOf OpenNewFile)
-                T.SetApartmentState(Threading.ApartmentState.STA)
-                T.Start()
+                ' The new window runs on this UI thread: Mono's Windows Forms hangs with a second one.
+                OpenNewFile()
 
             End If
         End If
@@ -1153,7 +1154,7 @@ Public Class GAccountMain
         Dim NewForm As New GAccountMain
         NewForm.FileLocation = TempSFilePath
 
-        System.Windows.Forms.Application.Run(NewForm)
+        NewForm.Show()
     End Sub
     Private Sub CheckDueDate()
         Try

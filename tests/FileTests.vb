@@ -183,7 +183,7 @@ Public Class FileTests
     End Function
 
     <Fact>
-    Public Sub ANamedFileThatDoesNotExistGivesAnEmptyBookThatSaveWritesThere()
+    Public Sub ANamedFileThatDoesNotExistGivesAnEmptyBookThatSaveWritesThereAndFileOpenShowsItInANewWindow()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "filetests2.bacc")
         IO.File.Delete(path)
         Using d As New Dialogs()
@@ -203,17 +203,23 @@ Public Class FileTests
                 main.Close()
             End Try
 
-            ' File Open gives its new window the chosen file (the window cannot be started under a
-            ' display without a window manager), even when the program was started with another.
-            main = New GAccountMain
+        End Using
+
+        ' File Open, with a section open, shows the chosen book in a new window of this program.
+        Dim opened As GAccountMain = Nothing
+        Using New Dialogs(Function(f) Dialogs.FileBox(f, path))
+            Dim main As New GAccountMain
             Try
-                GetType(GAccountMain).GetField("FileLocation", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(main, path)
-                Dialogs.WithArguments(AddressOf main.Show, path & ".other")
+                Dialogs.WithArguments(AddressOf main.Show)
                 Application.DoEvents()
-                Assert.Contains("filetests2.bacc", main.Text)
-                Assert.Equal({75D}, Deposits(main))
+                main.btnOpen.PerformClick()
+                Application.DoEvents()
+                opened = Application.OpenForms.OfType(Of GAccountMain)().Single(Function(f) f IsNot main)
+                Assert.Contains("filetests2.bacc", opened.Text)
+                Assert.Equal({75D}, Deposits(opened))
             Finally
                 main.Close()
+                If opened IsNot Nothing Then opened.Close()
             End Try
         End Using
     End Sub
