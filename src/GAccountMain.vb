@@ -212,23 +212,7 @@ Public Class GAccountMain
     End Function
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripCashflow.Click
         If formIsOpen("CashFlow") = False Then
-            If CreatActBook Then
-                If ISFormOPen("Checking") = False Then
-                    If ActBook.CheckingList.Count > 0 Then
-                        OpenFreeChecking()
-                    End If
-                End If
-                If ISFormOPen("RegularSaving") = False Then
-                    If ActBook.SavingList.Count > 0 Then
-                        OpenRegularSaving()
-                    End If
-                End If
-                If ISFormOPen("CCard") = False Then
-                    If ActBook.CreditCard.Count > 0 Then
-                        OpenCreditCard()
-                    End If
-                End If
-            End If
+            OpenSavedSections()
             If formIsOpen("AppointmentFrm") = False Then OpenAppointmentFrm()
             OpenSpendingGoalFrom()
             OpenCashFlowForm()
@@ -247,6 +231,26 @@ Public Class GAccountMain
         ChangeButtonColors()
         ToolStripName.Text = "Overview"
         Call ChangeCurrency()
+    End Sub
+    ' Opens each section of the book that is saved and not open yet.
+    Private Sub OpenSavedSections()
+        If CreatActBook Then
+            If ISFormOPen("Checking") = False Then
+                If ActBook.CheckingList.Count > 0 Then
+                    OpenFreeChecking()
+                End If
+            End If
+            If ISFormOPen("RegularSaving") = False Then
+                If ActBook.SavingList.Count > 0 Then
+                    OpenRegularSaving()
+                End If
+            End If
+            If ISFormOPen("CCard") = False Then
+                If ActBook.CreditCard.Count > 0 Then
+                    OpenCreditCard()
+                End If
+            End If
+        End If
     End Sub
     Private Function CheckFrmExit() As Boolean
         Dim form As Form
@@ -390,11 +394,7 @@ Public Class GAccountMain
     Private Sub OpenSpendingGoalFrom()
         If formIsOpen("GoalSetup") = False Then
             ' As in the full edition, Budgets count the saved sections, which the lite edition opens only on request.
-            If My.Settings.Fullversion = False AndAlso CreatActBook Then
-                If ISFormOPen("Checking") = False Then OpenFreeChecking()
-                If ISFormOPen("RegularSaving") = False Then OpenRegularSaving()
-                If ISFormOPen("CCard") = False Then OpenCreditCard()
-            End If
+            If My.Settings.Fullversion = False Then OpenSavedSections()
             GoalS = New GoalSetup
             GoalS.MdiParent = Me
             GoalS.FreeCheckinguserControl = FreeCheckinguserControl
