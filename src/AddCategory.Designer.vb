@@ -75,6 +75,7 @@ Partial Class AddCategory
         'CatDataGridView
         '
         Me.CatDataGridView.AllowUserToAddRows = False
+        Me.CatDataGridView.AllowUserToDeleteRows = False
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.CatDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.CatDataGridView.AutoGenerateColumns = False

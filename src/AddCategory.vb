@@ -132,9 +132,8 @@ Public Class AddCategory
             If dr = DialogResult.Yes Then
                 For Each Row In CatDataGridView.SelectedRows
                     Try
-                        ' The index is taken from the current cell, not from Row, and is used to
-                        ' look up the category name in CategoryList.
-                        Ind = CatDataGridView.CurrentCell.RowIndex
+                        ' The index of the row being removed looks up the category name in CategoryList.
+                        Ind = Row.Index
                         ' These six categories are required and cannot be deleted. The names must
                         ' match exactly, including case.
                         If (CategoryList(Ind).Get_Category = "Cash & ATM" Or CategoryList(Ind).Get_Category = "Fees & Service Charges") Or (CategoryList(Ind).Get_Category = "Uncategorized" Or CategoryList(Ind).Get_Category = "Transfer") Or (CategoryList(Ind).Get_Category = "Credit Adjustments" Or CategoryList(Ind).Get_Category = "Credit Card Payment") Then
@@ -181,7 +180,7 @@ Public Class AddCategory
             For Each Row In CatDataGridView.SelectedRows
                 Try
 
-                    Ind = CatDataGridView.CurrentCell.RowIndex
+                    Ind = Row.Index
 
                     If (CategoryList(Ind).Get_Category = "Cash & ATM" Or CategoryList(Ind).Get_Category = "Fees & Service Charges") Or (CategoryList(Ind).Get_Category = "Uncategorized" Or CategoryList(Ind).Get_Category = "Transfer") Or (CategoryList(Ind).Get_Category = "Credit Adjustments" Or CategoryList(Ind).Get_Category = "Credit Card Payment") Then
                         MessageBox.Show("You can not delete " + CategoryList(Ind).Get_Category + ". It is a required category.", "Category", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

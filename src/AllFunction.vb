@@ -31,9 +31,10 @@ Public Class AllFunction
                                              MessageBoxButtons.YesNo, _
                                              MessageBoxIcon.Warning)
                 If (result = Windows.Forms.DialogResult.No) Then
-                    ' Marking the key as handled keeps the grid from going on to delete the rows
-                    ' after a No.
+                    ' Marking the key as handled keeps .NET's grid from going on to delete the rows
+                    ' after a No; Mono's grid deletes the selected rows even so, so none stay selected.
                     e.Handled = True
+                    Datagrid.ClearSelection()
                     Return False
                 Else
                     Return True

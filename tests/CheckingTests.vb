@@ -158,7 +158,8 @@ Public Class CheckingTests
     Public Sub BadOrEmptyAmountIsRefusedAndADeletedRowLeavesTheTotals()
         Dim restore = KeepSettings()
         Dim main As New GAccountMain
-        Using dlg As New Dialogs(YesTo("Are you sure, you want to delete"))
+        Dim answerNo = False
+        Using dlg As New Dialogs(Function(f) Not answerNo AndAlso YesTo("Are you sure, you want to delete")(f))
             Try
                 Dim uc = OpenChecking(main)
                 Dim key As New KeyPressEventArgs("a"c)
@@ -182,6 +183,17 @@ Public Class CheckingTests
                 Assert.Equal(FormatCurrency(30), uc.txtTotalWithdraw.Text)
                 Assert.Equal(FormatCurrency(-30), uc.txtYourCheckingBalance.Text)
                 Assert.Equal(0D, uc.WithdrawTax)
+
+                ' The Delete key: No keeps the selected withdrawal, Yes removes it alone.
+                Enter(uc, False, "Rent", "Groceries", "200")
+                For Each answerNo In {True, False}
+                    uc.WithdrawDataGrid.ClearSelection()
+                    uc.WithdrawDataGrid.Rows(uc.WithdrawDataeEnties.FindIndex(Function(w) w.Description = "Rent")).Selected = True
+                    Dialogs.PressKey(uc.WithdrawDataGrid, Keys.Delete)
+                    Assert.Equal(If(answerNo, 2, 1), uc.WithdrawDataGrid.RowCount)
+                    Assert.Equal(FormatCurrency(If(answerNo, 230, 30)), uc.txtTotalWithdraw.Text)
+                Next
+                Assert.Equal("Fuel", uc.WithdrawDataeEnties.Single().Description)
             Finally
                 main.Close()
                 restore()

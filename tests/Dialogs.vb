@@ -81,6 +81,12 @@ Public Class Dialogs
         End Try
     End Sub
 
+    ' Presses a key on a control as the keyboard does: its KeyDown handlers, then the control's own handling.
+    Friend Shared Sub PressKey(ByVal c As Control, ByVal key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
+        Application.DoEvents()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Timer1.Dispose()
     End Sub

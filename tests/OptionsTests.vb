@@ -121,26 +121,38 @@ Public Class OptionsTests
         Try
             main = Start()
             ' The dialog's own message boxes open from inside it, so it is driven after the answer returns.
+            Dim answerNo = False, keptAfterNo = False
             Dim seen = UseOptions(main, Function(o) o.btnAddCat,
                 Function(f)
-                    If f.Text = "Confirm Delete" Then Return Dialogs.Press(f, "Yes")
+                    If f.Text = "Confirm Delete" Then Return Dialogs.Press(f, If(answerNo, "No", "Yes"))
                     Dim a = TryCast(f, AddCategory)
                     If a Is Nothing Then Return False
                     a.BeginInvoke(Sub()
                                       a.txtCategory.Text = "transfer"
                                       a.txtAdd.PerformClick()
-                                      For Each name In {"Transfer", "Clothing"}
-                                          Dim row = a.CatDataGridView.Rows(a.CategoryList.FindIndex(Function(c) c.Get_Category = name))
-                                          a.CatDataGridView.CurrentCell = row.Cells(0)
-                                          row.Selected = True
-                                          a.btnDelete.PerformClick()
-                                      Next
-                                      a.btnSave.PerformClick()
+                                      ' Each category is chosen by its row header while the current cell stays on the first row.
+                                      Dim choose = Sub(name As String)
+                                                       a.CatDataGridView.ClearSelection()
+                                                       a.CatDataGridView.Rows(a.CategoryList.FindIndex(Function(c) c.Get_Category = name)).Selected = True
+                                                   End Sub
+                                      Try
+                                          a.CatDataGridView.CurrentCell = a.CatDataGridView(0, 0)
+                                          answerNo = True
+                                          choose("Clothing") : Dialogs.PressKey(a.CatDataGridView, Keys.Delete)
+                                          keptAfterNo = a.CategoryList.Exists(Function(c) c.Get_Category = "Clothing")
+                                          answerNo = False
+                                          choose("Transfer") : Dialogs.PressKey(a.CatDataGridView, Keys.Delete)
+                                          choose("Transfer") : a.btnDelete.PerformClick()
+                                          choose("Clothing") : a.btnDelete.PerformClick()
+                                      Finally
+                                          a.btnSave.PerformClick()
+                                      End Try
                                   End Sub)
                     Return True
                 End Function)
             Assert.Contains("Add Category: transfer already exist.", seen)
-            Assert.Contains("Category: You can not delete Transfer. It is a required category.", seen)
+            Assert.True(keptAfterNo)
+            Assert.Equal(2, seen.Where(Function(m) m = "Category: You can not delete Transfer. It is a required category.").Count())
             Assert.Equal(1, settings.CategoryCollection.Cast(Of String).Count(Function(c) c.ToUpper = "TRANSFER"))
             Assert.DoesNotContain("Clothing", settings.CategoryCollection.Cast(Of String))
         Finally
