@@ -156,6 +156,19 @@ Public Class AllFunction
         End If
     End Sub
     ''' <summary>
+    ''' Shows the money cell being edited as a plain number (84.60 for the currency text of 84.60). Mono's
+    ''' grid reads the edited text back without the currency style and refuses its sign, so a "C2" cell
+    ''' could be neither left nor corrected in place. Outside edit mode the cells keep their format.
+    ''' </summary>
+    Public Shared Sub PlainAmountInEdit(ByVal Datagrid As DataGridView)
+        AddHandler Datagrid.CellFormatting, Sub(sender As Object, e As DataGridViewCellFormattingEventArgs)
+                                                 If Datagrid.IsCurrentCellInEditMode AndAlso Datagrid.CurrentCellAddress = New Point(e.ColumnIndex, e.RowIndex) AndAlso e.CellStyle.Format = "C2" AndAlso IsNumeric(e.Value) Then
+                                                     e.Value = CDec(e.Value).ToString("0.00")
+                                                     e.FormattingApplied = True
+                                                 End If
+                                             End Sub
+    End Sub
+    ''' <summary>
     ''' Asks once, then removes every selected row. With IsTracking, each of the two reminders about
     ''' Credit Card Payment and Transfer rows appears at most once per call, however many such rows
     ''' are selected. Column 2 holds the category.

@@ -14,6 +14,7 @@ Public Class BillScheduelUserControl
         Me.BillBindingSource.DataSource = Nothing
         Me.BillBindingSource.DataSource = Bill
         Me.ChangeCurrency()
+        AllFunction.PlainAmountInEdit(Me.DataGridView1)
         AllFunction.AutoNumberRowsForGridView(Me.DataGridView1)
     End Sub
     Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting

@@ -353,6 +353,8 @@ Partial Public Class CCardUserControl
         DeleteRow = False
         SetupDataGridView(DataEntryDataGridView)
         SetupDataGridView(FeeDataGridView)
+        PlainAmountInEdit(DataEntryDataGridView)
+        PlainAmountInEdit(FeeDataGridView)
         txtTotalPurchaseAndCash.Text = FormatCurrency(0)
         txtServiceCharge.Text = FormatCurrency(0)
         ' The source is cleared first so the grid rebinds even when the same list instance is

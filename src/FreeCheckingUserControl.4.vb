@@ -48,7 +48,9 @@ Partial Public Class FreeCheckingUserControl
         AddWDescriptionCollectionToComboBox(CbDescription)
 
         SetupDataGridView(DepositDataGrid)
+        PlainAmountInEdit(DepositDataGrid)
         SetupDataGridView(WithdrawDataGrid)
+        PlainAmountInEdit(WithdrawDataGrid)
         SetupDataGridView(DataGridView1)
 
         txtTotalWithdrawUntilNow.Text = FormatCurrency(0)

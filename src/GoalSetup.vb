@@ -21,6 +21,7 @@ Public Class GoalSetup
 
     Private Sub GoalSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ShowsDate()
+        AllFunction.PlainAmountInEdit(GoalDataGridView)
 
         If My.Settings.Alert = True Then
             RadAlert.Checked = True

@@ -274,6 +274,9 @@ Partial Public Class RegularSavingUserControl
         SetupDataGridView(DepositDataGridView)
         SetupDataGridView(InterestEarnedDataGridView)
         SetupDataGridView(WithdrawDataGridView)
+        PlainAmountInEdit(DepositDataGridView)
+        PlainAmountInEdit(InterestEarnedDataGridView)
+        PlainAmountInEdit(WithdrawDataGridView)
         SetupDataGridView(HistDataGridView)
 
         ' These also fill the year-to-date boxes and the total saving.

@@ -13,6 +13,7 @@ Public Class ViewLarge
             AmountColumn.HeaderText = "Interest Earned"
         End If
         DataEntryBindingSource.DataSource = WithDrawList
+        AllFunction.PlainAmountInEdit(DataGridView1)
         ShowTotal()
     End Sub
 

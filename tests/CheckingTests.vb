@@ -202,6 +202,33 @@ Public Class CheckingTests
     End Sub
 
     <Fact>
+    Public Sub AnAmountCorrectedInPlaceInItsCellChangesTheTotals()
+        Dim restore = KeepSettings()
+        Dim main As New GAccountMain
+        Using dlg As New Dialogs()
+            Try
+                Dim uc = OpenChecking(main)
+                Enter(uc, False, "Supermarket", "Groceries", "84.60")
+                Dim grid = uc.WithdrawDataGrid
+                grid.CurrentCell = grid(6, 0)
+                GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(6, 0)})
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = grid.EditingControl.Text.Replace("6", "7")
+                grid.EndEdit()
+                Application.DoEvents()
+                Assert.Empty(dlg.Seen)
+                Assert.False(grid.IsCurrentCellInEditMode)
+                Assert.Equal(84.7D, uc.WithdrawDataeEnties(0).Amount)
+                Assert.Equal(FormatCurrency(84.7), uc.txtTotalWithdraw.Text)
+                Assert.Equal(FormatCurrency(84.7), grid(6, 0).FormattedValue)
+            Finally
+                main.Close()
+                restore()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ViewLargeShowsAndEditsTheWithdrawalsInPlace()
         Dim restore = KeepSettings()
         Dim main As New GAccountMain
