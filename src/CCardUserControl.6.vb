@@ -119,6 +119,9 @@ Partial Public Class CCardUserControl
             HistoryDataGridView.Columns.Item(5).DataPropertyName = "OCTax"
 
         End If
+        ' Mono's grid reads a column's new property only when bound again.
+        HistoryDataGridView.DataSource = Nothing
+        HistoryDataGridView.DataSource = PostedHistoryBindingSource
 
         ' Runs after the text boxes and grid columns are switched, so the chart and series names
         ' are rebuilt under the new setting. MonthlyCategory is passed as is and is not checked

@@ -167,6 +167,9 @@ Partial Public Class FreeCheckingUserControl
 
 
         End If
+        ' Mono's grid reads a column's new property only when bound again.
+        DataGridView1.DataSource = Nothing
+        DataGridView1.DataSource = DataEntryBindingSource2
         ' Runs after both branches, so the charts are refreshed whichever format was chosen.
         SetCategoryChart(CategoryChart, MonthlyCategory, TempTotalCategory)
 

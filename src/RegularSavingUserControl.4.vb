@@ -342,6 +342,9 @@ Partial Public Class RegularSavingUserControl
             If Me.txtEndingBalanceFromBook.Text <> "" Then
                 Me.txtEndingBalanceFromBook.Text = FormatCurrency(CType(Me.txtEndingBalanceFromBook.Text, Decimal), 2)
             End If
+            If Me.txtEndingBalanceFromBank.Text <> "" Then
+                Me.txtEndingBalanceFromBank.Text = FormatCurrency(CType(Me.txtEndingBalanceFromBank.Text, Decimal), 2)
+            End If
             If Me.txtViariance.Text <> "" Then
                 Me.txtViariance.Text = FormatCurrency(CType(Me.txtViariance.Text, Decimal), 2)
             End If
@@ -401,6 +404,9 @@ Partial Public Class RegularSavingUserControl
             If Me.txtEndingBalanceFromBook.Text <> "" Then
                 Me.txtEndingBalanceFromBook.Text = FormatNumber(CType(Me.txtEndingBalanceFromBook.Text, Decimal), 2)
             End If
+            If Me.txtEndingBalanceFromBank.Text <> "" Then
+                Me.txtEndingBalanceFromBank.Text = FormatNumber(CType(Me.txtEndingBalanceFromBank.Text, Decimal), 2)
+            End If
             If Me.txtViariance.Text <> "" Then
                 Me.txtViariance.Text = FormatNumber(CType(Me.txtViariance.Text, Decimal), 2)
             End If
@@ -408,6 +414,9 @@ Partial Public Class RegularSavingUserControl
                 Me.CbTotalsSpending.Text = FormatNumber(CType(Me.CbTotalsSpending.Text, Decimal), 2)
             End If
         End If
+        ' Mono's grid reads a column's new property only when bound again.
+        HistDataGridView.DataSource = Nothing
+        HistDataGridView.DataSource = PostedHistoryBindingSource
 
         ' Charts are redrawn last so they pick up the newly chosen format.
         AllFunction.SetCategoryChart(Me.CategoryChat1, MonthlyCategory, TempTotalCategory)

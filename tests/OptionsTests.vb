@@ -169,31 +169,45 @@ Public Class OptionsTests
         Dim main As GAccountMain = Nothing
         Try
             main = Start()
-            Using New Dialogs()
+            Using New Dialogs(Function(f) Dialogs.MessageText(f).StartsWith("Are you sure, you want to post") AndAlso Dialogs.Press(f, "Yes"))
                 Dim account = Checking(main)
                 account.RWithdraw.PerformClick()
+                account.txtAmount.Text = "1234.5"
+                account.btnEnter.PerformClick()
+                ' Posted, it is the history's withdrawal row; then a new one is entered.
+                account.CheckBoxWithdrawAll.Checked = True
+                account.txtBankEndingBalance.Text = "-1234.5"
+                account.btnPosted.PerformClick()
+                Application.DoEvents()
                 account.txtAmount.Text = "1234.5"
                 account.btnEnter.PerformClick()
                 main.ToolStripSaving.PerformClick()
                 Application.DoEvents()
                 Dim saving = main.SavingUserControl(0)
                 saving.txtBeginningBalance.Text = "3000"
+                saving.txtEndingBalanceFromBank.Text = "1150"
 
                 main.OtherCountriesNoCurrencyToolStripMenuItem.PerformClick()
                 Application.DoEvents()
                 Assert.False(settings.Currency)
                 ' The saving's reconcile "Total Balance" from your tracking, with no bank statement amount typed.
                 Assert.Equal(FormatNumber(3000, 2), saving.txtEndingBalanceFromBook.Text)
+                Assert.Equal(FormatNumber(1150, 2), saving.txtEndingBalanceFromBank.Text)
                 main.ToolStripChecking.PerformClick()
                 Application.DoEvents()
                 Assert.Equal(FormatNumber(1234.5, 2), account.txtTotalWithdraw.Text)
                 Assert.Equal(FormatNumber(1234.5, 2), account.WithdrawDataGrid.Rows(0).Cells(6).FormattedValue)
+                Assert.Equal(FormatNumber(1234.5, 2), account.DataGridView1.Rows(1).Cells(5).FormattedValue)
 
                 main.USToolStripMenuItem.PerformClick()
                 Application.DoEvents()
                 Assert.True(settings.Currency)
                 Assert.Equal(FormatCurrency(1234.5, 2), account.txtTotalWithdraw.Text)
                 Assert.Equal(FormatCurrency(1234.5, 2), account.WithdrawDataGrid.Rows(0).Cells(6).FormattedValue)
+                Assert.Equal(FormatCurrency(1234.5, 2), account.DataGridView1.Rows(1).Cells(5).FormattedValue)
+                main.ToolStripSaving.PerformClick()
+                Application.DoEvents()
+                Assert.Equal(FormatCurrency(1150, 2), saving.txtEndingBalanceFromBank.Text)
             End Using
         Finally
             Close(main)
