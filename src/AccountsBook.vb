@@ -12,9 +12,9 @@ Public Class AccountsBook
     Public AppointmentList As New List(Of AppointmentList)
     Public HistAppointment As New List(Of AppointmentList)
     Public TaxList As New List(Of DataEntry)
-    Public CategoryList As New List(Of String)
-    Public DepositDecriptionList As New List(Of String)
-    Public WithdrawDescriptionList As New List(Of String)
+    Public CategoryList As List(Of String)
+    Public DepositDecriptionList As List(Of String)
+    Public WithdrawDescriptionList As List(Of String)
     Public userName As String
     Public password As String
     Public question As String

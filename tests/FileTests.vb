@@ -186,12 +186,15 @@ Public Class FileTests
     Public Sub ANamedFileThatDoesNotExistGivesAnEmptyBookThatSaveWritesThereAndFileOpenShowsItInANewWindow()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "filetests2.bacc")
         IO.File.Delete(path)
+        Dim categories = Copy(Settings.CategoryCollection), depositNames = Copy(Settings.DDescriptionCollection), withdrawals = Copy(Settings.WDescriptionCollection)
         Using d As New Dialogs()
             Dim main As New GAccountMain
             Try
                 Dialogs.WithArguments(AddressOf main.Show, path)
                 Application.DoEvents()
                 Assert.Contains("filetests2.bacc", main.Text)
+                ' A new book takes the categories from the settings, and Save writes them.
+                Assert.Contains("Transfer", Copy(Settings.CategoryCollection))
                 Assert.Empty(Deposits(main))
                 Dim ck = main.MdiChildren.OfType(Of checking)().Single().userControl(0)
                 Entry(ck, ck.RDeposit, "", "Income", "75")
@@ -199,8 +202,13 @@ Public Class FileTests
                 Application.DoEvents()
                 Assert.True(IO.File.Exists(path))
                 Assert.Empty(d.Seen)
+                Assert.Contains("Transfer", Projectserializer.Deserialize(path).CategoryList)
             Finally
                 main.Close()
+                Restore(Settings.CategoryCollection, categories)
+                Restore(Settings.DDescriptionCollection, depositNames)
+                Restore(Settings.WDescriptionCollection, withdrawals)
+                Settings.Save()
             End Try
 
         End Using
