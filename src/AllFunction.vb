@@ -495,6 +495,7 @@ Public Class AllFunction
                         End If
                         update = False
                     Else
+                        HistoryCategory = New List(Of Goal)
                         Dim Goal As New Goal
                         Goal.Get_Category = DataEntry.Category
                         Goal.Get_GoalAmount = DataEntry.Amount
@@ -553,15 +554,16 @@ Public Class AllFunction
                     ' the point just added.
                     Position = Position + 1
                     CategoryChart.Series(0).Points.AddXY(0, Category.Get_GoalAmount)
+                    Dim Share As Decimal = 0
+                    If TotalAmount <> 0 Then Share = Category.Get_GoalAmount / TotalAmount
                     If My.Settings.Currency Then
                         ' The share is the amount divided by TotalAmount, so 50 of 200 gives 0.25,
-                        ' shown as 25 percent. With TotalAmount 0 the Decimal division throws, and
-                        ' the outer Catch stops the fill and leaves the points already added.
+                        ' shown as 25 percent. With TotalAmount 0 the share is shown as 0 percent.
                         CategoryChart.Series(0).Points(Position).ToolTip = Category.Get_Category & "   " & FormatCurrency(Category.Get_GoalAmount) _
-                                                                          & "  ( " & FormatPercent(Category.Get_GoalAmount / TotalAmount) & " )"
+                                                                          & "  ( " & FormatPercent(Share) & " )"
                     Else
                         CategoryChart.Series(0).Points(Position).ToolTip = Category.Get_Category & "   " & FormatNumber(Category.Get_GoalAmount) _
-                                                         & "  ( " & FormatPercent(Category.Get_GoalAmount / TotalAmount) & " )"
+                                                         & "  ( " & FormatPercent(Share) & " )"
                     End If
                                                                    
                     If My.Settings.BarViews Then
@@ -573,10 +575,10 @@ Public Class AllFunction
                     Else
                         If My.Settings.Currency Then
                             CategoryChart.Series(0).Points(Position).LegendText = Category.Get_Category & " " & FormatCurrency(Category.Get_GoalAmount) _
-                                                                & " " & FormatPercent(Category.Get_GoalAmount / TotalAmount)
+                                                                & " " & FormatPercent(Share)
                         Else
                             CategoryChart.Series(0).Points(Position).LegendText = Category.Get_Category & " " & FormatNumber(Category.Get_GoalAmount) _
-                                                                & " " & FormatPercent(Category.Get_GoalAmount / TotalAmount)
+                                                                & " " & FormatPercent(Share)
                         End If
                  
                     End If
