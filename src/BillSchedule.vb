@@ -91,7 +91,9 @@ Public Class BillSchedule
     End Sub
 
     Private Sub TabControl1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TabControl1.KeyUp
-        Me.AcceptButton = userControl(TabControl1.SelectedIndex - 1).btnEnter
+        If TabControl1.SelectedIndex > 0 Then
+            Me.AcceptButton = userControl(TabControl1.SelectedIndex - 1).btnEnter
+        End If
     End Sub
 
     Private Sub TabControl1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabControl1.MouseClick
