@@ -248,7 +248,7 @@ Partial Public Class CCardUserControl
 
     Private Sub txtAvailableCredit_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAvailableCredit.TextChanged
         SetCreditCardChart()
-        If My.Settings.Currency = False Then
+        If My.Settings.Currency = False AndAlso Me.txtAvailableCredit.Text <> "" Then
             ' Assigning Text re-enters this handler with the formatted value.
             Me.txtAvailableCredit.Text = FormatNumber(CDec(Me.txtAvailableCredit.Text), 2)
         End If
