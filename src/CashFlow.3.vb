@@ -479,7 +479,7 @@ Partial Public Class CashFlow
                 Else
                     totalISaving = 0
                 End If
-                CashFlow1 = New MyCashFlowClass(Saving.Title, Saving.Title, 0, 0, CDec(Saving.txtTotalWithdraw.Text), totalISaving)
+                CashFlow1 = New MyCashFlowClass(Saving.Title, Saving.Title, 0, 0, If(Saving.txtTotalWithdraw.Text = "", 0D, CDec(Saving.txtTotalWithdraw.Text)), totalISaving)
                 PrintDesposit.Add(CashFlow1)
             Next
 
