@@ -171,7 +171,7 @@ Partial Class GAccountMain
         Me.PrintPreviewToolStripMenuItem1.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.PrintPreviewToolStripMenuItem1.Image = CType(resources.GetObject("PrintPreviewToolStripMenuItem1.Image"), System.Drawing.Image)
         Me.PrintPreviewToolStripMenuItem1.Name = "PrintPreviewToolStripMenuItem1"
-        Me.PrintPreviewToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
+        Me.PrintPreviewToolStripMenuItem1.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
         Me.PrintPreviewToolStripMenuItem1.Size = New System.Drawing.Size(184, 22)
         Me.PrintPreviewToolStripMenuItem1.Text = "Print Preview"
         '
