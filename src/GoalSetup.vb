@@ -305,7 +305,7 @@ Public Class GoalSetup
 
                         MessageBox.Show("There is only " + FormatCurrency(TotalRemain, -1) + " left before you reach your goal.", "Goal Remaining Alert", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Else
-                        MessageBox.Show("You have spent " + FormatCurrency(TotalRemain, -1) + " more than your goal.", "Goal Remaining Alert", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        MessageBox.Show("You have spent " + FormatCurrency(Math.Abs(TotalRemain), -1) + " more than your goal.", "Goal Remaining Alert", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     End If
                 End If
             End If
