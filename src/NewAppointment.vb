@@ -100,8 +100,8 @@ Public Class NewAppointment
     End Sub
 
     ''' <summary>
-    ''' Writes back into the entry at DisplayIndex in place; its position in the list is not
-    ''' changed.
+    ''' Writes back into the entry at DisplayIndex, then moves it so the list stays sorted by
+    ''' start.
     ''' </summary>
     Private Sub DoneEdit()
         AppointmentL(DisplayIndex).Subject = txtsubject.Text
@@ -112,6 +112,12 @@ Public Class NewAppointment
         AppointmentL(DisplayIndex).EndDate = EndDate.Value.Date + EndTime.Value.TimeOfDay
         AppointmentL(DisplayIndex).EndTime = CDate(EndTime.Text)
         AppointmentL(DisplayIndex).Reminder = cbReminder.Text
+        Dim Edited As AppointmentList = AppointmentL(DisplayIndex)
+        AppointmentL.RemoveAt(DisplayIndex)
+        DisplayIndex = FindInsertIndex()
+        AppointmentL.Insert(DisplayIndex, Edited)
+        FindIndexAppointment()
+        NP = IndexList.IndexOf(DisplayIndex)
     End Sub
 
     Private Sub ClearDetails()
