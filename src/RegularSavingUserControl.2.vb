@@ -284,6 +284,7 @@ Partial Public Class RegularSavingUserControl
         ' ShowDialog blocks until the window closes. The dialog edits the same list object, so the
         ' grid is rebound afterward to show its changes.
         ViewW.ShowDialog()
+        ViewW.Dispose()
         DataEntryBindingSource2.DataSource = Nothing
         DataEntryBindingSource2.DataSource = WithdrawList
         datachange = True
@@ -298,6 +299,7 @@ Partial Public Class RegularSavingUserControl
         ViewD.lbTotal.Text = "Total Deposit"
         ViewD.ThemesColor = Me.TabControl2.TabPages(0).BackColor
         ViewD.ShowDialog()
+        ViewD.Dispose()
         DataEntryBindingSource1.DataSource = Nothing
         DataEntryBindingSource1.DataSource = DepositList
         datachange = True
@@ -313,6 +315,7 @@ Partial Public Class RegularSavingUserControl
         ViewI.lbTotal.Text = "Total Interest Earned"
         ViewI.ThemesColor = Me.TabControl2.TabPages(0).BackColor
         ViewI.ShowDialog()
+        ViewI.Dispose()
         DataEntryBindingSource.DataSource = Nothing
         DataEntryBindingSource.DataSource = InterestEarnedList
         datachange = True
