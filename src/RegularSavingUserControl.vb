@@ -192,9 +192,13 @@ Partial Public Class RegularSavingUserControl
                     ' source to rebind, so the new entry shows.
                     DataEntryBindingSource1.DataSource = Nothing
                     DataEntryBindingSource1.DataSource = DepositList
-                    ' Deposits always go to the current-year running total, whatever their entry
-                    ' date.
-                    DepositAmountTillNow = DepositAmountTillNow + CDec(txtAmount.Text)
+                    ' Deposits are split by year. Current-year or later dates go to
+                    ' DepositAmountTillNow, and earlier dates go to lastyearDepositTillNow.
+                    If CDate(DataEntryDate.Text).Year >= Now.Year Then
+                        DepositAmountTillNow = DepositAmountTillNow + CDec(txtAmount.Text)
+                    Else
+                        lastyearDepositTillNow = lastyearDepositTillNow + CDec(txtAmount.Text)
+                    End If
                     txtAmount.Text = ""
                     CbbDescription.Text = ""
                     txtCheckNo.Text = ""
