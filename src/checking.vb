@@ -97,7 +97,7 @@ Public Class checking
     End Sub
 
     Private Sub TabPage1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage1.Click
-        userControl(TabControl1.SelectedIndex - 1).Title = TabControl1.TabPages(TabControl1.SelectedIndex).Text
+        If TabControl1.SelectedIndex > 0 Then userControl(TabControl1.SelectedIndex - 1).Title = TabControl1.TabPages(TabControl1.SelectedIndex).Text
     End Sub
 
     Private Sub TabControl1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.Click
@@ -107,9 +107,9 @@ Public Class checking
     Private Sub TabControl1_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TabControl1.KeyUp
         ' The form's AcceptButton follows the selected account's AcceptB mode, so Enter triggers
         ' that control's Enter or Posted button.
-        If userControl(TabControl1.SelectedIndex - 1).AcceptB = "EnterKey" Then
+        If TabControl1.SelectedIndex > 0 AndAlso userControl(TabControl1.SelectedIndex - 1).AcceptB = "EnterKey" Then
             Me.AcceptButton = userControl(TabControl1.SelectedIndex - 1).btnEnter
-        ElseIf userControl(TabControl1.SelectedIndex - 1).AcceptB = "PostedKey" Then
+        ElseIf TabControl1.SelectedIndex > 0 AndAlso userControl(TabControl1.SelectedIndex - 1).AcceptB = "PostedKey" Then
             Me.AcceptButton = userControl(TabControl1.SelectedIndex - 1).btnPosted
         End If
     End Sub
