@@ -144,11 +144,11 @@ Partial Public Class CCard
     End Sub
     Private Sub TabControl1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TabControl1.KeyPress
         ' An AcceptB value that matches none of these leaves AcceptButton unchanged.
-        If userControl(TabControl1.SelectedIndex - 1).AcceptB = "btnEnter" Then
+        If TabControl1.SelectedIndex > 0 AndAlso userControl(TabControl1.SelectedIndex - 1).AcceptB = "btnEnter" Then
             AcceptButton = userControl(TabControl1.SelectedIndex - 1).btnEnter
-        ElseIf userControl(TabControl1.SelectedIndex - 1).AcceptB = "btnEnter2" Then
+        ElseIf TabControl1.SelectedIndex > 0 AndAlso userControl(TabControl1.SelectedIndex - 1).AcceptB = "btnEnter2" Then
             AcceptButton = userControl(TabControl1.SelectedIndex - 1).btnEnter2
-        ElseIf userControl(TabControl1.SelectedIndex - 1).AcceptB = "PostedKey" Then
+        ElseIf TabControl1.SelectedIndex > 0 AndAlso userControl(TabControl1.SelectedIndex - 1).AcceptB = "PostedKey" Then
             AcceptButton = userControl(TabControl1.SelectedIndex - 1).btnPosted
         End If
     End Sub

@@ -31,9 +31,9 @@ Public Class RegularSaving
     End Sub
 
     Private Sub TabControl1_KeyUp(sender As Object, e As KeyEventArgs) Handles TabControl1.KeyUp
-        If UserControl(TabControl1.SelectedIndex - 1).AcceptB = "EnterKey" Then
+        If TabControl1.SelectedIndex > 0 AndAlso UserControl(TabControl1.SelectedIndex - 1).AcceptB = "EnterKey" Then
             AcceptButton = UserControl(TabControl1.SelectedIndex - 1).btnEnter
-        ElseIf UserControl(TabControl1.SelectedIndex - 1).AcceptB = "PostedKey" Then
+        ElseIf TabControl1.SelectedIndex > 0 AndAlso UserControl(TabControl1.SelectedIndex - 1).AcceptB = "PostedKey" Then
             AcceptButton = UserControl(TabControl1.SelectedIndex - 1).btnPosted
         End If
     End Sub
