@@ -456,13 +456,13 @@ Public Class GoalSetup
 
     Private Sub txtTotalSet_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTotalSet.TextChanged
         If My.Settings.Currency = False Then
-            txtTotalSet.Text = FormatNumber(txtTotalSet.Text, 2)
+            If IsNumeric(txtTotalSet.Text) Then txtTotalSet.Text = FormatNumber(txtTotalSet.Text, 2)
         End If
     End Sub
 
     Private Sub txtTotalSpending_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTotalSpending.TextChanged
         If My.Settings.Currency = False Then
-            txtTotalSpending.Text = FormatNumber(txtTotalSpending.Text, 2)
+            If IsNumeric(txtTotalSpending.Text) Then txtTotalSpending.Text = FormatNumber(txtTotalSpending.Text, 2)
         End If
     End Sub
 End Class
