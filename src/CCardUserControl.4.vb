@@ -197,6 +197,7 @@ Partial Public Class CCardUserControl
             .Text = "Purchase, Cash, and Service Charge Transactions"
             .ThemesColor = TabControl2.TabPages(0).BackColor
             .ShowDialog()
+            .Dispose()
 
         End With
 
@@ -218,6 +219,7 @@ Partial Public Class CCardUserControl
             .Text = "Payment, Credit Return and Finacial Charge Adjustments"
             .ThemesColor = TabControl2.TabPages(0).BackColor
             .ShowDialog()
+            .Dispose()
 
         End With
 

@@ -115,6 +115,7 @@ Partial Public Class FreeCheckingUserControl
         t.ThemesColor = TabControl2.TabPages(0).BackColor
         ' The dialog is modal, so the code below runs only after it closes.
         t.ShowDialog()
+        t.Dispose()
 
         DataEntryBindingSource.DataSource = Nothing
         DataEntryBindingSource.DataSource = DepositDataEnties
@@ -134,6 +135,7 @@ Partial Public Class FreeCheckingUserControl
         W.lbTotal.Text = "Total Withdrawal and Other Deduction"
         W.ThemesColor = TabControl2.TabPages(0).BackColor
         W.ShowDialog()
+        W.Dispose()
 
         DataEntryBindingSource1.DataSource = Nothing
         DataEntryBindingSource1.DataSource = WithdrawDataeEnties
