@@ -203,7 +203,11 @@ Partial Public Class FreeCheckingUserControl
                     'Function to compute total deposit until now.
                     Call FunctionTotalDeposit()
                     ' This reads txtAmount, so it has to stay ahead of the line that clears it.
-                    DepositAmountTillNow = DepositAmountTillNow + CDec(txtAmount.Text)
+                    If CDate(txtDate.Text).Year >= Now.Year Then
+                        DepositAmountTillNow = DepositAmountTillNow + CDec(txtAmount.Text)
+                    Else
+                        lastyearDepositTillNow = lastyearDepositTillNow + CDec(txtAmount.Text)
+                    End If
                     txtAmount.Text = ""
                     txtCheckN.Text = ""
                     CbDescription.Text = ""
