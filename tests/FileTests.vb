@@ -20,9 +20,9 @@ Public Class FileTests
     End Sub
 
     ' Types one checking entry as a user does and presses Enter.
-    Friend Shared Sub Entry(ByVal uc As FreeCheckingUserControl, ByVal kind As RadioButton, ByVal description As String, ByVal category As String, ByVal amount As String)
+    Friend Shared Sub Entry(ByVal uc As FreeCheckingUserControl, ByVal kind As RadioButton, ByVal description As String, ByVal category As String, ByVal amount As String, Optional ByVal yearsAgo As Integer = 0)
         kind.PerformClick()
-        uc.txtDate.Value = Today
+        uc.txtDate.Value = Today.AddYears(-yearsAgo)
         uc.CbDescription.Text = description
         uc.cbCategory.Text = category
         uc.txtAmount.Text = amount

@@ -122,6 +122,15 @@ Public Class OverviewTests
 
                 main = Overview(path)
                 Assert.Equal({lastYear}, Rows(FileTests.Section(Of CashFlow)(main, main.ToolStripCashflow).TaxDataGridView))
+                ' Deposits dated last year add to last year's row, in checking and in savings.
+                ck = main.MdiChildren.OfType(Of checking)().Single().userControl(0)
+                FileTests.Entry(ck, ck.RDeposit, "", "Income", "10", 1)
+                Dim sv = FileTests.Section(Of RegularSaving)(main, main.ToolStripSaving).UserControl(0)
+                sv.DataEntryDate.Value = Today.AddYears(-1)
+                sv.RDeposit.Checked = True
+                sv.txtAmount.Text = "20"
+                sv.btnEnter.PerformClick()
+                Assert.Equal({(Now.Year - 1) & "|280|40|5"}, Rows(FileTests.Section(Of CashFlow)(main, main.ToolStripCashflow).TaxDataGridView))
             Finally
                 main.Close()
                 settings.Fullversion = False
