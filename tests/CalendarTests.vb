@@ -86,6 +86,17 @@ Public Class CalendarTests
                 Assert.Equal("", cal.txtSubject.Text)
                 Assert.Equal({"Confirm Delete: Are you sure, you want to delete?"}, d.Seen.Where(Function(s) s.StartsWith("Confirm")))
                 Assert.Empty(alerts)
+
+                ' Moved past a later appointment, the edited one goes after it.
+                AddNew(cal, "Dentist", start, "1 Hour")
+                AddNew(cal, "Lunch", start.AddDays(1), "1 Hour")
+                fill = Sub(n)
+                           n.StartDate.Value = start.AddDays(2).Date
+                           Dialogs.Press(n, "Done and close")
+                       End Sub
+                cal.btnEdit.PerformClick()
+                Application.DoEvents()
+                Assert.Equal({"Lunch", "Dentist"}, cal.AppointmentL.Select(Function(a) a.Subject))
             Finally
                 main.Close()
             End Try
