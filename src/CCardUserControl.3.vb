@@ -4,14 +4,14 @@ Partial Public Class CCardUserControl
     Private Sub btnFeeDelete_Click(sender As System.Object, e As System.EventArgs) Handles btnFeeDelete.Click
         Dim tax As Decimal = 0
         Dim subtractTaxLastYear As Decimal = 0
-        Dim addTaxLastYear As Decimal = 0
-        Dim addTax As Decimal = 0
+        Dim thisYearAmount As Decimal = 0
+        Dim lastYearAmount As Decimal = 0
         ' This makes CellLeave, which fires while the row is being removed, skip re-running
         ' CellClick on the row that is going away.
         DeleteRow = True
         ' Tax figures are gathered before the row is removed. Totals are only adjusted when
         ' deleteDatagrid reports that the row was removed.
-        SubtractTax(tax, subtractTaxLastYear, addTaxLastYear, addTax, FeeDataGridView, True)
+        SubtractTax(tax, subtractTaxLastYear, thisYearAmount, lastYearAmount, FeeDataGridView, True)
         If deleteDatagrid(FeeDataGridView, True) Then
             CalTotalDataEntry(FeeEntries, FeeTotal, txtFeeTotal)
             CalculateCheckItems(FeeEntries, CheckFeeAmount, txtCharges)
@@ -29,10 +29,10 @@ Partial Public Class CCardUserControl
     Private Sub btnDelete_Click(sender As System.Object, e As System.EventArgs) Handles btnDelete.Click
         Dim tax As Decimal = 0
         Dim subtractTaxLastYear As Decimal = 0
-        Dim addTaxLastYear As Decimal = 0
-        Dim addTax As Decimal = 0
+        Dim thisYearAmount As Decimal = 0
+        Dim lastYearAmount As Decimal = 0
         DeleteRow = True
-        SubtractTax(tax, subtractTaxLastYear, addTaxLastYear, addTax, DataEntryDataGridView, True)
+        SubtractTax(tax, subtractTaxLastYear, thisYearAmount, lastYearAmount, DataEntryDataGridView, True)
         If deleteDatagrid(DataEntryDataGridView, True) Then
             CallAllFunction()
             datachange = True

@@ -393,10 +393,10 @@ Partial Public Class CCardUserControl
 
     '-------------------- Delete key when grid don't edit only---------
     Private Sub DataEntryDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataEntryDataGridView.KeyDown
-        Dim NewTax, NewLastYearTax, AddDeleteTax, AddDeleteLastYearTax As Decimal
+        Dim NewAmount, NewLastYearAmount, AddDeleteTax, AddDeleteLastYearTax As Decimal
 
         ' Tax is taken from the grid before DeleteKeyDown can remove the row it reads.
-        Call SubtractTax(AddDeleteTax, AddDeleteLastYearTax, NewTax, NewLastYearTax, Me.DataEntryDataGridView, True)
+        Call SubtractTax(AddDeleteTax, AddDeleteLastYearTax, NewAmount, NewLastYearAmount, Me.DataEntryDataGridView, True)
 
         If DeleteKeyDown(e, DataEntryDataGridView) Then
             ' On the purchase grid a deleted row's tax is subtracted.
@@ -411,9 +411,9 @@ Partial Public Class CCardUserControl
 
     End Sub
     Private Sub FeeDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles FeeDataGridView.KeyDown
-        Dim NewTax, NewLastYearTax, AddDeleteTax, AddDeleteLastYearTax As Decimal
+        Dim NewAmount, NewLastYearAmount, AddDeleteTax, AddDeleteLastYearTax As Decimal
 
-        Call SubtractTax(AddDeleteTax, AddDeleteLastYearTax, NewTax, NewLastYearTax, Me.FeeDataGridView, True)
+        Call SubtractTax(AddDeleteTax, AddDeleteLastYearTax, NewAmount, NewLastYearAmount, Me.FeeDataGridView, True)
         If DeleteKeyDown(e, FeeDataGridView) Then
             ' On the fee grid the sign is the opposite of the purchase grid, so the tax is added
             ' back.

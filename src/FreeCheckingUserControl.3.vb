@@ -59,15 +59,15 @@ Partial Public Class FreeCheckingUserControl
 
 
     Private Sub btnDDeposit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDDeposit.Click
-        Dim TempTax, TempLastYear, TempAmountTillNow, TempTaxLastYearAmount As Decimal
+        Dim TempTax, TempLastYearTax, TempAmountTillNow, TempLastYearAmount As Decimal
         DeleteRow = True
         TempTax = 0
-        TempLastYear = 0
+        TempLastYearTax = 0
         TempAmountTillNow = 0
-        TempTaxLastYearAmount = 0
+        TempLastYearAmount = 0
         ' The tax and amount adjustments are read from the rows before deleteDatagrid removes
         ' them. They are applied below only if the delete reports success.
-        SubtractTax(TempTax, TempLastYear, TempAmountTillNow, TempTaxLastYearAmount, DepositDataGrid, False)
+        SubtractTax(TempTax, TempLastYearTax, TempAmountTillNow, TempLastYearAmount, DepositDataGrid, False)
         If deleteDatagrid(DepositDataGrid, True) = True Then
             datachange = True
             FunctionTotalDeposit()
@@ -76,9 +76,9 @@ Partial Public Class FreeCheckingUserControl
             TotalDepositFromBook()
 
             WithdrawTax += TempTax
-            LastYearTax += TempLastYear
+            LastYearTax += TempLastYearTax
             DepositAmountTillNow -= TempAmountTillNow
-            lastyearDepositTillNow -= TempTaxLastYearAmount
+            lastyearDepositTillNow -= TempLastYearAmount
             ' Clears the remembered cell so a later value change is not matched against a row that
             ' is gone.
             temprowindex = -1

@@ -209,15 +209,15 @@ Partial Public Class FreeCheckingUserControl
     End Sub
 
     Private Sub DepositDataGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DepositDataGrid.KeyDown
-        Dim Tax, LastyearTaxAmount, LastyearAmount, Amount As Decimal
+        Dim Tax, LastyearTaxAmount, Amount, LastyearAmount As Decimal
         ' Tax and amounts are read from the current selection before the key is tested. The grid
         ' raises KeyDown before it handles Delete itself, so the rows are still present.
-        SubtractTax(Tax, LastyearTaxAmount, LastyearAmount, Amount, DepositDataGrid, False)
+        SubtractTax(Tax, LastyearTaxAmount, Amount, LastyearAmount, DepositDataGrid, False)
         If DeleteKeyDown(e, DepositDataGrid) = True Then
             WithdrawTax += Tax
             LastYearTax += LastyearTaxAmount
-            DepositAmountTillNow -= LastyearAmount
-            lastyearDepositTillNow -= Amount
+            DepositAmountTillNow -= Amount
+            lastyearDepositTillNow -= LastyearAmount
             ' Minus one marks that no cell is pending, so later code does not reuse the position
             ' of a row that is being deleted.
             temprowindex = -1
@@ -227,17 +227,17 @@ Partial Public Class FreeCheckingUserControl
     End Sub
 
     Private Sub WithdrawDataGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles WithdrawDataGrid.KeyDown
-        Dim Tax, LastYearWithdraw, LastyearAmount, Amount As Decimal
-        SubtractTax(Tax, LastYearWithdraw, LastyearAmount, Amount, WithdrawDataGrid, False)
+        Dim Tax, LastyearTaxAmount, Amount, LastyearAmount As Decimal
+        SubtractTax(Tax, LastyearTaxAmount, Amount, LastyearAmount, WithdrawDataGrid, False)
         If DeleteKeyDown(e, WithdrawDataGrid) = True Then
             ' On deletion the withdrawal path lowers WithdrawTax, while the deposit path raises
             ' it.
             DeleteRow = False
             WithdrawTax -= Tax
-            LastYearTax -= LastYearWithdraw
+            LastYearTax -= LastyearTaxAmount
 
-            WithdrawAmountTillNow -= LastyearAmount
-            lastyearWithdrawTilNow -= Amount
+            WithdrawAmountTillNow -= Amount
+            lastyearWithdrawTilNow -= LastyearAmount
             temprowindex = -1
             tempColumnIndex = -1
 

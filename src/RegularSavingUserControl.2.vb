@@ -394,19 +394,19 @@ Partial Public Class RegularSavingUserControl
     End Sub
 
     Private Sub DepositDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DepositDataGridView.KeyDown
-        Dim totalTax, totalLastYearTax, totalTillNowDepoist, totalLastYerarDeosit As Decimal
+        Dim totalTax, totalLastYearTax, totalTillNowAmount, totalLastYearAmount As Decimal
         totalTax = 0
         totalLastYearTax = 0
-        totalTillNowDepoist = 0
-        totalLastYerarDeosit = 0
+        totalTillNowAmount = 0
+        totalLastYearAmount = 0
         ' Gather the selected rows' totals before the delete key is handled, because the rows are
         ' gone afterward. They are applied only if the delete went through.
-        AllFunction.SubtractTax(totalTax, totalLastYearTax, totalTillNowDepoist, totalLastYerarDeosit, DepositDataGridView, False)
+        AllFunction.SubtractTax(totalTax, totalLastYearTax, totalTillNowAmount, totalLastYearAmount, DepositDataGridView, False)
         If AllFunction.DeleteKeyDown(e, DepositDataGridView) = True Then
             WithdrawTax += totalTax ' adding back again
             LastYearTax += totalLastYearTax
-            DepositAmountTillNow -= totalTillNowDepoist
-            lastyearDepositTillNow -= totalLastYerarDeosit
+            DepositAmountTillNow -= totalTillNowAmount
+            lastyearDepositTillNow -= totalLastYearAmount
             temprowindex = -1
             tempColumnIndex = -1
             ' The RowsRemoved handlers for deposits and withdrawals set this back to False once
@@ -416,18 +416,18 @@ Partial Public Class RegularSavingUserControl
     End Sub
 
     Private Sub WithdrawDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles WithdrawDataGridView.KeyDown
-        Dim totalTax, totalLastYearTax, totalTillNowDepoist, totalLastYerarDeosit As Decimal
+        Dim totalTax, totalLastYearTax, totalTillNowAmount, totalLastYearAmount As Decimal
         totalTax = 0
         totalLastYearTax = 0
-        totalTillNowDepoist = 0
-        totalLastYerarDeosit = 0
+        totalTillNowAmount = 0
+        totalLastYearAmount = 0
         ' Gather the totals while the selected rows still exist.
-        AllFunction.SubtractTax(totalTax, totalLastYearTax, totalTillNowDepoist, totalLastYerarDeosit, WithdrawDataGridView, False)
+        AllFunction.SubtractTax(totalTax, totalLastYearTax, totalTillNowAmount, totalLastYearAmount, WithdrawDataGridView, False)
         If AllFunction.DeleteKeyDown(e, WithdrawDataGridView) = True Then
             WithdrawTax -= totalTax
             LastYearTax -= totalLastYearTax
-            WithdrawAmounttillNow -= totalTillNowDepoist
-            lastyearWithdrawTilNow -= totalLastYerarDeosit
+            WithdrawAmounttillNow -= totalTillNowAmount
+            lastyearWithdrawTilNow -= totalLastYearAmount
             temprowindex = -1
             tempColumnIndex = -1
             DeleteRow = True

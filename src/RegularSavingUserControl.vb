@@ -12,8 +12,8 @@ Partial Public Class RegularSavingUserControl
         Dim wantdelete As DialogResult
         Dim mytotalTax As Decimal = 0
         Dim mytotallastyearTax As Decimal = 0
-        Dim totaltax As Decimal = 0
-        Dim totallastyeartax As Decimal = 0
+        Dim totalamount As Decimal = 0
+        Dim totallastyearamount As Decimal = 0
         DeleteRow = True
         Dim mytransfer2 As Boolean
         mytransfer2 = True
@@ -21,7 +21,7 @@ Partial Public Class RegularSavingUserControl
         ' The totals for the selected rows are taken here, before any removal, while the grid
         ' still holds the selected rows. Deleting first would leave the later tax and
         ' running-total adjustments at zero.
-        AllFunction.SubtractTax(mytotalTax, mytotallastyearTax, totaltax, totallastyeartax, DepositDataGridView, False)
+        AllFunction.SubtractTax(mytotalTax, mytotallastyearTax, totalamount, totallastyearamount, DepositDataGridView, False)
 
 
         ' This only detects whether any row is selected in the deposit grid. The interest grid is
@@ -75,8 +75,8 @@ Partial Public Class RegularSavingUserControl
                     ' the whole selection, not once per row.
                     WithdrawTax = WithdrawTax + mytotalTax
                 LastYearTax = LastYearTax + mytotallastyearTax
-                DepositAmountTillNow = DepositAmountTillNow - totaltax
-                lastyearDepositTillNow = lastyearDepositTillNow - totallastyeartax
+                DepositAmountTillNow = DepositAmountTillNow - totalamount
+                lastyearDepositTillNow = lastyearDepositTillNow - totallastyearamount
                     temprowindex = -1
                     tempColumnIndex = -1
                     datachange = True
@@ -97,10 +97,10 @@ Partial Public Class RegularSavingUserControl
     Private Sub btnDelete3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete3.Click
         Dim mytotalTax As Decimal = 0
         Dim mytotallastyearTax As Decimal = 0
-        Dim totaltax As Decimal = 0
-        Dim totallastyeartax As Decimal = 0
+        Dim totalamount As Decimal = 0
+        Dim totallastyearamount As Decimal = 0
         DeleteRow = True
-        AllFunction.SubtractTax(mytotalTax, mytotallastyearTax, totaltax, totallastyeartax, WithdrawDataGridView, False)
+        AllFunction.SubtractTax(mytotalTax, mytotallastyearTax, totalamount, totallastyearamount, WithdrawDataGridView, False)
         ' Totals and tax are adjusted only when deleteDatagrid returns True. Here the tax totals
         ' are reduced by the removed rows' amounts.
         If deleteDatagrid(WithdrawDataGridView, True) Then
@@ -110,8 +110,8 @@ Partial Public Class RegularSavingUserControl
             datachange = True
             WithdrawTax = WithdrawTax - mytotalTax
             LastYearTax = LastYearTax - mytotallastyearTax
-            WithdrawAmounttillNow = WithdrawAmounttillNow - totaltax
-            lastyearWithdrawTilNow = lastyearWithdrawTilNow - totallastyeartax
+            WithdrawAmounttillNow = WithdrawAmounttillNow - totalamount
+            lastyearWithdrawTilNow = lastyearWithdrawTilNow - totallastyearamount
             temprowindex = -1
             tempColumnIndex = -1
         End If
