@@ -441,7 +441,7 @@ Partial Public Class CashFlow
 
             CashFlow1 = New MyCashFlowClass("From Checking", "From Checking", 0, 0, 0, 0)
             PrintDesposit.Add(CashFlow1)
-            Dim tSaving As Decimal
+            Dim totalWCheck As Decimal
             For Each Checking In CheckinguserControl
                 If Not Checking.txtTotalDeposit.Text = "" Then
                     totalICheck = CDec(Checking.txtTotalDeposit.Text)
@@ -449,14 +449,14 @@ Partial Public Class CashFlow
                 End If
                 ' Reset on every pass, so an account with an empty withdrawal box shows 0 rather
                 ' than the previous account's amount.
-                tSaving = 0
+                totalWCheck = 0
                 If Not Checking.txtTotalWithdraw.Text = "" Then
-                    tSaving = CDec(Checking.txtTotalWithdraw.Text)
+                    totalWCheck = CDec(Checking.txtTotalWithdraw.Text)
                 End If
                 ' In MyCashFlowClass the fifth argument carries the withdrawal and the sixth the
                 ' deposit, as the total rows below show. Swapping them moves amounts into the
                 ' wrong report column.
-                CashFlow1 = New MyCashFlowClass(Checking.Title, Checking.Title, 0, 0, tSaving, totalICheck)
+                CashFlow1 = New MyCashFlowClass(Checking.Title, Checking.Title, 0, 0, totalWCheck, totalICheck)
 
                 PrintDesposit.Add(CashFlow1)
 
