@@ -91,8 +91,7 @@ Partial Public Class FreeCheckingUserControl
         ' Only in plain-number mode. In currency mode ChangeCurrency formats these boxes.
         If My.Settings.Currency = False Then
 
-            ' "1234.5" becomes "1,234.50". Text that is empty or not a number is left as it is,
-            ' as in ChangeCurrency.
+            ' "1234.5" becomes "1,234.50". Text that is empty or not a number is left as it is.
             If IsNumeric(txtTotalSpending.Text) Then txtTotalSpending.Text = FormatNumber(txtTotalSpending.Text, 2)
 
         End If
