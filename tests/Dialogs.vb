@@ -18,7 +18,9 @@ Public Class Dialogs
     ' The test runner's first start would show the first-run upgrade prompt; the tests start as a returning user.
     ' The tests run in the runner's own AppDomain (xunit.runner.json: Mono hangs unloading a test domain), whose
     ' entry assembly is the runner; My.Application.Info describes the program's exe, as when it runs.
+    ' The lite start hands the vendor's page to xdg-open, which runs $BROWSER; "true" opens none.
     Shared Sub New()
+        Environment.SetEnvironmentVariable("BROWSER", "true")
         Global.BookAccounts.My.Settings.OpenWebpage = False
         GetType(ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Global.BookAccounts.My.Application, New ApplicationServices.AssemblyInfo(GetType(GAccountMain).Assembly))
     End Sub
