@@ -168,7 +168,7 @@ Public Class AddCategory
             RowCount = RowCount + 1
         Next
 
-        If RowCount > 1 Then
+        If RowCount > 1 And e.KeyCode = Keys.Delete Then
             MessageBox.Show("Please select one category to delete at a time.", "Delete Category", MessageBoxButtons.OK)
             ' Marking the key handled stops the grid from acting on the key press itself.
             e.Handled = True

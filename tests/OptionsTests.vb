@@ -144,6 +144,9 @@ Public Class OptionsTests
                                           choose("Transfer") : Dialogs.PressKey(a.CatDataGridView, Keys.Delete)
                                           choose("Transfer") : a.btnDelete.PerformClick()
                                           choose("Clothing") : a.btnDelete.PerformClick()
+                                          ' With two rows chosen an arrow key moves as usual; only Delete asks for one at a time.
+                                          a.CatDataGridView.Rows(0).Selected = True : a.CatDataGridView.Rows(1).Selected = True
+                                          Dialogs.PressKey(a.CatDataGridView, Keys.Down)
                                       Finally
                                           a.btnSave.PerformClick()
                                       End Try
@@ -152,6 +155,7 @@ Public Class OptionsTests
                 End Function)
             Assert.Contains("Add Category: transfer already exist.", seen)
             Assert.True(keptAfterNo)
+            Assert.DoesNotContain("Delete Category: Please select one category to delete at a time.", seen)
             Assert.Equal(2, seen.Where(Function(m) m = "Category: You can not delete Transfer. It is a required category.").Count())
             Assert.Equal(1, settings.CategoryCollection.Cast(Of String).Count(Function(c) c.ToUpper = "TRANSFER"))
             Assert.DoesNotContain("Clothing", settings.CategoryCollection.Cast(Of String))
