@@ -82,7 +82,7 @@ Public Class Transfer
 
         If cbSaving.Text <> "" Then
 
-            If txtAmount.Text <> "" Then
+            If IsNumeric(txtAmount.Text) Then
                 Dim index As Integer = 0
                 Dim TempAccountTo As String
                 Dim TempAccountFrom2 As String
@@ -240,7 +240,7 @@ Public Class Transfer
 
 
             Else
-                MessageBox.Show("Amount can not be blank.", "Amount", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("Amount must be a number.", "Amount", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         Else
             If AccountType = "Credit Card Payment" Then
@@ -253,7 +253,7 @@ Public Class Transfer
     End Sub
 
     Private Sub txtAmount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAmount.KeyPress
-        ' Keystroke filtering only; pasted text can still reach the CDec calls.
+        ' Keystroke filtering only; the Transfer click checks that the whole text is a number.
         Validator.textBoxKeyPress(txtAmount, e)
     End Sub
 

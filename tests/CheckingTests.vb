@@ -110,9 +110,16 @@ Public Class CheckingTests
                 Dim t = TryCast(f, Transfer)
                 If t Is Nothing Then Return YesTo("Are you sure, you want to transfer", "Are you sure, you want to make a payment")(f)
                 t.cbSaving.SelectedIndex = 0
-                t.txtAmount.Text = amount
                 ' Clicked after this tick returns: Mono does not tick the timer again while it is in its handler.
-                t.BeginInvoke(New MethodInvoker(AddressOf t.btnTransfer.PerformClick))
+                ' The keystroke filter lets "1.2.3" through; it is refused before the amount is taken.
+                t.BeginInvoke(Sub()
+                                  Try
+                                      t.txtAmount.Text = "1.2.3" : t.btnTransfer.PerformClick()
+                                      t.txtAmount.Text = amount : t.btnTransfer.PerformClick()
+                                  Finally
+                                      t.Close()
+                                  End Try
+                              End Sub)
                 Return True
             End Function
         Using dlg As New Dialogs(fill)
@@ -127,6 +134,7 @@ Public Class CheckingTests
                 uc.cbCategory.SelectedItem = "Transfer"
                 Application.DoEvents()
 
+                Assert.Contains("Amount: Amount must be a number.", dlg.Seen)
                 Assert.Contains("Transfer: Transfer Completed.", dlg.Seen)
                 Assert.Equal("Uncategorized", uc.cbCategory.Text)
                 Dim w = uc.WithdrawDataeEnties.Single()
