@@ -1231,7 +1231,7 @@ Public Class GAccountMain
             If UCase("Checking") = UCase(form.Name) Then
                 Dim chform As checking
                 chform = form
-                DataChange = chform.DataChange
+                DataChange = DataChange Or chform.DataChange
                 If chform.userControl.Count > 0 Then
                     For I As Integer = 0 To chform.userControl.Count - 1
                         If chform.userControl(I).datachange Then
@@ -1245,7 +1245,7 @@ Public Class GAccountMain
             If UCase("CCard") = UCase(form.Name) Then
                 Dim ccard As CCard
                 ccard = form
-                DataChange = ccard.DataChange
+                DataChange = DataChange Or ccard.DataChange
                 If ccard.userControl.Count > 0 Then
                     For I As Integer = 0 To ccard.userControl.Count - 1
                         If ccard.userControl(I).datachange Then
@@ -1259,7 +1259,7 @@ Public Class GAccountMain
             If UCase("RegularSaving") = UCase(form.Name) Then
                 Dim Saving As RegularSaving
                 Saving = form
-                DataChange = Saving.DataChange
+                DataChange = DataChange Or Saving.DataChange
                 If Saving.UserControl.Count > 0 Then
                     For I As Integer = 0 To Saving.UserControl.Count - 1
                         If Saving.UserControl(I).datachange Then
@@ -1273,7 +1273,7 @@ Public Class GAccountMain
             If UCase("BillSchedule") = UCase(form.Name) Then
                 Dim BILL As BillSchedule
                 BILL = form
-                DataChange = BILL.datachange
+                DataChange = DataChange Or BILL.datachange
                 If BILL.userControl.Count > 0 Then
                     For I As Integer = 0 To BILL.userControl.Count - 1
                         If BILL.userControl(I).Datachange Then

@@ -265,12 +265,15 @@ Public Class CheckingTests
     End Sub
 
     <Fact>
-    Public Sub DeletingTheOnlyAccountTabLeavesAFreshVisibleAccount()
+    Public Sub DeletingTheOnlyAccountTabLeavesAFreshVisibleAccountAndCloseAsksToSave()
         Dim restore = KeepSettings()
         Dim main As New GAccountMain
-        Using New Dialogs(YesTo("You will not be able to recover"))
+        Using d As New Dialogs(YesTo("You will not be able to recover"))
             Try
                 Dim uc = OpenChecking(main)
+                ' A section opened after this one, with nothing changed in it, must not hide the deletion.
+                main.ToolStripSaving.PerformClick()
+                main.ToolStripChecking.PerformClick()
                 Enter(uc, False, "Shop", "Groceries", "50")
                 uc.txtAmount.Focus()
                 Dim form = main.MdiChildren.OfType(Of checking)().Single()
@@ -286,6 +289,7 @@ Public Class CheckingTests
                 main.Close()
                 restore()
             End Try
+            Assert.Contains(d.Seen, Function(s) s.StartsWith("AccountsBook: Do you want to save"))
         End Using
     End Sub
 
