@@ -22,6 +22,8 @@ Public Class GAccountMain
     Dim WithdrawTillNow As Decimal = 0
     Dim TempSFilePath As String = ""
     Dim TempFileLocation As String = ""
+    ' This window's own categories and descriptions; the settings hold the active window's (WndProc).
+    Dim CategoryCollection, DDescriptionCollection, WDescriptionCollection As New Collections.Specialized.StringCollection
 
     Dim SFilePath As String = ""
     Dim ActBook As AccountsBook
@@ -374,6 +376,17 @@ Public Class GAccountMain
         End If
     End Sub 'end of form closing
 
+    ' The active window's categories and descriptions go into the settings, on WM_ACTIVATE rather than Activated: Mono
+    ' raises no Activated for the window that File Open showed a second book from, as it still counts it active.
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        If m.Msg = &H6 AndAlso (m.WParam.ToInt64 And &HFFFF) <> 0 Then
+            My.Settings.CategoryCollection = CategoryCollection
+            My.Settings.DDescriptionCollection = DDescriptionCollection
+            My.Settings.WDescriptionCollection = WDescriptionCollection
+        End If
+        MyBase.WndProc(m)
+    End Sub
+
     Private Sub GAccountMain_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         DataChange = True
     End Sub
@@ -523,13 +536,13 @@ Public Class GAccountMain
         Dim temList As New List(Of String)
         AddCategoryToList(temList)
         
-        My.Settings.CategoryCollection.Clear()
+        My.Settings.CategoryCollection = CategoryCollection
         
         For I As Integer = 0 To temList.Count - 1
             My.Settings.CategoryCollection.Add(temList(I))
         Next
-        My.Settings.DDescriptionCollection.Clear()
-        My.Settings.WDescriptionCollection.Clear()
+        My.Settings.DDescriptionCollection = DDescriptionCollection
+        My.Settings.WDescriptionCollection = WDescriptionCollection
         If FileLocation <> "" Then
             SFilePath = FileLocation
             DeserializeFile()

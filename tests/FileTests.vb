@@ -214,17 +214,27 @@ Public Class FileTests
         End Using
 
         ' File Open, with a section open, shows the chosen book in a new window of this program.
+        ' The first window keeps its own categories and saves them, whatever the second one's book holds.
+        Dim first = IO.Path.Combine(IO.Path.GetTempPath(), "filetests4.bacc")
+        IO.File.Delete(first)
         Dim opened As GAccountMain = Nothing
-        Using New Dialogs(Function(f) Dialogs.FileBox(f, path))
+        Using New Dialogs(Function(f) Dialogs.FileBox(f, If(f.Text.StartsWith("Save"), first, path)))
             Dim main As New GAccountMain
             Try
                 Dialogs.WithArguments(AddressOf main.Show)
                 Application.DoEvents()
+                Settings.CategoryCollection.Add("Zoo Tickets")
                 main.btnOpen.PerformClick()
                 Application.DoEvents()
                 opened = Application.OpenForms.OfType(Of GAccountMain)().Single(Function(f) f IsNot main)
                 Assert.Contains("filetests2.bacc", opened.Text)
                 Assert.Equal({75D}, Deposits(opened))
+                ' The user goes back to the first window; the test display has no window manager to send its WM_ACTIVATE.
+                GetType(GAccountMain).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {Message.Create(main.Handle, 6, New IntPtr(1), IntPtr.Zero)})
+                Application.DoEvents()
+                main.SaveToolStripMenuItem.PerformClick()
+                Application.DoEvents()
+                Assert.Contains("Zoo Tickets", Projectserializer.Deserialize(first).CategoryList)
             Finally
                 main.Close()
                 If opened IsNot Nothing Then opened.Close()
